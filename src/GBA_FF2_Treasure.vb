@@ -1,0 +1,103 @@
+Namespace Pelnorix
+Public Class GBA_FF2_Treasure
+    Dim ts As Integer
+    Dim data As String()
+    Dim address1 As Integer
+    Dim bit1 As Integer
+    Dim text1 As Integer
+    Dim note1 As String
+    Dim item1 As String
+    Dim totalitems As List(Of String)
+
+    Public Sub Init() Handles Me.Load
+        totalitems = New List(Of String)
+        For i As Integer = 0 To IO.GBA_Array_File.Length - 1
+            ' A line with fewer than five fields or an unparsable number is skipped.
+            Try
+                data = Split(IO.GBA_Array_File(i), ",")
+
+                address1 = Convert.ToInt32(data(0), 16)
+                bit1 = Convert.ToInt32(data(1), 16)
+                text1 = data(2)
+                note1 = data(3)
+                item1 = Pandora.IO.Suffix(IO.Dictionary_Array_File(Convert.ToInt32(data(4), 16)), " "c)
+
+                If totalitems.Contains(Split(item1, " ")(0).TrimEnd()) = False Then totalitems.Add(Split(item1, " ")(0).TrimEnd())
+                ' Values go in grid column order: SRAM, VBA, bit, tick, note, item, raw dictionary
+                ' index.
+                dgvTreasure.Rows.Add(address1, bit1, text1, False, note1, item1, data(4))
+            Catch
+
+            End Try
+
+        Next
+
+        dgvTreasure.ContextMenuStrip = KH_COMet.cms
+
+    End Sub
+
+    Public Sub GetData()
+        Pandora.IO.Read.Bitfield(dgvTreasure, True)
+
+    End Sub
+
+    Public Sub SetData()
+        Pandora.IO.Write.Bitfield(dgvTreasure, True)
+
+    End Sub
+
+    Public Sub cmbCategory_SelectedIndexChanged() Handles cmbCategory.SelectedIndexChanged
+        If Pandora.IO.Loaded = False Then Exit Sub
+        ' Write the current ticks back to the save before the rows are cleared; otherwise changes
+        ' made under the previous filter would be lost.
+        SetData()
+        dgvTreasure.Rows.Clear()
+
+        For i As Integer = 0 To IO.GBA_Array_File.Length - 1
+            Try
+                data = Split(IO.GBA_Array_File(i), ",")
+
+                address1 = Convert.ToInt32(data(0), 16)
+                bit1 = Convert.ToInt32(data(1), 16)
+                text1 = data(2)
+                note1 = data(3)
+                item1 = Pandora.IO.Suffix(IO.Dictionary_Array_File(Convert.ToInt32(data(4), 16)), " "c)
+
+
+                If cmbCategory.SelectedItem.ToString = "All" Then
+                    dgvTreasure.Rows.Add(address1, bit1, text1, False, note1, item1, data(4))
+                Else
+                    ' This is a substring match, so "Tomes" also keeps rows whose item contains
+                    ' "Unknown Tomes".
+                    If item1.Contains(cmbCategory.SelectedItem.ToString) Then
+                        Try
+                            dgvTreasure.Rows.Add(address1, bit1, text1, False, note1, item1, data(4))
+
+                        Catch
+
+                        End Try
+
+                    End If
+
+                End If
+
+            Catch
+
+            End Try
+
+        Next
+
+        ' New rows start unticked, so the ticks are read again from the save.
+        GetData()
+    End Sub
+
+    Public Sub cbDebug_CheckedChanged() Handles cbDebug.CheckedChanged
+        cSRAM.Visible = cbDebug.Checked
+        cVBA.Visible = cbDebug.Checked
+        cBit.Visible = cbDebug.Checked
+        cMapID.Visible = cbDebug.Checked
+
+    End Sub
+
+End Class
+End Namespace
