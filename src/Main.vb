@@ -20,11 +20,11 @@ Public Class Main
             Next
         ElseIf TypeOf (cs) Is DataGridView Then
             dgvClass = DirectCast(cs, DataGridView)
-            ' Commits any pending cell edit before the loop writes column 0, which must hold the
-            ' check value.
+            ' Commits any pending cell edit before the loop writes column 3, the grids' check-box
+            ' column (column 0 holds the hidden SRAM offset).
             dgvClass.EndEdit()
             For i As Integer = 0 To dgvClass.Rows.Count - 1
-                dgvClass.Rows(i).Cells(0).Value = True
+                dgvClass.Rows(i).Cells(3).Value = True
             Next
         End If
     End Sub
@@ -43,7 +43,7 @@ Public Class Main
             dgvClass = DirectCast(cs, DataGridView)
             dgvClass.EndEdit()
             For i As Integer = 0 To dgvClass.Rows.Count - 1
-                dgvClass.Rows(i).Cells(0).Value = False
+                dgvClass.Rows(i).Cells(3).Value = False
             Next
         End If
     End Sub
@@ -55,16 +55,16 @@ Public Class Main
         ' matching.
         Select Case DirectCast(sender, ToolStripMenuItem).Name
             Case "btnGBA_FF1"
-                f = c.getSingleton.FinalFantasyI_II
-                c.getSingleton.FinalFantasyI_II.Show()
+                f = My.Forms.GBA_FF1_Main
+                My.Forms.GBA_FF1_Main.Show()
             Case "btnGBA_FF2"
-                c.getSingleton.FinalFantasyIV.Show()
+                My.Forms.GBA_FF2_Main.Show()
             Case "btnGBA_FF4"
-                c.getSingleton.FinalFantasyTacticsAdvance.Show()
+                My.Forms.GBA_FF4_Main.Show()
             Case "btnGBA_FF5"
-                c.getSingleton.FinalFantasyChocoboTales.Show()
+                My.Forms.GBA_FF5_Main.Show()
             Case "btnGBA_FF6"
-                c.getSingleton.FinalFantasyTacticsA2.Show()
+                My.Forms.GBA_FF6_Main.Show()
         End Select
     End Sub
 
@@ -76,15 +76,15 @@ Public Class Main
         AddHandler Me.btnGBA_FF5.Click, New System.EventHandler(AddressOf mi_Click)
         AddHandler Me.btnGBA_FF6.Click, New System.EventHandler(AddressOf mi_Click)
 
-        If Not File.Exists(Application.StartupPath & "\XML") Then
+        If Not Directory.Exists(Application.StartupPath & "\XML") Then
             MessageBox.Show("The XML folder was not found in your directory. Pelnorix cannot run without it.", "Missing folder")
             Application.Exit()
         End If
     End Sub
 
     Private Sub btnInfo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnInfo.Click
-        helpResource = TheEnd.Help
-        c.getSingleton.Help.ShowDialog()
+        helpResource = My.Resources.Help
+        HelpForm.ShowDialog()
     End Sub
 End Class
 End Namespace
