@@ -4,10 +4,10 @@ Public Class DS_GSDD_Character
 #Region "Initialization"
 
     Public Sub Init() Handles MyBase.Load
-        Pandora.IO.AddItems(Settings.CharacterClassDS, cmbClass)
-        Pandora.IO.AddItems(Settings.EquipableItemsDS, cmbInv)
-        Pandora.IO.AddItems(Settings.TheDjinn, cmbDjinn)
-        Pandora.IO.AddItems(Settings.PsynergyTypesDS, cmbPsy)
+        Pandora.IO.AddItems(DS_GSDD.CharacterClassDS, cmbClass)
+        Pandora.IO.AddItems(DS_GSDD.EquipableItemsDS, cmbInv)
+        Pandora.IO.AddItems(DS_GSDD.TheDjinn, cmbDjinn)
+        Pandora.IO.AddItems(DS_GSDD.PsynergyTypesDS, cmbPsy)
         dgvInv.Rows.Add(16)
         dgvPsy.Rows.Add(16)
     End Sub
@@ -111,7 +111,7 @@ Public Class DS_GSDD_Character
             Dim isEq As Boolean = Pandora.IO.Read.Bitflag(Value, 9)
             Dim Amount As Integer = (Value >> 11) + 1
 
-            For Each Item As String In Settings.EquipableItemsDS
+            For Each Item As String In DS_GSDD.EquipableItemsDS
                 If Pandora.IO.GetID(Item) = ItemID Then
                     dgvInv.Rows.Item(i).Cells(0).Value = Item
                     dgvInv.Rows.Item(i).Cells(1).Value = Amount
@@ -202,7 +202,7 @@ Public Class DS_GSDD_Character
         ' Djinn
         Do While i <= Total
             Pointer = Pandora.IO.Read.Number(Location + &HD4 + i, 7, &H0)
-            dgvDjinn.Rows.Item(i).Cells(0).Value = Settings.TheDjinn(Pointer)
+            dgvDjinn.Rows.Item(i).Cells(0).Value = DS_GSDD.TheDjinn(Pointer)
 
             dgvDjinn.Rows.Item(i).Cells(1).Value = Pandora.IO.Read.Bitflag(Location + &HD4 + i, 8, 7)
 
@@ -261,7 +261,7 @@ Public Class DS_GSDD_Character
             Psy = Pandora.IO.Read.Number(Location + &H72 + (i * 2), 8, &H0)
             [Class] = Pandora.IO.Read.Bitflag(Location + &H72 + (i * 2) + 1, 8, 7)
 
-            For Each item As String In Settings.PsynergyTypesDS
+            For Each item As String In DS_GSDD.PsynergyTypesDS
                 If Pandora.IO.GetID(item) = Psy Then
                     dgvPsy.Rows.Item(i).Cells(0).Value = item
                     dgvPsy.Rows.Item(i).Cells(1).Value = [Class]

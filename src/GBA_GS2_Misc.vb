@@ -40,7 +40,7 @@ Public Class GBA_GS2_Misc
 
     Public Sub GetFacing()
 
-        For Each Line As String In Maps.Facings
+        For Each Line As String In GBA_GS2.Facings
             ' Facings lines hold a byte value and a name separated by a space; if several values
             ' match, the last one's name wins.
             If IO.ToDec(IO.Prefix(Line, " "c)) = IO.Read.Number(&H449, 8, 0, False) Then
@@ -52,7 +52,7 @@ Public Class GBA_GS2_Misc
 
     Public Sub SetFacing()
 
-        For Each Line As String In Maps.Facings
+        For Each Line As String In GBA_GS2.Facings
             ' If no Facings name matches tbFacing.Text, the byte at &H449 is left unchanged.
             If IO.Suffix(Line, " "c) = tbFacing.Text Then
                 IO.Write.Number(&H449, 8, IO.ToDec(IO.Prefix(Line, " "c)), 0, False)

@@ -15,11 +15,11 @@ Public Class GBA_GS_Character
 #Region " Load function "
     Public Sub CharacterLoad() Handles MyBase.Load
         'Load in items
-        Dim classList() As String = Lists.Classes
+        Dim classList() As String = GBA_GS.Classes
         AddItems(classList, Me.cmbClass)
-        Dim itemList() As String = Lists.Effects
+        Dim itemList() As String = GBA_GS.Effects
         AddItems(itemList, Me.cmbInv)
-        Dim psyList() As String = Lists.Psy
+        Dim psyList() As String = GBA_GS.Psy
         AddItems(psyList, Me.cmbPsy)
         ' These row counts must match the loops: 15 item slots and 32 psynergy slots. The loops
         ' index these rows directly.
@@ -250,8 +250,8 @@ Public Class GBA_GS_Character
             ' The stored field holds the amount minus one, so &H1A05 >> 11 = 3 is shown as 4. Only
             ' amounts from 1 to 32 fit back into the 16-bit word in SetItems.
             Dim ad2 As Integer = (def >> 11) + 1
-            For Each s As String In Lists.Effects
-                ' If no entry in Lists.Effects has this ID, the row keeps what it held before,
+            For Each s As String In GBA_GS.Effects
+                ' If no entry in GBA_GS.Effects has this ID, the row keeps what it held before,
                 ' possibly an item from the previously shown character.
                 If GetID(s, " "c) = abc Then
                     Me.dgvInv.Rows(i).Cells(0).Value = s
@@ -310,8 +310,8 @@ Public Class GBA_GS_Character
             Dim value As Integer = Read.Number(b + ad, 16, 0, False)
             Dim id As Integer = value And &H3FF
             Dim def As Boolean = Read.Bitflag(value, 15)
-            For Each s As String In Lists.Psy
-                ' If no entry in Lists.Psy has this ID, the row keeps its earlier contents.
+            For Each s As String In GBA_GS.Psy
+                ' If no entry in GBA_GS.Psy has this ID, the row keeps its earlier contents.
                 If GetID(s, " "c) = id Then
                     Me.dgvPsy.Rows(i).Cells(0).Value = s
                     Me.dgvPsy.Rows(i).Cells(1).Value = def

@@ -50,11 +50,11 @@ Public Class GBA_GS_Misc
     End Sub
 
     ''' <summary>
-    ''' If no Lists.Facing entry matches the stored byte, tbFacing keeps its old text; if several
+    ''' If no GBA_GS.Facing entry matches the stored byte, tbFacing keeps its old text; if several
     ''' match, the last one wins.
     ''' </summary>
     Public Sub GetFacing()
-        For Each item In Lists.Facing
+        For Each item In GBA_GS.Facing
             If Pandora.IO.ToDec(Pandora.IO.Prefix(item, " "c)) = Pandora.IO.Read.Number(1065, 8, 0, False) Then tbFacing.Text = Pandora.IO.Suffix(item, " "c)
         Next
     End Sub
@@ -63,7 +63,7 @@ Public Class GBA_GS_Misc
     ''' byte is left unchanged.
     ''' </summary>
     Public Sub SetFacing()
-        For Each item In Lists.Facing
+        For Each item In GBA_GS.Facing
             If Pandora.IO.Suffix(item, " "c) = tbFacing.Text Then Pandora.IO.Write.Number(1065, 8, CLng(Pandora.IO.ToDec(Pandora.IO.Prefix(item, " "c))), 0, False)
         Next
     End Sub

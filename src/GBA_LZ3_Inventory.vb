@@ -6,24 +6,24 @@ Partial Public Class GBA_LZ3_Inventory
     ''' they rely on this having run first and on each list keeping its order.
     ''' </summary>
     Public Sub Init() Handles MyBase.Load
-        Pandora.IO.AddItems(LZ3Lists.ArrowLimit, cmbArrowLimit)
-        Pandora.IO.AddItems(LZ3Lists.BombLimit, cmbBombLimit)
-        Pandora.IO.AddItems(LZ3Lists.Boomerang, cmbBoomerang)
+        Pandora.IO.AddItems(GBA_LZ3.ArrowLimit, cmbArrowLimit)
+        Pandora.IO.AddItems(GBA_LZ3.BombLimit, cmbBombLimit)
+        Pandora.IO.AddItems(GBA_LZ3.Boomerang, cmbBoomerang)
         ' All four bottle slots share one list, so a bottle value means the same item in any slot.
-        Pandora.IO.AddItems(LZ3Lists.Bottle, cmbBottle1, cmbBottle2, cmbBottle3, cmbBottle4)
-        Pandora.IO.AddItems(LZ3Lists.Bow, cmbBow)
-        Pandora.IO.AddItems(LZ3Lists.Abilities, clbAbilities)
+        Pandora.IO.AddItems(GBA_LZ3.Bottle, cmbBottle1, cmbBottle2, cmbBottle3, cmbBottle4)
+        Pandora.IO.AddItems(GBA_LZ3.Bow, cmbBow)
+        Pandora.IO.AddItems(GBA_LZ3.Abilities, clbAbilities)
         ' The compass, map and big-key views share the Dungeons list, so a change to that list
         ' changes all three.
-        Pandora.IO.AddItems(LZ3Lists.Dungeons, clbCompass, clbMap, clbBigKey)
-        Pandora.IO.AddItems(LZ3Lists.Flute, cmbFlute)
-        Pandora.IO.AddItems(LZ3Lists.Lift, cmbLift)
-        Pandora.IO.AddItems(LZ3Lists.MagicMod, cmbMagicMod)
-        Pandora.IO.AddItems(LZ3Lists.Mirror, cmbMirror)
-        Pandora.IO.AddItems(LZ3Lists.Powder, cmbPowder)
-        Pandora.IO.AddItems(LZ3Lists.Shield, cmbShield)
-        Pandora.IO.AddItems(LZ3Lists.Sword, cmbSword)
-        Pandora.IO.AddItems(LZ3Lists.Tunic, cmbTunic)
+        Pandora.IO.AddItems(GBA_LZ3.Dungeons, clbCompass, clbMap, clbBigKey)
+        Pandora.IO.AddItems(GBA_LZ3.Flute, cmbFlute)
+        Pandora.IO.AddItems(GBA_LZ3.Lift, cmbLift)
+        Pandora.IO.AddItems(GBA_LZ3.MagicMod, cmbMagicMod)
+        Pandora.IO.AddItems(GBA_LZ3.Mirror, cmbMirror)
+        Pandora.IO.AddItems(GBA_LZ3.Powder, cmbPowder)
+        Pandora.IO.AddItems(GBA_LZ3.Shield, cmbShield)
+        Pandora.IO.AddItems(GBA_LZ3.Sword, cmbSword)
+        Pandora.IO.AddItems(GBA_LZ3.Tunic, cmbTunic)
     End Sub
 
     ''' <summary>

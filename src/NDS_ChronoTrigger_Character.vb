@@ -3,10 +3,10 @@ Imports Pandora.IO
 Namespace Pelnorix
 Public Class NDS_ChronoTrigger_Character
      Public Sub Init(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
-          AddItems(f.ZCollectables, Me.cmbWeapon)
-          AddItems(f.ZSpecials, Me.cmbHelm)
-          AddItems(f.ZCharacterItems, Me.cmbArmor)
-          AddItems(f.ZConsumables, Me.cmbAccessory)
+          AddItems(NDS_ChronoTrigger.ZCollectables, Me.cmbWeapon)
+          AddItems(NDS_ChronoTrigger.ZSpecials, Me.cmbHelm)
+          AddItems(NDS_ChronoTrigger.ZCharacterItems, Me.cmbArmor)
+          AddItems(NDS_ChronoTrigger.ZConsumables, Me.cmbAccessory)
      End Sub
 
      Public Sub GetData()
