@@ -13,14 +13,14 @@ Public Class GBA_LZ3_Main
     Public Sub CloseForm() Handles Me.FormClosed
         IO.Loaded = False
 
-        mdi.Show()
+        My.Forms.Main.Show()
     End Sub
 
     '   Sets up the form and readies it for usage.
     Public Sub InitMain() Handles Me.Load
         'Add resources
-        IO.CreateResources(gvr.gg)
-        Icon = gvr.icon
+        IO.CreateResources(My.Resources.ResourceManager)
+        Icon = My.Resources.Icon
 
         'Add childforms
         Dim inventoryForms() As Form = {gbaLZ3inv, others}
@@ -133,8 +133,8 @@ Public Class GBA_LZ3_Main
     End Sub
 
     Public Sub ShowHelp() Handles btnHelp.Click
-        mdi.helpResource = IO.GetResourceString("help")
-        Help.ShowDialog()
+        My.Forms.Main.helpResource = IO.GetResourceString("help")
+        HelpForm.ShowDialog()
     End Sub
 
 #End Region

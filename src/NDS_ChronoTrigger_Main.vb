@@ -20,7 +20,7 @@ Public Class NDS_ChronoTrigger_Main
 
     Public Sub CloseForm() Handles MyBase.FormClosed
         IO.Loaded = False
-        My.Forms.MainForm.Show()
+        My.Forms.Main.Show()
     End Sub
 
 #End Region
@@ -34,7 +34,7 @@ Public Class NDS_ChronoTrigger_Main
 
         IO.CreateResources(My.Resources.ResourceManager)
 
-        Me.Icon = My.Resources.Main_Icon
+        Me.Icon = My.Resources.Icon
 
         Dim ExtForm As Form() = New Form() {ExtFormCharacter, ExtFormInventory, ExtFormTech, ExtFormMisc}
 
@@ -66,7 +66,7 @@ Public Class NDS_ChronoTrigger_Main
             Next
 
             cmbCurSave.SelectedIndex = IO.CurSlot
-            ExtFormCharacter.cmbCurChar.SelectedIndex = IO.CurChar
+            ExtFormCharacter.cmbChar.SelectedIndex = IO.CurChar
 
             Reload()
 
@@ -87,9 +87,9 @@ Public Class NDS_ChronoTrigger_Main
     Public Sub ChangeSave() Handles cmbCurSave.SelectedIndexChanged
         If IO.Loaded Then
             Select Case IO.SaveType
-                Case SaveByte
+                Case 0
                     IO.CurSlot = cmbCurSave.SelectedIndex
-                Case SaveStateFile
+                Case 1
                     IO.CurSlot = cmbCurSave.SelectedIndex
                     ' Slots are looked up by position, which matches the combo because both come
                     ' from the same pass over SaveStateList.
@@ -112,7 +112,7 @@ Public Class NDS_ChronoTrigger_Main
             SetCharData()
             SetSaveData()
 
-            If IO.SaveType = SaveByte Then
+            If IO.SaveType = 0 Then
                 Checksum()
             End If
 
@@ -125,7 +125,7 @@ Public Class NDS_ChronoTrigger_Main
             SetCharData()
             SetSaveData()
 
-            If IO.SaveType = SaveByte Then
+            If IO.SaveType = 0 Then
                 Checksum()
             End If
 
@@ -136,8 +136,8 @@ Public Class NDS_ChronoTrigger_Main
     End Sub
 
     Public Sub ShowHelp() Handles btnHelp.Click
-        My.Forms.MainForm.helpResource = IO.GetResourceString("Help")
-        My.Forms.HelpForm.ShowDialog()
+        My.Forms.Main.helpResource = IO.GetResourceString("Help")
+        HelpForm.ShowDialog()
     End Sub
 
 

@@ -44,7 +44,7 @@ Public Class NDS_ChronoTrigger_Tech
         Next
 
         ' Add the Cell ContextMenuStrip
-        dgvTreasure.ContextMenuStrip = ContextMenu_Script.cmsTable
+        dgvTreasure.ContextMenuStrip = My.Forms.Main.cms
 
     End Sub
 
