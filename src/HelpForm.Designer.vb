@@ -23,9 +23,8 @@ Partial Class HelpForm
         '
         'l
         '
-        Me.l.AutoSize = True
-        Me.l.MaximumSize = New System.Drawing.Size(420, 0)
-        Me.l.Location = New System.Drawing.Point(6, 6)
+        Me.l.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.l.Padding = New System.Windows.Forms.Padding(6)
         Me.l.Name = "l"
         Me.l.TabIndex = 0
         '
