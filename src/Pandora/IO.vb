@@ -278,9 +278,9 @@ Public Module IO
     End Sub
 
     ' A story, treasure or tech row: [0] SRAM offset, [1] state offset (hex), [2] bit, [3] check box.
-    ' flag True takes column 0 whatever the save type.
+    ' flag True takes column 0 whatever the save type, where FF2's treasure rows hold the offset as a number.
     Private Function RowOffset(ByVal row As DataGridViewRow, ByVal flag As Boolean) As Integer
-        If flag Then Return ToDec(CStr(row.Cells(0).Value))
+        If flag Then Return CInt(row.Cells(0).Value)
         If SaveType = 0 Then Return ToDec(CStr(row.Cells(0).Value)) + Library(CurSlot)
         Return ToDec(CStr(row.Cells(1).Value))
     End Function
