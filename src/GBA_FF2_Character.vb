@@ -9,10 +9,10 @@ Public Class GBA_FF2_Character
     '= Form Display Data =
     '=====================
     Private Sub GBA_FF2_Character_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Pandora.IO.AddItems(d.rpgGBACharModel, cmbModel)
-        Pandora.IO.AddItems(d.rpgGBACharRow, cmbRow)
-        Pandora.IO.AddItems(d.rpgFFTPortraits, cmbRHand, cmbLHand, cmbHead, cmbBody, cmbHands)
-        Pandora.IO.AddItems(d.rpgGBACharMagic, cmbSpell)
+        Pandora.IO.AddItems(GBA_FF2.rpgGBACharModel, cmbModel)
+        Pandora.IO.AddItems(GBA_FF2.rpgGBACharRow, cmbRow)
+        Pandora.IO.AddItems(GBA_FF2.rpgFFTPortraits, cmbRHand, cmbLHand, cmbHead, cmbBody, cmbHands)
+        Pandora.IO.AddItems(GBA_FF2.rpgGBACharMagic, cmbSpell)
         ' Sixteen rows must exist before GetMagic runs, because it indexes rows 0 to 15 directly.
         dgvSpell.Rows.Add(16)
         With dgvSkill.Rows
@@ -42,7 +42,7 @@ Public Class GBA_FF2_Character
         Else
             cmbRow.SelectedIndex = 0
         End If
-        Pandora.IO.Read.CustomText(7986 + Pandora.IO.CharMod, 9, d.charAddRPG, tbName, 2)
+        Pandora.IO.Read.CustomText(7986 + Pandora.IO.CharMod, 9, GBA_FF2.charAddRPG, tbName, 2)
         Pandora.IO.Read.Number(8002 + Pandora.IO.CharMod, 16, tbCurHP, 0, False)
         Pandora.IO.Read.Number(8004 + Pandora.IO.CharMod, 16, tbMaxHP, 0, False)
         Pandora.IO.Read.Number(8006 + Pandora.IO.CharMod, 16, tbCurMP, 0, False)
@@ -73,7 +73,7 @@ Public Class GBA_FF2_Character
     '= Subs to Set Values to VBA and place them  =
     '=============================================
     Sub SetVBA()
-        Pandora.IO.Write.CustomText(7986 + Pandora.IO.CharMod, 9, d.charAddRPG, tbName, 2, 0)
+        Pandora.IO.Write.CustomText(7986 + Pandora.IO.CharMod, 9, GBA_FF2.charAddRPG, tbName, 2, 0)
         Pandora.IO.Write.Number(8002 + Pandora.IO.CharMod, 16, tbCurHP, 0)
         Pandora.IO.Write.Number(8004 + Pandora.IO.CharMod, 16, tbMaxHP, 0)
         Pandora.IO.Write.Number(8006 + Pandora.IO.CharMod, 16, tbCurMP, 0)
@@ -117,7 +117,7 @@ Public Class GBA_FF2_Character
             ' at start+3 and the pair is at start+38 and start+39.
             Dim spellmgc As Integer = Pandora.IO.Read.Number(start + i * 2 + 32, 8, 0, False)
             Dim spellexp As Integer = Pandora.IO.Read.Number(start + i * 2 + 33, 8, 0, False)
-            dgvSpell.Rows(i).Cells(0).Value = d.rpgGBACharMagic(spellval)
+            dgvSpell.Rows(i).Cells(0).Value = GBA_FF2.rpgGBACharMagic(spellval)
             ' The byte at +32 goes to cell 2 and the byte at +33 to cell 1. SetMagic and the
             ' editor handlers use the same mapping, so all of them must change together.
             dgvSpell.Rows(i).Cells(2).Value = spellmgc

@@ -10,7 +10,7 @@ Public Class GBA_FF2_Inventory
         dgvInv.Rows.Add(194)
 
         ' Add values for combo box
-        IO.AddItems(ItemLists.GBA_FF2_Items, cmbInv)
+        IO.AddItems(GBA_FF2.GBA_FF2_Items, cmbInv)
 
         ' Add menu
         dgvInv.ContextMenuStrip = cmsInv
@@ -36,7 +36,7 @@ Public Class GBA_FF2_Inventory
             Dim item_amt As Integer = IO.Read.Number(amt + loop1, 8)
 
             ' Place the coresponding item to the itemID on the inventory grid
-            dgvInv.Rows(loop1).Cells(0).Value = ItemLists.GBA_FF2_Items.Item(item_id)
+            dgvInv.Rows(loop1).Cells(0).Value = GBA_FF2.GBA_FF2_Items.Item(item_id)
 
             ' Place the coresponding amounts to the amount from the offset on the inventory grid
             dgvInv.Rows(loop1).Cells(1).Value = item_amt
@@ -134,12 +134,12 @@ Public Class GBA_FF2_Inventory
             Next
             ' Weapons
             For loop1 = 16 To 46
-                dgvInv.Rows(row).Cells(0).Value = ItemLists.GBA_FF2_Items.Item(loop1)
+                dgvInv.Rows(row).Cells(0).Value = GBA_FF2.GBA_FF2_Items.Item(loop1)
                 row += 1
             Next
             ' Armors
             For loop1 = 49 To 195
-                dgvInv.Rows(row).Cells(0).Value = ItemLists.GBA_FF2_Items.Item(loop1)
+                dgvInv.Rows(row).Cells(0).Value = GBA_FF2.GBA_FF2_Items.Item(loop1)
                 row += 1
             Next
             ChangeItemSelection()

@@ -11,16 +11,16 @@ Public Class GBA_FF2_Treasure
 
     Public Sub Init() Handles Me.Load
         totalitems = New List(Of String)
-        For i As Integer = 0 To IO.GBA_Array_File.Length - 1
+        For i As Integer = 0 To GBA_FF2.GBA_Array_File.Length - 1
             ' A line with fewer than five fields or an unparsable number is skipped.
             Try
-                data = Split(IO.GBA_Array_File(i), ",")
+                data = Split(GBA_FF2.GBA_Array_File(i), ",")
 
                 address1 = Convert.ToInt32(data(0), 16)
                 bit1 = Convert.ToInt32(data(1), 16)
                 text1 = data(2)
                 note1 = data(3)
-                item1 = Pandora.IO.Suffix(IO.Dictionary_Array_File(Convert.ToInt32(data(4), 16)), " "c)
+                item1 = Pandora.IO.Suffix(GBA_FF2.Dictionary_Array_File(Convert.ToInt32(data(4), 16)), " "c)
 
                 If totalitems.Contains(Split(item1, " ")(0).TrimEnd()) = False Then totalitems.Add(Split(item1, " ")(0).TrimEnd())
                 ' Values go in grid column order: SRAM, VBA, bit, tick, note, item, raw dictionary
@@ -32,7 +32,7 @@ Public Class GBA_FF2_Treasure
 
         Next
 
-        dgvTreasure.ContextMenuStrip = KH_COMet.cms
+        dgvTreasure.ContextMenuStrip = My.Forms.Main.cms
 
     End Sub
 
@@ -53,15 +53,15 @@ Public Class GBA_FF2_Treasure
         SetData()
         dgvTreasure.Rows.Clear()
 
-        For i As Integer = 0 To IO.GBA_Array_File.Length - 1
+        For i As Integer = 0 To GBA_FF2.GBA_Array_File.Length - 1
             Try
-                data = Split(IO.GBA_Array_File(i), ",")
+                data = Split(GBA_FF2.GBA_Array_File(i), ",")
 
                 address1 = Convert.ToInt32(data(0), 16)
                 bit1 = Convert.ToInt32(data(1), 16)
                 text1 = data(2)
                 note1 = data(3)
-                item1 = Pandora.IO.Suffix(IO.Dictionary_Array_File(Convert.ToInt32(data(4), 16)), " "c)
+                item1 = Pandora.IO.Suffix(GBA_FF2.Dictionary_Array_File(Convert.ToInt32(data(4), 16)), " "c)
 
 
                 If cmbCategory.SelectedItem.ToString = "All" Then
