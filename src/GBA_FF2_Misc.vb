@@ -84,7 +84,7 @@ Public Class GBA_FF2_Misc
         Dim KeyTerm As Integer
 
         For Row As Integer = 0 To dgvKeyTerms.RowCount - 1
-            KeyTerm = CType(dgvKeyTerms.Rows(Row).Cells(0).Value, Integer)
+            KeyTerm = Pandora.IO.GetID(dgvKeyTerms.Rows(Row).Cells(0).Value, " "c)
             Pandora.IO.Write.Number(VisualOffset + Row, 8, KeyTerm)
         Next Row
 
