@@ -158,6 +158,9 @@ Public Module IO
 
         ''' <summary>Ticks column 3 of each row by the bit that the row's offset and bit columns name.</summary>
         Public Shared Sub Bitfield(ByVal grid As System.Windows.Forms.DataGridView, ByVal flag As Boolean)
+            ' Under Mono the current check box cell keeps the value it had when its edit began, and
+            ' Write's EndEdit would put that back over the bit read here; so the edit ends first.
+            grid.EndEdit()
             For Each row As DataGridViewRow In grid.Rows
                 If row.IsNewRow Then Continue For
                 Dim b As Integer = RowBit(row)
