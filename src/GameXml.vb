@@ -7,7 +7,7 @@ Friend NotInheritable Class GameXml
     Private ReadOnly lists As Dictionary(Of String, XElement)
 
     Public Sub New(ByVal game As String)
-        Dim path As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(GetType(GameXml).Assembly.Location), "XML", game & ".xml")
+        Dim path As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(New Uri(GetType(GameXml).Assembly.CodeBase).LocalPath), "XML", game & ".xml")
         lists = XDocument.Load(path, LoadOptions.PreserveWhitespace).Root.Elements("list").ToDictionary(Function(e) e.@name)
     End Sub
 
