@@ -46,6 +46,8 @@ Public Class GBA_FF2_Main
         GetChildren(Me)
         ' A character record is &H80 bytes: four of them from 7984 end at &H2130, the steps counter.
         CharSkip = 128
+        ' A new window's Character list starts on the first character, so Reload does too.
+        CurChar = 0
     End Sub
 #End Region
 
