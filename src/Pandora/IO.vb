@@ -280,12 +280,13 @@ Public Module IO
         Buffer(at) = CByte(If(value, Buffer(at) Or m, Buffer(at) And Not m))
     End Sub
 
-    ' A story, treasure or tech row: [0] SRAM offset, [1] state offset (hex), [2] bit, [3] check box.
-    ' flag True takes column 0 whatever the save type, where FF2's treasure rows hold the offset as a number.
+    ' A story, treasure or tech row: [0] SRAM offset, [1] state offset (the numbers the editors'
+    ' Init put there from their hex lists), [2] bit, [3] check box. flag True takes column 0
+    ' whatever the save type.
     Private Function RowOffset(ByVal row As DataGridViewRow, ByVal flag As Boolean) As Integer
         If flag Then Return CInt(row.Cells(0).Value)
-        If SaveType = 0 Then Return ToDec(CStr(row.Cells(0).Value)) + Library(CurSlot)
-        Return ToDec(CStr(row.Cells(1).Value))
+        If SaveType = 0 Then Return CInt(row.Cells(0).Value) + Library(CurSlot)
+        Return CInt(row.Cells(1).Value)
     End Function
 
     Private Function RowBit(ByVal row As DataGridViewRow) As Integer

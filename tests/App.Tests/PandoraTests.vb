@@ -99,7 +99,7 @@ Public Class PandoraTests
             grid.Columns.Add("c" & i, "")
         Next
         grid.Columns.Add(New DataGridViewCheckBoxColumn())
-        grid.Rows.Add("10", "20", "3", True)
+        grid.Rows.Add(&H10, &H20, 3, True)
         IO.SaveType = 1
         IO.Write.Bitfield(grid, False)
         Assert.Equal(8L, IO.Read.Number(&H20, 8))

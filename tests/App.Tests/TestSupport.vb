@@ -55,7 +55,7 @@ Friend Module TestSupport
             SelectMany(Function(b) AllItems(b.DropDownItems)).First(Function(i) i.Name = itemName)
         item.PerformClick()
         Application.DoEvents()
-        Return Application.OpenForms.Cast(Of Form)().Last(Function(f) f IsNot My.Forms.Main AndAlso f.Visible)
+        Return Application.OpenForms.Cast(Of Form)().Last(Function(f) f IsNot My.Forms.Main AndAlso f.TopLevel AndAlso f.Visible)
     End Function
 
     Private Function AllItems(ByVal items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
