@@ -9,8 +9,8 @@ Public Class GBA_FF5_Inventory
         Dim quantity As Integer
         Dim i1 As Integer
         Dim i2 As Integer
-        i1 = 408 + SlotOffset(CurSlot)
-        i2 = 680 + SlotOffset(CurSlot)
+        i1 = 408 + Pandora.IO.Library(CurSlot)
+        i2 = 680 + Pandora.IO.Library(CurSlot)
 
         ' 272 slots, one per grid row made in Init. The ID table at 408 and the quantity table at
         ' 680 are 272 bytes apart, so each slot takes one byte in each.
@@ -33,7 +33,7 @@ Public Class GBA_FF5_Inventory
         Next id
 
         'Valuable items
-        Read.Bitfield(1517 + SlotOffset(CurSlot), clbRareItems, 0)
+        Read.Bitfield(1517 + Pandora.IO.Library(CurSlot), clbRareItems, 0)
         ' Setting cell values does not change the selection, so the item and quantity editors are
         ' refreshed here by hand.
         Me.SelectionChanged()
@@ -43,8 +43,8 @@ Public Class GBA_FF5_Inventory
         Dim id As Integer
         Dim i1 As Integer
         Dim i2 As Integer
-        i1 = 408 + SlotOffset(CurSlot)
-        i2 = 680 + SlotOffset(CurSlot)
+        i1 = 408 + Pandora.IO.Library(CurSlot)
+        i2 = 680 + Pandora.IO.Library(CurSlot)
 
         For id = 0 To 255 + 16
             Write.Number(i1 + id, 8, GetID(dgvInv.Rows(id).Cells(0).Value, " "c), 0, False)
@@ -52,7 +52,7 @@ Public Class GBA_FF5_Inventory
         Next id
 
         'Valuable items
-        Write.Bitfield(1517 + SlotOffset(CurSlot), clbRareItems, 0)
+        Write.Bitfield(1517 + Pandora.IO.Library(CurSlot), clbRareItems, 0)
     End Sub
 
     Public Sub GetVBA()

@@ -8,13 +8,13 @@ Public Class GBA_FF5_Magic
     ''' SB_Black entries as the Black Mage list.
     ''' </summary>
     Public Sub Init() Handles Me.Load
-        Pandora.IO.AddItems(Arrays.GBA_FF5.SB_Black, {clbBlackMagic, clbSpellblade})
-        Pandora.IO.AddItems(Arrays.GBA_FF5.SB_Blue, {clbBlueMagic})
-        Pandora.IO.AddItems(Arrays.GBA_FF5.SB_Warrior, {clbDarkArts})
-        Pandora.IO.AddItems(Arrays.GBA_FF5.SB_Mime, {clbSongs})
-        Pandora.IO.AddItems(Arrays.GBA_FF5.SB_Summoner, {clbSummonMagic})
-        Pandora.IO.AddItems(Arrays.GBA_FF5.SB_TimeMage, {clbTimeMagic})
-        Pandora.IO.AddItems(Arrays.GBA_FF5.SB_White, {clbWhite})
+        Pandora.IO.AddItems(GBA_FF5.SB_Black, {clbBlackMagic, clbSpellblade})
+        Pandora.IO.AddItems(GBA_FF5.SB_Blue, {clbBlueMagic})
+        Pandora.IO.AddItems(GBA_FF5.SB_Warrior, {clbDarkArts})
+        Pandora.IO.AddItems(GBA_FF5.SB_Mime, {clbSongs})
+        Pandora.IO.AddItems(GBA_FF5.SB_Summoner, {clbSummonMagic})
+        Pandora.IO.AddItems(GBA_FF5.SB_TimeMage, {clbTimeMagic})
+        Pandora.IO.AddItems(GBA_FF5.SB_White, {clbWhite})
     End Sub
 
 #End Region
@@ -22,33 +22,33 @@ Public Class GBA_FF5_Magic
 #Region "Data Operators"
 
     ''' <summary>
-    ''' Each save address is a fixed base plus the current slot's offset from SRAM_Offset. The third
+    ''' Each save address is a fixed base plus the current slot's base in Library. The third
     ''' argument goes with its address, and must match the one used in SetSRAM so that a read then a
     ''' write round-trips.
     ''' </summary>
     Public Sub GetSRAM()
-        Pandora.IO.Read.Bitfield(1306 + Arrays.GBA_FF5.SRAM_Offset(Pandora.IO.CurSlot), clbSpellblade, 0)
-        Pandora.IO.Read.Bitfield(1308 + Arrays.GBA_FF5.SRAM_Offset(Pandora.IO.CurSlot), clbWhite, 2)
-        Pandora.IO.Read.Bitfield(1310 + Arrays.GBA_FF5.SRAM_Offset(Pandora.IO.CurSlot), clbBlackMagic, 4)
-        Pandora.IO.Read.Bitfield(1312 + Arrays.GBA_FF5.SRAM_Offset(Pandora.IO.CurSlot), clbTimeMagic, 6)
-        Pandora.IO.Read.Bitfield(1315 + Arrays.GBA_FF5.SRAM_Offset(Pandora.IO.CurSlot), clbSummonMagic, 0)
-        Pandora.IO.Read.Bitfield(1316 + Arrays.GBA_FF5.SRAM_Offset(Pandora.IO.CurSlot), clbSongs, 7)
-        Pandora.IO.Read.Bitfield(1322 + Arrays.GBA_FF5.SRAM_Offset(Pandora.IO.CurSlot), clbBlueMagic, 2)
-        Pandora.IO.Read.Bitfield(1336 + Arrays.GBA_FF5.SRAM_Offset(Pandora.IO.CurSlot), clbDarkArts, 3)
+        Pandora.IO.Read.Bitfield(1306 + Pandora.IO.Library(Pandora.IO.CurSlot), clbSpellblade, 0)
+        Pandora.IO.Read.Bitfield(1308 + Pandora.IO.Library(Pandora.IO.CurSlot), clbWhite, 2)
+        Pandora.IO.Read.Bitfield(1310 + Pandora.IO.Library(Pandora.IO.CurSlot), clbBlackMagic, 4)
+        Pandora.IO.Read.Bitfield(1312 + Pandora.IO.Library(Pandora.IO.CurSlot), clbTimeMagic, 6)
+        Pandora.IO.Read.Bitfield(1315 + Pandora.IO.Library(Pandora.IO.CurSlot), clbSummonMagic, 0)
+        Pandora.IO.Read.Bitfield(1316 + Pandora.IO.Library(Pandora.IO.CurSlot), clbSongs, 7)
+        Pandora.IO.Read.Bitfield(1322 + Pandora.IO.Library(Pandora.IO.CurSlot), clbBlueMagic, 2)
+        Pandora.IO.Read.Bitfield(1336 + Pandora.IO.Library(Pandora.IO.CurSlot), clbDarkArts, 3)
     End Sub
 
     ''' <summary>
     ''' Keep these address and argument pairs the same as in GetSRAM.
     ''' </summary>
     Public Sub SetSRAM()
-        Pandora.IO.Write.Bitfield(1306 + Arrays.GBA_FF5.SRAM_Offset(Pandora.IO.CurSlot), clbSpellblade, 0)
-        Pandora.IO.Write.Bitfield(1308 + Arrays.GBA_FF5.SRAM_Offset(Pandora.IO.CurSlot), clbWhite, 2)
-        Pandora.IO.Write.Bitfield(1310 + Arrays.GBA_FF5.SRAM_Offset(Pandora.IO.CurSlot), clbBlackMagic, 4)
-        Pandora.IO.Write.Bitfield(1312 + Arrays.GBA_FF5.SRAM_Offset(Pandora.IO.CurSlot), clbTimeMagic, 6)
-        Pandora.IO.Write.Bitfield(1315 + Arrays.GBA_FF5.SRAM_Offset(Pandora.IO.CurSlot), clbSummonMagic, 0)
-        Pandora.IO.Write.Bitfield(1316 + Arrays.GBA_FF5.SRAM_Offset(Pandora.IO.CurSlot), clbSongs, 7)
-        Pandora.IO.Write.Bitfield(1322 + Arrays.GBA_FF5.SRAM_Offset(Pandora.IO.CurSlot), clbBlueMagic, 2)
-        Pandora.IO.Write.Bitfield(1336 + Arrays.GBA_FF5.SRAM_Offset(Pandora.IO.CurSlot), clbDarkArts, 3)
+        Pandora.IO.Write.Bitfield(1306 + Pandora.IO.Library(Pandora.IO.CurSlot), clbSpellblade, 0)
+        Pandora.IO.Write.Bitfield(1308 + Pandora.IO.Library(Pandora.IO.CurSlot), clbWhite, 2)
+        Pandora.IO.Write.Bitfield(1310 + Pandora.IO.Library(Pandora.IO.CurSlot), clbBlackMagic, 4)
+        Pandora.IO.Write.Bitfield(1312 + Pandora.IO.Library(Pandora.IO.CurSlot), clbTimeMagic, 6)
+        Pandora.IO.Write.Bitfield(1315 + Pandora.IO.Library(Pandora.IO.CurSlot), clbSummonMagic, 0)
+        Pandora.IO.Write.Bitfield(1316 + Pandora.IO.Library(Pandora.IO.CurSlot), clbSongs, 7)
+        Pandora.IO.Write.Bitfield(1322 + Pandora.IO.Library(Pandora.IO.CurSlot), clbBlueMagic, 2)
+        Pandora.IO.Write.Bitfield(1336 + Pandora.IO.Library(Pandora.IO.CurSlot), clbDarkArts, 3)
     End Sub
 
     ''' <summary>

@@ -18,12 +18,12 @@ Public Class GBA_FF5_Main
 
     Public Sub FFV_Main_FormClosed() Handles Me.FormClosed
         Pandora.IO.Loaded = False
-        My.Forms.frmMain.Show()
+        My.Forms.Main.Show()
     End Sub
 
     Public Sub InitMain(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Pandora.IO.CreateResources(My.Resources.ResourceManager)
-        Icon = My.Resources.FF5Icon
+        Icon = My.Resources.Icon
 
         ' The order here must match the tab order, because each form's index in this array picks
         ' its TabPage. TopLevel must be False before a form can be added as a child control.
@@ -37,6 +37,11 @@ Public Class GBA_FF5_Main
         ' Stride between characters: CharMod = base + CurChar * 100, so CurChar 2 gives base +
         ' 200.
         Pandora.IO.CharSkip = 100
+
+        ' Under Mono a form on a tab page loads only when its tab is first shown; show each once
+        ' so that every tab has loaded before a file is opened.
+        For Each page As TabPage In TabControl1.TabPages : TabControl1.SelectedTab = page : Next
+        TabControl1.SelectedIndex = 0
     End Sub
 
     Public Sub OpenSRAM() Handles btnOpenBattery.Click
@@ -89,7 +94,7 @@ Public Class GBA_FF5_Main
         End If
     End Sub
 
-    Public Sub Reload()
+    Public Sub Reload() Handles btnReload.Click
         If Pandora.IO.Read.QuickFile() Then
             GetCharData()
             GetSaveData()
@@ -128,8 +133,8 @@ Public Class GBA_FF5_Main
     End Sub
 
     Public Sub ShowHelp() Handles btnHelp.Click
-        My.Forms.frmMain.helpResource = Pandora.IO.GetResourceString("")
-        My.Forms.frmHelp.ShowDialog()
+        My.Forms.Main.helpResource = Pandora.IO.GetResourceString("")
+        HelpForm.ShowDialog()
     End Sub
 
     Public Sub GetCharData()

@@ -7,48 +7,48 @@ Public Class GBA_FF5_Misc
 
     Private Sub GBFA_Stats_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         ' Fill the map model list
-        Pandora.IO.AddItems(My.Strings.vFF5_Play_Map_Models, cmbMapModel)
+        Pandora.IO.AddItems(GBA_FF5.vFF5_Play_Map_Models, cmbMapModel)
         ' Fill the map list
-        Pandora.IO.AddItems(My.Strings.FF5_Play_Locations, cmbMap)
+        Pandora.IO.AddItems(GBA_FF5.FF5_Play_Locations, cmbMap)
         ' Fill the pianos
-        Pandora.IO.AddItems(My.Strings.vFF5_Key_Items, clbPianos)
+        Pandora.IO.AddItems(GBA_FF5.vFF5_Key_Items, clbPianos)
         ' Fill the vehicle list
-        Pandora.IO.AddItems(My.Strings.vFF5_Play_Vehicles, cmbVehicle)
+        Pandora.IO.AddItems(GBA_FF5.vFF5_Play_Vehicles, cmbVehicle)
         ' Fill the jobs
         For i As Integer = 0 To 25
             ' This adds 26 jobs, entries 0 to 25.
-            clbJobs.Items.Add(Pandora.IO.Suffix(My.Strings.FF5_Jobs(i), " "c))
+            clbJobs.Items.Add(Pandora.IO.Suffix(GBA_FF5.FF5_Jobs(i), " "c))
         Next
     End Sub
 #Region "Game Overloads"
     Public Sub GetSRAM()
-        ' Every offset here is relative to the current slot's cache offset, so all slots share one
+        ' Every offset here is relative to the current slot's base in Library, so all slots share one
         ' layout.
-        Pandora.IO.GetTimeFromFrames(1300 + My.CacheOffset(Pandora.IO.CurSlot), tbHours, tbMinutes, tbSeconds)
-        Pandora.IO.Read.Number(1296 + My.CacheOffset(Pandora.IO.CurSlot), 32, tbGil, 0, False)
+        Pandora.IO.GetTimeFromFrames(1300 + Pandora.IO.Library(Pandora.IO.CurSlot), tbHours, tbMinutes, tbSeconds)
+        Pandora.IO.Read.Number(1296 + Pandora.IO.Library(Pandora.IO.CurSlot), 32, tbGil, 0, False)
 
-        Pandora.IO.Read.Index(1680 + My.CacheOffset(Pandora.IO.CurSlot), cmbMap, 65535)
-        Pandora.IO.Read.Index(1686 + My.CacheOffset(Pandora.IO.CurSlot), cmbMapModel, 65535)
-        Pandora.IO.Read.Index(1688 + My.CacheOffset(Pandora.IO.CurSlot), cmbVehicle, 65535)
+        Pandora.IO.Read.Index(1680 + Pandora.IO.Library(Pandora.IO.CurSlot), cmbMap, 65535)
+        Pandora.IO.Read.Index(1686 + Pandora.IO.Library(Pandora.IO.CurSlot), cmbMapModel, 65535)
+        Pandora.IO.Read.Index(1688 + Pandora.IO.Library(Pandora.IO.CurSlot), cmbVehicle, 65535)
         ' The party position stores X before Y, but each vehicle below stores Y one byte before X.
         ' Keep that order when adding a vehicle.
-        Pandora.IO.Read.Number(1684 + My.CacheOffset(Pandora.IO.CurSlot), 8, tbPosX, 0, False)
-        Pandora.IO.Read.Number(1685 + My.CacheOffset(Pandora.IO.CurSlot), 8, tbPosY, 0, False)
-        Pandora.IO.Read.Number(1695 + My.CacheOffset(Pandora.IO.CurSlot), 8, tbChocoboX, 0, False)
-        Pandora.IO.Read.Number(1694 + My.CacheOffset(Pandora.IO.CurSlot), 8, tbChocoboY, 0, False)
-        Pandora.IO.Read.Number(1698 + My.CacheOffset(Pandora.IO.CurSlot), 8, tbBlackChocoboX, 0, False)
-        Pandora.IO.Read.Number(1697 + My.CacheOffset(Pandora.IO.CurSlot), 8, tbBlackChocoboY, 0, False)
-        Pandora.IO.Read.Number(1702 + My.CacheOffset(Pandora.IO.CurSlot), 8, tbDragonX, 0, False)
-        Pandora.IO.Read.Number(1701 + My.CacheOffset(Pandora.IO.CurSlot), 8, tbDragonY, 0, False)
-        Pandora.IO.Read.Number(1706 + My.CacheOffset(Pandora.IO.CurSlot), 8, tbSubmarineX, 0, False)
-        Pandora.IO.Read.Number(1705 + My.CacheOffset(Pandora.IO.CurSlot), 8, tbSubmarineY, 0, False)
-        Pandora.IO.Read.Number(1711 + My.CacheOffset(Pandora.IO.CurSlot), 8, tbPirateShipX, 0, False)
-        Pandora.IO.Read.Number(1710 + My.CacheOffset(Pandora.IO.CurSlot), 8, tbPirateShipY, 0, False)
-        Pandora.IO.Read.Number(1715 + My.CacheOffset(Pandora.IO.CurSlot), 8, tbAirshipX, 0, False)
-        Pandora.IO.Read.Number(1714 + My.CacheOffset(Pandora.IO.CurSlot), 8, tbAirshipY, 0, False)
+        Pandora.IO.Read.Number(1684 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbPosX, 0, False)
+        Pandora.IO.Read.Number(1685 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbPosY, 0, False)
+        Pandora.IO.Read.Number(1695 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbChocoboX, 0, False)
+        Pandora.IO.Read.Number(1694 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbChocoboY, 0, False)
+        Pandora.IO.Read.Number(1698 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbBlackChocoboX, 0, False)
+        Pandora.IO.Read.Number(1697 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbBlackChocoboY, 0, False)
+        Pandora.IO.Read.Number(1702 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbDragonX, 0, False)
+        Pandora.IO.Read.Number(1701 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbDragonY, 0, False)
+        Pandora.IO.Read.Number(1706 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbSubmarineX, 0, False)
+        Pandora.IO.Read.Number(1705 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbSubmarineY, 0, False)
+        Pandora.IO.Read.Number(1711 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbPirateShipX, 0, False)
+        Pandora.IO.Read.Number(1710 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbPirateShipY, 0, False)
+        Pandora.IO.Read.Number(1715 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbAirshipX, 0, False)
+        Pandora.IO.Read.Number(1714 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbAirshipY, 0, False)
 
-        Pandora.IO.Read.Bitfield(1510 + My.CacheOffset(Pandora.IO.CurSlot), clbPianos, 0)
-        Select Case Pandora.IO.Read.Number(1687 + My.CacheOffset(Pandora.IO.CurSlot), 8, 0, False)
+        Pandora.IO.Read.Bitfield(1510 + Pandora.IO.Library(Pandora.IO.CurSlot), clbPianos, 0)
+        Select Case Pandora.IO.Read.Number(1687 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, 0, False)
             Case 0 : tbFacing.Text = "Up"
             Case 1 : tbFacing.Text = "Right"
             Case 2 : tbFacing.Text = "Down"

@@ -10,9 +10,9 @@ Public Class GBA_FF5_Story
     End Sub
 
     Private Sub GBA_FF5_Story_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        For I = 0 To BATTLE.GBA_FF5_Story.Length - 1
+        For I = 0 To GBA_FF5.GBA_FF5_Story.Length - 1
             'Split the data
-            Dim Data() As String = Split(BATTLE.GBA_FF5_Story(I), ";")
+            Dim Data() As String = Split(GBA_FF5.GBA_FF5_Story(I), ";")
 
             Try
                 ' An entry without a ';' has no Data(1), so the swallowed exception just leaves

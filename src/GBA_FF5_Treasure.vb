@@ -56,7 +56,9 @@ Public Class GBA_FF5_Treasure
 
         Next
 
-        dgvTreasure.ContextMenuStrip = Pandora.Preferences.GUI.Grid.cms
+        cmbCategory.Items.Clear()
+        cmbCategory.Items.AddRange(cCategoryList.ToArray)
+        dgvTreasure.ContextMenuStrip = My.Forms.Main.cms
 
     End Sub
 
