@@ -6,14 +6,14 @@ Public Class GBA_FF4_Character
 
     Public Sub LoadCharacter() Handles Me.Load
 
-        IO.AddItems(characters.ItemTable, cmbHand)
-        IO.AddItems(characters.MagicTable, cmbRHand, cmbLHand)
-        IO.AddItems(characters.EquipmentTable, cmbHead)
-        IO.AddItems(characters.ArmorTable, cmbBody)
-        IO.AddItems(characters.WeaponTable, cmbArms)
-        IO.AddItems(characters.AddedElementsTable, clbAtkEle, clbResistEle)
-        IO.AddItems(characters.AuraStatusTable, clbAtkStatus, clbResistStatus)
-        IO.AddItems(characters.ElementsTable, clbAtkType, clbResistType)
+        IO.AddItems(GBA_FF4.ItemTable, cmbHand)
+        IO.AddItems(GBA_FF4.MagicTable, cmbRHand, cmbLHand)
+        IO.AddItems(GBA_FF4.EquipmentTable, cmbHead)
+        IO.AddItems(GBA_FF4.ArmorTable, cmbBody)
+        IO.AddItems(GBA_FF4.WeaponTable, cmbArms)
+        IO.AddItems(GBA_FF4.AddedElementsTable, clbAtkEle, clbResistEle)
+        IO.AddItems(GBA_FF4.AuraStatusTable, clbAtkStatus, clbResistStatus)
+        IO.AddItems(GBA_FF4.ElementsTable, clbAtkType, clbResistType)
 
         ' This raises SelectedIndexChanged, so ChangeCharacter runs here and returns early while
         ' Loaded is False.
@@ -29,7 +29,7 @@ Public Class GBA_FF4_Character
         Dim offset As Integer = &H398 + library(CurSlot) + (CurChar * &H8)
         Dim length As Integer = &H8
 
-        Read.CustomText(offset, length, characters.Names, tbName, 1)
+        Read.CustomText(offset, length, GBA_FF4.Names, tbName, 1)
 
         ' All offsets are relative to CharMod, which already holds the slot base. Current HP, max
         ' HP, current MP and max MP are consecutive 16-bit fields starting at &H80.
@@ -88,7 +88,7 @@ Public Class GBA_FF4_Character
     Public Sub SetSRAM()
 
         ' This name address must match the one GetSRAM reads.
-        Write.CustomText(&H398 + library(CurSlot) + (CurChar * &H8), 8, characters.Names, tbName, 1, 255)
+        Write.CustomText(&H398 + library(CurSlot) + (CurChar * &H8), 8, GBA_FF4.Names, tbName, 1, 255)
 
         Write.Number(&H8B + CharMod, 8, tbLevel, 0)
         Write.Number(&H82 + CharMod, 16, tbMaxHP, 0)
@@ -114,7 +114,7 @@ Public Class GBA_FF4_Character
         Dim offset As Integer = &H6D58 + (CurChar * &H8)
         Dim length As Integer = &H8
 
-        Read.CustomText(offset, length, characters.Names, tbName, 1)
+        Read.CustomText(offset, length, GBA_FF4.Names, tbName, 1)
 
         ' Each field sits &H6978 past its battery-save offset. For example, level moves from &H8B
         ' to &H6A03. The name table shifts differently, from &H398 to &H6D58.
@@ -169,7 +169,7 @@ Public Class GBA_FF4_Character
     Public Sub SetVBA()
 
         ' This name address must match the one GetVBA reads.
-        Write.CustomText(&H6D58 + (CurChar * &H8), 8, characters.Names, tbName, 1, 255)
+        Write.CustomText(&H6D58 + (CurChar * &H8), 8, GBA_FF4.Names, tbName, 1, 255)
 
         Write.Number(&H6A03 + CharMod, 8, tbLevel, 0)
         Write.Number(&H6A38 + CharMod, 24, tbExp, 0)

@@ -16,7 +16,7 @@ Public Class GBA_FF4_Inventory
         EmptyInventory(dgvFatInv, Nothing)
 
         ' Load ComoBox Items
-        Pandora.IO.AddItems(g.Items, cmbInv, cmbFatInv)
+        Pandora.IO.AddItems(GBA_FF4.Items, cmbInv, cmbFatInv)
     End Sub
 
     Public Sub GetVBA()
@@ -32,12 +32,12 @@ Public Class GBA_FF4_Inventory
 
             ' Read Data
             Dim Data% = Pandora.IO.Read.Number(StartOffset + (i * 4), 16, 0, False)
-            ' The read ID is used as an index into g.Items, so that list must be ordered by item
+            ' The read ID is used as an index into GBA_FF4.Items, so that list must be ordered by item
             ' ID.
             Dim Amt% = Pandora.IO.Read.Number(StartOffset + (i * 4) + 2, 16, 0, False)
 
             ' Form Data
-            dgvInv.Rows(i).Cells.Item(0).Value = g.Items.Item(Data)
+            dgvInv.Rows(i).Cells.Item(0).Value = GBA_FF4.Items.Item(Data)
             dgvInv.Rows(i).Cells.Item(1).Value = Amt
 
         Next i
@@ -50,7 +50,7 @@ Public Class GBA_FF4_Inventory
             Dim Amt% = Pandora.IO.Read.Number(StartOffset1 + (i * 4) + 2, 16, 0, False)
 
             ' Form Data
-            dgvFatInv.Rows(i).Cells.Item(0).Value = g.Items.Item(Data)
+            dgvFatInv.Rows(i).Cells.Item(0).Value = GBA_FF4.Items.Item(Data)
             dgvFatInv.Rows(i).Cells.Item(1).Value = Amt
 
         Next i
@@ -73,7 +73,7 @@ Public Class GBA_FF4_Inventory
             ' Form Data
             Dim Data% = Pandora.IO.GetID(dgvInv.Rows.Item(i).Cells.Item(0).Value, " "c)
             ' The ID is parsed from the item text with a space as separator, so the names in
-            ' g.Items must yield the same ID that GetVBA indexed with.
+            ' GBA_FF4.Items must yield the same ID that GetVBA indexed with.
             Dim Amt% = dgvInv.Rows.Item(i).Cells.Item(1).Value
 
             ' Write Data
@@ -175,10 +175,10 @@ Public Class GBA_FF4_Inventory
         ' Empty Inventory First
         EmptyInventory(sender, e)
 
-        For i% = 1 To g.Armor.Count - 1
+        For i% = 1 To GBA_FF4.Armor.Count - 1
             ' List entry 0 is skipped; entry i goes to row i - 1, and amounts stay 0 from
             ' EmptyInventory.
-            sourceCMS.Rows(i - 1).Cells(0).Value = g.Armor(i)
+            sourceCMS.Rows(i - 1).Cells(0).Value = GBA_FF4.Armor(i)
         Next i
 
     End Sub
@@ -208,8 +208,8 @@ Public Class GBA_FF4_Inventory
         ' Empty Inventory First
         EmptyInventory(sender, e)
 
-        For i% = 1 To g.Weapons.Count - 1
-            sourceCMS.Rows(i - 1).Cells(0).Value = g.Weapons(i)
+        For i% = 1 To GBA_FF4.Weapons.Count - 1
+            sourceCMS.Rows(i - 1).Cells(0).Value = GBA_FF4.Weapons(i)
         Next i
 
     End Sub

@@ -1,6 +1,6 @@
 Imports Pandora
 Imports Pandora.Util
-Imports Pelnorix.Resources
+Imports My.Resources
 Imports Pelnorix.FormWrapper
 Imports System.IO
 Namespace Pelnorix
@@ -15,12 +15,12 @@ Public Class GBA_FF4_Main
         ' reloading.
         IO.Loaded = False
 
-        SplashScreen.Show()
+        My.Forms.Main.Show()
     End Sub
 
     Public Sub InitMain() Handles MyBase.Load
-        IO.CreateResources(Image_PelnorixPic)
-        Icon = Icon_Official
+        IO.CreateResources(My.Resources.ResourceManager)
+        Icon = My.Resources.Icon
         Dim arrForms As Form() = {CharDat, InvDat, MiscDat, TreasureDat}
         Dim fmClcForm As Form
         For Each fmClcForm In arrForms
@@ -30,6 +30,9 @@ Public Class GBA_FF4_Main
             ' the tab order.
             TabControl1.TabPages(Array.IndexOf(arrForms, fmClcForm)).Controls.Add(fmClcForm)
         Next
+        ' Under Mono a form on a tab page loads only when its tab is first shown.
+        For Each tp As TabPage In TabControl1.TabPages : TabControl1.SelectedTab = tp : Next
+        TabControl1.SelectedIndex = 0
 
         IO.CharSkip = 72
         ' One character-block base per battery slot, indexed by IO.CurSlot.
@@ -127,8 +130,8 @@ Public Class GBA_FF4_Main
     End Sub
 
     Public Sub ShowHelp() Handles btnHelp.Click
-        SplashScreen.helpResource = IO.GetResourceString(FF4_Resource_Help)
-        Utility.HelpWindow.ShowDialog()
+        My.Forms.Main.helpResource = IO.GetResourceString(FF4_Resource_Help)
+        HelpForm.ShowDialog()
 
     End Sub
 

@@ -35,12 +35,12 @@ Public Class GBA_FF4_Misc
 
     Private Sub GBA_FF4_Misc_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         'Party Member Dropdowns
-        Dim TempArr() As String = PA.CharacterList
+        Dim TempArr() As String = GBA_FF4.CharacterList
 
         IO.AddItems(TempArr, cmbParty1, cmbParty2, cmbParty3, cmbParty4, cmbParty5)
 
         'Map info
-        Dim TempDic As Dictionary(Of Integer, String) = PA.Map
+        Dim TempDic As Dictionary(Of Integer, String) = GBA_FF4.Map
         IO.AddItems(TempDic, cmbMap, cmbMapCache)
         dgvMapCache.Rows.Add(31)
         ChangeMapCacheSelection()
@@ -50,9 +50,9 @@ Public Class GBA_FF4_Misc
         cmbCat.SelectedIndex = 0
 
         'Magic info
-        TempDic = PA.ActiveMagic
+        TempDic = GBA_FF4.ActiveMagic
         IO.AddItems(TempDic, cmbMagic)
-        TempArr = PA.VehicleList
+        TempArr = GBA_FF4.VehicleList
         IO.AddItems(TempArr, cmbVehicle)
 
         'Empty Magic List
@@ -107,7 +107,7 @@ Public Class GBA_FF4_Misc
         Dim tempvalue As Integer
         For i = 0 To 23
             tempvalue = IO.Read.Number(startoffset + i + cmbCat.SelectedIndex * 24, 8, 0, False)
-            dgvMagic.Rows(i).Cells(0).Value = PA.ActiveMagic(tempvalue)
+            dgvMagic.Rows(i).Cells(0).Value = GBA_FF4.ActiveMagic(tempvalue)
         Next
         ChangeMagicSelection()
     End Sub
@@ -133,8 +133,8 @@ Public Class GBA_FF4_Misc
             tempbyte2 = IO.Read.Number(startoffset + i * 8 + 2, 8, 0, False)
             tempbyte3 = IO.Read.Number(startoffset + i * 8 + 3, 8, 0, False)
             With dgvMapCache.Rows(i)
-                For Each line In PA.Map
-                    .Cells(0).Value = PA.Map(tempbyte0)
+                For Each line In GBA_FF4.Map
+                    .Cells(0).Value = GBA_FF4.Map(tempbyte0)
                     .Cells(1).Value = tempbyte2
                     .Cells(2).Value = tempbyte3
                     Exit For
@@ -176,6 +176,7 @@ Public Class GBA_FF4_Misc
     End Sub
 
     Sub ChangeMapCacheSelection() Handles dgvMapCache.SelectionChanged
+        If dgvMapCache.CurrentRow Is Nothing Then Return
         cmbMapCache.SelectedItem = dgvMapCache.CurrentRow.Cells(0).Value
         tbMapCacheX.Value = dgvMapCache.CurrentRow.Cells(1).Value
         tbMapCacheY.Value = dgvMapCache.CurrentRow.Cells(2).Value
@@ -185,7 +186,7 @@ Public Class GBA_FF4_Misc
         RemoveAllMagic()
 
         For i = 25 To 48
-            dgvMagic.Rows(i - 25).Cells(0).Value = PA.ActiveMagic(i)
+            dgvMagic.Rows(i - 25).Cells(0).Value = GBA_FF4.ActiveMagic(i)
         Next
     End Sub
 
@@ -193,7 +194,7 @@ Public Class GBA_FF4_Misc
         RemoveAllMagic()
 
         For i = 49 To 63
-            dgvMagic.Rows(i - 49).Cells(0).Value = PA.ActiveMagic(i)
+            dgvMagic.Rows(i - 49).Cells(0).Value = GBA_FF4.ActiveMagic(i)
         Next
     End Sub
 
@@ -201,13 +202,13 @@ Public Class GBA_FF4_Misc
         RemoveAllMagic()
 
         For i = 1 To 24
-            dgvMagic.Rows(i - 1).Cells(0).Value = PA.ActiveMagic(i)
+            dgvMagic.Rows(i - 1).Cells(0).Value = GBA_FF4.ActiveMagic(i)
         Next
     End Sub
 
     Sub RemoveAllMagic() Handles btnEmpty.Click
         For i = 0 To dgvMagic.RowCount - 1
-            dgvMagic.Rows(i).Cells(0).Value = PA.ActiveMagic(0)
+            dgvMagic.Rows(i).Cells(0).Value = GBA_FF4.ActiveMagic(0)
         Next
     End Sub
 End Class
