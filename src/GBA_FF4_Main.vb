@@ -30,13 +30,16 @@ Public Class GBA_FF4_Main
             ' the tab order.
             TabControl1.TabPages(Array.IndexOf(arrForms, fmClcForm)).Controls.Add(fmClcForm)
         Next
-        ' Under Mono a form on a tab page loads only when its tab is first shown.
-        For Each tp As TabPage In TabControl1.TabPages : TabControl1.SelectedTab = tp : Next
-        TabControl1.SelectedIndex = 0
 
         IO.CharSkip = 72
         ' One character-block base per battery slot, indexed by IO.CurSlot.
         IO.Library = {64, 4472, 8880}
+    End Sub
+
+    ' Under Mono a form on a tab page loads only when its tab is first shown.
+    Private Sub LoadTabs() Handles MyBase.Shown
+        For Each tp As TabPage In TabControl1.TabPages : TabControl1.SelectedTab = tp : Next
+        TabControl1.SelectedIndex = 0
     End Sub
 
     Public Sub OpenSRAM() Handles btnOpenBattery.Click

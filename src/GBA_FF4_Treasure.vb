@@ -10,7 +10,7 @@ Public Class GBA_FF4_Treasure
     Dim sType As String
     Dim sCategories As List(Of String)
     Public Sub Init() Handles Me.Load
-        sCategories = New List(Of String)
+        sCategories = New List(Of String) From {"All Items"}
         For i = 0 To GBA_FF4.cb.Length - 1
             Try
                 Temp = Split(GBA_FF4.cb(i), " ")
