@@ -33,6 +33,7 @@ Public Class GBA_FF4_Tests
         f.cmbCurSave.SelectedIndex = Pandora.IO.CurSlot
         f.Reload()
         Pandora.IO.Loaded = True
+        Pandora.IO.Enable(f.btnSave, f.btnSaveAs)
         Return f
     End Function
 
@@ -87,7 +88,7 @@ Public Class GBA_FF4_Tests
         c.cmbChar.SelectedIndex = 1
         Assert.Equal({10D, 300D}, {c.tbLevel.Value, c.tbMaxHP.Value})
         Assert.Equal("Kain", c.tbName.Text)
-        f.Save()
+        f.btnSave.PerformClick()
         Dim r As Byte() = ReadRam(Pandora.IO.CurFile)
         Assert.Equal(30, r(&H6A03))
         Assert.Equal({67, 105, 100, 255}, r.Skip(&H6D58).Take(4).Select(Function(b) CInt(b)))
@@ -105,7 +106,7 @@ Public Class GBA_FF4_Tests
         inv.dgvInv.CurrentCell = inv.dgvInv.Rows(0).Cells(0)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(inv.dgvInv, {New KeyEventArgs(Keys.Delete)})
         Menu(inv.btnEmptyInv, inv.dgvFatInv)
-        f.Save()
+        f.btnSave.PerformClick()
         Dim r As Byte() = ReadRam(Pandora.IO.CurFile)
         Assert.Equal({0, 0, 0, 0, &H30, 0, 99, 0}, r.Skip(&H6EE4).Take(8).Select(Function(b) CInt(b)))
         Assert.Equal({0, 0, 0, 0}, r.Skip(&H6FA4).Take(4).Select(Function(b) CInt(b)))
@@ -121,7 +122,7 @@ Public Class GBA_FF4_Tests
         Assert.Equal({"102 Map 102", "5", "6"}, m.dgvMapCache.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(cell) CStr(cell.Value)))
         Menu(m.btnWhite, m.dgvMagic)
         m.tbGil.Value = 1234
-        f.Save()
+        f.btnSave.PerformClick()
         Dim r As Byte() = ReadRam(Pandora.IO.CurFile)
         Assert.Equal(1234, BitConverter.ToInt32(r, &H72BC))
         Assert.Equal(1, r(&H6DC4))
@@ -150,6 +151,31 @@ Public Class GBA_FF4_Tests
         f.btnReload.PerformClick()
         Assert.Equal(40D, c.tbLevel.Value)
     End Sub
+
+    <Fact>
+    Public Sub SaveAsWritesTheEditsToTheChosenFile()
+        Dim f As GBA_FF4_Main = Open(Ram())
+        Tab(Of GBA_FF4_Misc)(f).tbGil.Value = 4321
+        Dim target As String = System.IO.Path.Combine(TempFolder(), "copy.sgm")
+        ' Types the path into the file dialog's name box and presses its Save button.
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               Dim d As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal)
+                               If d Is Nothing Then Return
+                               t.Stop()
+                               Dim all = Descendants(d)
+                               all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = target
+                               all.OfType(Of Button)().First(Function(b) b.Text.Contains("Save")).PerformClick()
+                           End Sub
+        t.Start()
+        f.btnSaveAs.PerformClick()
+        Assert.Equal(target, Pandora.IO.CurFile)
+        Assert.Equal(4321, BitConverter.ToInt32(ReadRam(target), &H72BC))
+    End Sub
+
+    Private Shared Function Descendants(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) New Control() {x}.Concat(Descendants(x)))
+    End Function
 
     <Fact>
     Public Sub HelpShowsTheFF4HelpText()
