@@ -36,7 +36,8 @@ Public Class GBA_FF4_Main
         IO.Library = {64, 4472, 8880}
     End Sub
 
-    ' Under Mono a form on a tab page loads only when its tab is first shown.
+    ' Under Mono a form on a tab page loads only when its tab is first shown. Done once the editor
+    ' is shown: selecting the tabs during Load showed the hidden Main window again.
     Private Sub LoadTabs() Handles MyBase.Shown
         For Each tp As TabPage In TabControl1.TabPages : TabControl1.SelectedTab = tp : Next
         TabControl1.SelectedIndex = 0

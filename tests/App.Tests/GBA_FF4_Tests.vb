@@ -129,7 +129,7 @@ Public Class GBA_FF4_Tests
     End Sub
 
     <Fact>
-    Public Sub TreasureShowsTheOpenedChestsAndTheCategoryFilterKeepsThem()
+    Public Sub TreasureShowsTheOpenedChestsTheFilterKeepsThemAndSelectAllTicksAll()
         Dim f As GBA_FF4_Main = Open(Ram())
         Dim t As GBA_FF4_Treasure = Tab(Of GBA_FF4_Treasure)(f)
         Dim ticked = Function() t.dgvTreasure.Rows.Cast(Of DataGridViewRow)().Where(Function(row) CBool(row.Cells(3).Value)).Select(Function(row) CStr(row.Cells(4).Value)).ToArray()
@@ -139,6 +139,10 @@ Public Class GBA_FF4_Tests
         Assert.Equal({"Chest_10"}, ticked())
         t.cmbCategory.SelectedItem = "All Items"
         Assert.Equal({"Chest_01", "Chest_10"}, ticked())
+        Menu(My.Forms.Main.btnSelectAll, t.dgvTreasure)
+        t.cmbCategory.SelectedItem = "Arrows"
+        f.btnSave.PerformClick()
+        Assert.Equal({&HFF, &HFF}, ReadRam(Pandora.IO.CurFile).Skip(&H72C0).Take(2).Select(Function(b) CInt(b)))
     End Sub
 
     <Fact>
