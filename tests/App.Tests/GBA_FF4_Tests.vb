@@ -51,17 +51,6 @@ Public Class GBA_FF4_Tests
         DirectCast(item.Owner, ContextMenuStrip).Close()
     End Sub
 
-    Public Sub New()
-        ' The test runner runs a shadow copy of App.exe, and GameXml reads XML/ beside that copy.
-        Dim app As Reflection.Assembly = GetType(GBA_FF4_Main).Assembly
-        Dim copy As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(app.Location), "XML")
-        Dim built As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(New Uri(app.CodeBase).LocalPath), "XML")
-        System.IO.Directory.CreateDirectory(copy)
-        For Each file As String In System.IO.Directory.GetFiles(built)
-            System.IO.File.Copy(file, System.IO.Path.Combine(copy, System.IO.Path.GetFileName(file)), True)
-        Next
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         If My.Forms.GBA_FF4_Main.Visible Then My.Forms.GBA_FF4_Main.Close()
     End Sub
