@@ -4,24 +4,24 @@ Namespace Pelnorix
 Public Class GBA_FF6_Abilities
 
     Private Sub GBA_FF6_Abilities_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Call IO.AddItems(FF6_Data.Blitz_Abilities, New Control() {Me.clbBlitz})
-        Call IO.AddItems(FF6_Data.Bushido_Abilities, New Control() {Me.clbBushido})
-        Call IO.AddItems(FF6_Data.Dance_Abilities, New Control() {Me.clbDance})
-        Call IO.AddItems(FF6_Data.Esper_Abilities, New Control() {Me.clbEsper})
-        Call IO.AddItems(FF6_Data.Lore_Abilities, New Control() {Me.clbLore})
-        Call IO.AddItems(FF6_Data.Rage_Abilities, New Control() {Me.clbRage})
+        Call IO.AddItems(GBA_FF6.Blitz_Abilities, New Control() {Me.clbBlitz})
+        Call IO.AddItems(GBA_FF6.Bushido_Abilities, New Control() {Me.clbBushido})
+        Call IO.AddItems(GBA_FF6.Dance_Abilities, New Control() {Me.clbDance})
+        Call IO.AddItems(GBA_FF6.Esper_Abilities, New Control() {Me.clbEsper})
+        Call IO.AddItems(GBA_FF6.Lore_Abilities, New Control() {Me.clbLore})
+        Call IO.AddItems(GBA_FF6.Rage_Abilities, New Control() {Me.clbRage})
     End Sub
 
     ''' <summary>
     ''' Esper is counted back from the slot's end, while the others count from its start.
     ''' </summary>
     Public Sub GetSRAM()
-        Call IO.Read.Bitfield(1832 + FF6_Data.SRAM(IO.CurSlot), Me.clbBlitz, 0)
-        Call IO.Read.Bitfield(1783 + FF6_Data.SRAM(IO.CurSlot), Me.clbBushido, 0)
-        Call IO.Read.Bitfield(FF6_Data.SRAM_End(IO.CurSlot) - 16, Me.clbEsper, 0)
-        Call IO.Read.Bitfield(1833 + FF6_Data.SRAM(IO.CurSlot), Me.clbLore, 0)
-        Call IO.Read.Bitfield(1836 + FF6_Data.SRAM(IO.CurSlot), Me.clbRage, 0)
-        Call IO.Read.Bitfield(1868 + FF6_Data.SRAM(IO.CurSlot), Me.clbDance, 0)
+        Call IO.Read.Bitfield(1832 + IO.Library(IO.CurSlot), Me.clbBlitz, 0)
+        Call IO.Read.Bitfield(1783 + IO.Library(IO.CurSlot), Me.clbBushido, 0)
+        Call IO.Read.Bitfield(GBA_FF6.SRAM_End(IO.CurSlot) - 16, Me.clbEsper, 0)
+        Call IO.Read.Bitfield(1833 + IO.Library(IO.CurSlot), Me.clbLore, 0)
+        Call IO.Read.Bitfield(1836 + IO.Library(IO.CurSlot), Me.clbRage, 0)
+        Call IO.Read.Bitfield(1868 + IO.Library(IO.CurSlot), Me.clbDance, 0)
     End Sub
     ''' <summary>
     ''' Each offset here equals the slot-relative offset in GetSRAM plus &amp;H1600 (1832 =
@@ -42,12 +42,12 @@ Public Class GBA_FF6_Abilities
     ''' bytes.
     ''' </summary>
     Public Sub SetSRAM()
-        Call IO.Write.Bitfield(1832 + FF6_Data.SRAM(IO.CurSlot), Me.clbBlitz, 0)
-        Call IO.Write.Bitfield(1783 + FF6_Data.SRAM(IO.CurSlot), Me.clbBushido, 0)
-        Call IO.Write.Bitfield(FF6_Data.SRAM_End(IO.CurSlot) - 16, Me.clbEsper, 0)
-        Call IO.Write.Bitfield(1833 + FF6_Data.SRAM(IO.CurSlot), Me.clbLore, 0)
-        Call IO.Write.Bitfield(1836 + FF6_Data.SRAM(IO.CurSlot), Me.clbRage, 0)
-        Call IO.Write.Bitfield(1868 + FF6_Data.SRAM(IO.CurSlot), Me.clbDance, 0)
+        Call IO.Write.Bitfield(1832 + IO.Library(IO.CurSlot), Me.clbBlitz, 0)
+        Call IO.Write.Bitfield(1783 + IO.Library(IO.CurSlot), Me.clbBushido, 0)
+        Call IO.Write.Bitfield(GBA_FF6.SRAM_End(IO.CurSlot) - 16, Me.clbEsper, 0)
+        Call IO.Write.Bitfield(1833 + IO.Library(IO.CurSlot), Me.clbLore, 0)
+        Call IO.Write.Bitfield(1836 + IO.Library(IO.CurSlot), Me.clbRage, 0)
+        Call IO.Write.Bitfield(1868 + IO.Library(IO.CurSlot), Me.clbDance, 0)
     End Sub
     ''' <summary>
     ''' Offsets must stay identical to GetVBA.

@@ -187,13 +187,15 @@ Public Class GBA_FF6_Character
                     SetSRAM()
                     ' IMPORTANT TO PUT HERE!!! Else, screw up!
                     Pandora.IO.CurChar = Me.cmbChar.SelectedIndex
-                    Pandora.IO.CharMod = GBA_FF6.CharBase(Pandora.IO.CurSlot) + (Pandora.IO.CurChar * Pandora.IO.CharSkip)
+                    Pandora.IO.CharMod = Pandora.IO.Library(Pandora.IO.CurSlot) + (Pandora.IO.CurChar * Pandora.IO.CharSkip)
+                    GBA_FF6.CharMod = Pandora.IO.Library(Pandora.IO.CurSlot) + (Pandora.IO.CurChar * 64)
                     GetSRAM()
                 Case 1
                     SetVBA()
                     ' IMPORTANT TO PUT HERE!!! Else, screw up!
                     Pandora.IO.CurChar = Me.cmbChar.SelectedIndex
                     Pandora.IO.CharMod = (Pandora.IO.CurChar * Pandora.IO.CharSkip)
+                    GBA_FF6.CharMod = Pandora.IO.CurChar * 64
                     GetVBA()
             End Select
         End If

@@ -9,7 +9,7 @@ Public Class GBA_FF6_Inventory
     Public Sub GetData() Handles btnReload.Click
         Dim BaseAddress As Integer
         If SaveType = CartType.BackupEeprom Then
-            BaseAddress = LoT(CurSlot)
+            BaseAddress = GBA_FF6.SRAM_End(CurSlot)
         Else
             BaseAddress = &H39010
         End If
@@ -29,7 +29,7 @@ Public Class GBA_FF6_Inventory
                 End If
 
                 ' A slot whose ID matches no entry in Inv keeps whatever the row held before.
-                For Each Name In Inv
+                For Each Name In GBA_FF6.Inv
                     If GetID(Name, " "c) = ID Then
                         .Rows(i).Cells(0).Value = Name
                         .Rows(i).Cells(1).Value = amt
@@ -40,7 +40,7 @@ Public Class GBA_FF6_Inventory
         End With
 
         If SaveType = CartType.BackupEeprom Then
-            Read.Bitfield(&H8BA + LoT2b(CurSlot), clbRare, 0)
+            Read.Bitfield(&H8BA + Library(CurSlot), clbRare, 0)
         Else
             Read.Bitfield(&H1EBA, clbRare, 0)
         End If
@@ -51,7 +51,7 @@ Public Class GBA_FF6_Inventory
     Public Sub SetData()
         Dim BaseAddress As Integer
         If SaveType = CartType.BackupEeprom Then
-            BaseAddress = LoT(CurSlot)
+            BaseAddress = GBA_FF6.SRAM_End(CurSlot)
         Else
             BaseAddress = &H39010
         End If
@@ -74,7 +74,7 @@ Public Class GBA_FF6_Inventory
         Next
 
         If SaveType = CartType.BackupEeprom Then
-            Write.Bitfield(&H8BA + LoT2b(CurSlot), clbRare, 0)
+            Write.Bitfield(&H8BA + Library(CurSlot), clbRare, 0)
         Else
             Write.Bitfield(&H1EBA, clbRare, 0)
         End If
@@ -83,8 +83,8 @@ Public Class GBA_FF6_Inventory
     Private Sub Me_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' All 288 rows must exist before GetData or the shortcuts index them.
         dgvInv.Rows.Add(288)
-        clbRare.Items.AddRange(RareFF6)
-        cmbInv.Items.AddRange(Inv)
+        clbRare.Items.AddRange(GBA_FF6.RareFF6)
+        cmbInv.Items.AddRange(GBA_FF6.Inv)
     End Sub
 
     Private Sub cmbInv_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbInv.SelectedIndexChanged
@@ -108,7 +108,7 @@ Public Class GBA_FF6_Inventory
         ' Slots 0 to 270 take the first 271 Inv entries at 3 each; the remaining 17 of 288 are
         ' emptied.
         For i As Integer = 0 To 270
-            dgvInv.Rows(i).Cells(0).Value = Inv(i)
+            dgvInv.Rows(i).Cells(0).Value = GBA_FF6.Inv(i)
             dgvInv.Rows(i).Cells(1).Value = "3"
         Next
         For i As Integer = 271 To 287

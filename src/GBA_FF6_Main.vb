@@ -11,12 +11,12 @@ Public Class GBA_FF6_Main
     ' Events
     Sub FF6_Main_FormClosed() Handles MyBase.FormClosed
         IO.Loaded = False
-        Control.ButtonInterface.ButtonController.Show()
+        My.Forms.Main.Show()
     End Sub
     Sub Main_Load() Handles MyBase.Load
-        IO.CreateResources(Graphic.GBA_Item_List)
-        Icon = Graphic.Icon_Final_Fantasy_VI
-        Dim Forms As Form() = {Abilities, Character, Inventory, Misc, Treasure}
+        IO.CreateResources(My.Resources.ResourceManager)
+        Icon = My.Resources.Icon
+        Dim Forms As Form() = {Treasure, Character, Abilities, Inventory, Misc}
         For Each Form As Form In Forms
             Form.TopLevel = False
             Form.Visible = True
@@ -29,6 +29,15 @@ Public Class GBA_FF6_Main
         ' Stride between character records, used for names and per-character data; character 3
         ' starts 3 * 37 = 111 bytes past the base.
         IO.CharSkip = 37
+        ' The slot bases, as Checksum sums them.
+        IO.Library = {&H0, &HA00, &H1400, &H3800}
+    End Sub
+
+    ' Under Mono a form on a tab page loads only when its tab is first shown; done once the editor
+    ' is shown, as selecting the tabs during Load showed the hidden Main window again.
+    Private Sub LoadTabs() Handles MyBase.Shown
+        For Each tp As TabPage In tcMain.TabPages : tcMain.SelectedTab = tp : Next
+        tcMain.SelectedTab = tcMain.TabPages(1)
     End Sub
 
     ' Nested Events/Subs
@@ -58,7 +67,7 @@ Public Class GBA_FF6_Main
             Next
             LoadNames()
             cmbCurSave.SelectedIndex = IO.CurSlot
-            Character.cmbCharSelect.SelectedIndex = IO.CurChar
+            Character.cmbChar.SelectedIndex = IO.CurChar
             Reload()
             IO.Loaded = True
             IO.Enable(btnSave, btnSaveAs)
@@ -78,15 +87,15 @@ Public Class GBA_FF6_Main
                     ' file that Reload reads.
                     IO.CurFile = IO.SaveStateList.Values(IO.CurSlot)
             End Select
-            Reload()
             LoadNames()
+            Reload()
             ' Setting the same index again raises no SelectedIndexChanged, so this doesn't
             ' recurse; LoadNames cleared both lists, so both selections are restored.
             cmbCurSave.SelectedIndex = IO.CurSlot
-            Character.cmbCharSelect.SelectedIndex = IO.CurChar
+            Character.cmbChar.SelectedIndex = IO.CurChar
         End If
     End Sub
-    Sub Reload()
+    Sub Reload() Handles btnReload.Click
         If IO.Read.QuickFile Then
             GetCharData()
             GetSaveData()
@@ -153,53 +162,53 @@ Public Class GBA_FF6_Main
         If IO.SaveType = 0 Then
             ' Names start 2 bytes into each character record: a slot offset for battery saves,
             ' fixed at &H1602 in a state.
-            intBasicLoc = 2 + [Interface].GBA_SRAM_StartOfSaves(IO.CurSlot)
+            intBasicLoc = 2 + IO.Library(IO.CurSlot)
         Else
             intBasicLoc = &H1602
         End If
         Try
-            Misc.cmbGP.Items.Clear()
-            Misc.cmbVictories.Items.Clear()
+            Misc.cmbParty1.Items.Clear()
+            Misc.cmbParty3.Items.Clear()
 
-            Misc.cmbAP.Items.Clear()
-            Misc.cmbSteps.Items.Clear()
+            Misc.cmbParty2.Items.Clear()
+            Misc.cmbParty4.Items.Clear()
 
-            Character.cmbCharSelect.Items.Clear()
+            Character.cmbChar.Items.Clear()
             ' Sixteen characters; all five lists share this order, so an index in any of them is a
             ' character number.
             For intCount As Integer = 0 To 15
                 intLoc = intBasicLoc + (intCount * IO.CharSkip)
-                strMod = IO.Read.CustomText(intLoc, 6, [Interface].GBA_Srcb_CharNames, Nothing, 1)
-                Misc.cmbGP.Items.Add(strMod)
-                Misc.cmbAP.Items.Add(strMod)
-                Misc.cmbVictories.Items.Add(strMod)
-                Misc.cmbSteps.Items.Add(strMod)
-                Character.cmbCharSelect.Items.Add(strMod)
+                strMod = IO.Read.CustomText(intLoc, 6, GBA_FF6.CharName, Nothing, 1)
+                Misc.cmbParty1.Items.Add(strMod)
+                Misc.cmbParty2.Items.Add(strMod)
+                Misc.cmbParty3.Items.Add(strMod)
+                Misc.cmbParty4.Items.Add(strMod)
+                Character.cmbChar.Items.Add(strMod)
             Next
         Catch
         End Try
     End Sub
     Sub GetCharData()
         If IO.SaveType = 0 Then
-            IO.CharMod = [Interface].GBA_SRAM_StartOfSaves(IO.CurSlot) + (IO.CurChar * IO.CharSkip)
+            IO.CharMod = IO.Library(IO.CurSlot) + (IO.CurChar * IO.CharSkip)
             ' Uses a 64-byte stride, unlike CharMod's 37; character 2 is at +128 here and +74
             ' there.
-            [Interface].GBA_TotalCharMod = [Interface].GBA_SRAM_StartOfSaves(IO.CurSlot) + (IO.CurChar * 64)
+            GBA_FF6.CharMod = IO.Library(IO.CurSlot) + (IO.CurChar * 64)
             Character.GetSRAM()
         Else
             IO.CharMod = (IO.CurChar * IO.CharSkip)
-            [Interface].GBA_TotalCharMod = IO.CurChar * 64
+            GBA_FF6.CharMod = IO.CurChar * 64
             Character.GetVBA()
         End If
     End Sub
     Sub SetCharData()
         If IO.SaveType = 0 Then
-            IO.CharMod = [Interface].GBA_SRAM_StartOfSaves(IO.CurSlot) + (IO.CurChar * IO.CharSkip)
-            [Interface].GBA_TotalCharMod = [Interface].GBA_SRAM_StartOfSaves(IO.CurSlot) + (IO.CurChar * 64)
+            IO.CharMod = IO.Library(IO.CurSlot) + (IO.CurChar * IO.CharSkip)
+            GBA_FF6.CharMod = IO.Library(IO.CurSlot) + (IO.CurChar * 64)
             Character.SetSRAM()
         Else
             IO.CharMod = IO.CurChar * IO.CharSkip
-            [Interface].GBA_TotalCharMod = IO.CurChar * 64
+            GBA_FF6.CharMod = IO.CurChar * 64
             Character.SetVBA()
         End If
     End Sub
@@ -228,8 +237,8 @@ Public Class GBA_FF6_Main
     '
     '  Help Subs
     Sub ShowHelp() Handles btnHelp.Click
-        Control.ButtonInterface.ButtonController.helpResource = IO.GetResourceString("txtInterfaceFF6")
-        Control.ButtonInterface.ButtonHelp.ShowDialog()
+        My.Forms.Main.helpResource = IO.GetResourceString("txtInterfaceFF6")
+        HelpForm.ShowDialog()
     End Sub
 End Class
 End Namespace

@@ -5,16 +5,16 @@ Public Class GBA_FF6_Misc
    End Sub
 
    Public Sub GetSRAM()
-      ' SRAM offsets are relative to the current slot's base from dd. The VBA routines use fixed
+      ' SRAM offsets are relative to the current slot's base in Library. The VBA routines use fixed
       ' addresses.
-      Pandora.IO.Read.Number(&H263 + dd(Pandora.IO.CurSlot), 8, tbHours, 0, False)
-      Pandora.IO.Read.Number(&H264 + dd(Pandora.IO.CurSlot), 8, tbMin, 0, False)
-      Pandora.IO.Read.Number(&H265 + dd(Pandora.IO.CurSlot), 8, tbSec, 0, False)
-      Pandora.IO.Read.Number(&H266 + dd(Pandora.IO.CurSlot), 24, tbSteps, 0, False)
-      Pandora.IO.Read.Number(&H260 + dd(Pandora.IO.CurSlot), 24, tbGil, 0, False)
-      Pandora.IO.Read.Number(&H9C0 + dd(Pandora.IO.CurSlot), 8, tbX, 0, False)
-      Pandora.IO.Read.Number(&H9C1 + dd(Pandora.IO.CurSlot), 8, tbY, 0, False)
-      Pandora.IO.Read.Number(&H964 + dd(Pandora.IO.CurSlot), 8, tbMap, 0, False)
+      Pandora.IO.Read.Number(&H263 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbHours, 0, False)
+      Pandora.IO.Read.Number(&H264 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbMin, 0, False)
+      Pandora.IO.Read.Number(&H265 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbSec, 0, False)
+      Pandora.IO.Read.Number(&H266 + Pandora.IO.Library(Pandora.IO.CurSlot), 24, tbSteps, 0, False)
+      Pandora.IO.Read.Number(&H260 + Pandora.IO.Library(Pandora.IO.CurSlot), 24, tbGil, 0, False)
+      Pandora.IO.Read.Number(&H9C0 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbX, 0, False)
+      Pandora.IO.Read.Number(&H9C1 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbY, 0, False)
+      Pandora.IO.Read.Number(&H964 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbMap, 0, False)
 
       ' Each of the 16 bytes is one roster position, and the offset of the flagged byte becomes
       ' the combo index. If two bytes carry the same flag, the later one wins.
@@ -23,13 +23,13 @@ Public Class GBA_FF6_Misc
          ' three, so a byte of &H59 would match every case. Select Case takes the first match, so
          ' keep the widest mask first and &H41 last.
          Select Case True
-            Case (Pandora.IO.Read.Number(&H250 + dd(Pandora.IO.CurSlot) + i, 8, 0, False) And &H59) = &H59
+            Case (Pandora.IO.Read.Number(&H250 + Pandora.IO.Library(Pandora.IO.CurSlot) + i, 8, 0, False) And &H59) = &H59
                cmbParty4.SelectedIndex = i
-            Case (Pandora.IO.Read.Number(&H250 + dd(Pandora.IO.CurSlot) + i, 8, 0, False) And &H51) = &H51
+            Case (Pandora.IO.Read.Number(&H250 + Pandora.IO.Library(Pandora.IO.CurSlot) + i, 8, 0, False) And &H51) = &H51
                cmbParty3.SelectedIndex = i
-            Case (Pandora.IO.Read.Number(&H250 + dd(Pandora.IO.CurSlot) + i, 8, 0, False) And &H49) = &H49
+            Case (Pandora.IO.Read.Number(&H250 + Pandora.IO.Library(Pandora.IO.CurSlot) + i, 8, 0, False) And &H49) = &H49
                cmbParty2.SelectedIndex = i
-            Case (Pandora.IO.Read.Number(&H250 + dd(Pandora.IO.CurSlot) + i, 8, 0, False) And &H41) = &H41
+            Case (Pandora.IO.Read.Number(&H250 + Pandora.IO.Library(Pandora.IO.CurSlot) + i, 8, 0, False) And &H41) = &H41
                cmbParty1.SelectedIndex = i
          End Select
       Next
@@ -68,27 +68,27 @@ Public Class GBA_FF6_Misc
    End Sub
 
    Public Sub SetSRAM()
-      Pandora.IO.Write.Number(&H263 + dd(Pandora.IO.CurSlot), 8, tbHours, 0)
-      Pandora.IO.Write.Number(&H264 + dd(Pandora.IO.CurSlot), 8, tbMin, 0)
-      Pandora.IO.Write.Number(&H265 + dd(Pandora.IO.CurSlot), 8, tbSec, 0)
+      Pandora.IO.Write.Number(&H263 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbHours, 0)
+      Pandora.IO.Write.Number(&H264 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbMin, 0)
+      Pandora.IO.Write.Number(&H265 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbSec, 0)
       ' Steps and gil are 24-bit fields. The control maximum of 9,999,999 fits below the 24-bit
       ' limit of 16,777,215.
-      Pandora.IO.Write.Number(&H266 + dd(Pandora.IO.CurSlot), 24, tbSteps, 0)
-      Pandora.IO.Write.Number(&H260 + dd(Pandora.IO.CurSlot), 24, tbGil, 0)
-      Pandora.IO.Write.Number(&H9C0 + dd(Pandora.IO.CurSlot), 8, tbX, 0)
-      Pandora.IO.Write.Number(&H9C1 + dd(Pandora.IO.CurSlot), 8, tbY, 0)
-      Pandora.IO.Write.Number(&H964 + dd(Pandora.IO.CurSlot), 8, tbMap, 0)
+      Pandora.IO.Write.Number(&H266 + Pandora.IO.Library(Pandora.IO.CurSlot), 24, tbSteps, 0)
+      Pandora.IO.Write.Number(&H260 + Pandora.IO.Library(Pandora.IO.CurSlot), 24, tbGil, 0)
+      Pandora.IO.Write.Number(&H9C0 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbX, 0)
+      Pandora.IO.Write.Number(&H9C1 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbY, 0)
+      Pandora.IO.Write.Number(&H964 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbMap, 0)
 
       For i = 0 To 15
-         Pandora.IO.Write.Number(&H250 + dd(Pandora.IO.CurSlot), 8, 0L, 0, False)
+         Pandora.IO.Write.Number(&H250 + Pandora.IO.Library(Pandora.IO.CurSlot) + i, 8, 0L, 0, False)
       Next
 
       ' Leader 1 is stored as &HC1, which still holds the &H41 bits, so it reads back as leader 1.
       ' If two combos name the same position, the later write wins.
-      Pandora.IO.Write.Number(&H250 + dd(Pandora.IO.CurSlot) + cmbParty1.SelectedIndex, 8, &HC1L, 0, False)
-      Pandora.IO.Write.Number(&H250 + dd(Pandora.IO.CurSlot) + cmbParty2.SelectedIndex, 8, &H49L, 0, False)
-      Pandora.IO.Write.Number(&H250 + dd(Pandora.IO.CurSlot) + cmbParty3.SelectedIndex, 8, &H51L, 0, False)
-      Pandora.IO.Write.Number(&H250 + dd(Pandora.IO.CurSlot) + cmbParty4.SelectedIndex, 8, &H59L, 0, False)
+      Pandora.IO.Write.Number(&H250 + Pandora.IO.Library(Pandora.IO.CurSlot) + cmbParty1.SelectedIndex, 8, &HC1L, 0, False)
+      Pandora.IO.Write.Number(&H250 + Pandora.IO.Library(Pandora.IO.CurSlot) + cmbParty2.SelectedIndex, 8, &H49L, 0, False)
+      Pandora.IO.Write.Number(&H250 + Pandora.IO.Library(Pandora.IO.CurSlot) + cmbParty3.SelectedIndex, 8, &H51L, 0, False)
+      Pandora.IO.Write.Number(&H250 + Pandora.IO.Library(Pandora.IO.CurSlot) + cmbParty4.SelectedIndex, 8, &H59L, 0, False)
    End Sub
 
    Public Sub SetVBA()
@@ -108,7 +108,7 @@ Public Class GBA_FF6_Misc
       Pandora.IO.Write.Number(&H1F64, 8, tbMap, 0)
 
       For i = 0 To 15
-         Pandora.IO.Write.Number(&H1850, 8, 0L, 0, False)
+         Pandora.IO.Write.Number(&H1850 + i, 8, 0L, 0, False)
       Next
 
       Pandora.IO.Write.Number(&H1850 + cmbParty1.SelectedIndex, 8, &HC1L, 0, False)
@@ -124,7 +124,7 @@ Public Class GBA_FF6_Misc
    End Sub
 
    Private Sub Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-      For Each s In ea
+      For Each s In GBA_FF6.ea
          cmbLocation.Items.Add(Pandora.IO.Prefix(s, "/"c))
       Next
 
@@ -142,7 +142,7 @@ Public Class GBA_FF6_Misc
       ' Each ea entry is split at '/'. The part before it is the list name. The part after it must
       ' hold at least six characters, taken in pairs as X, Y and map, or Substring throws. With
       ' duplicate names the last entry wins.
-      For Each u In ea
+      For Each u In GBA_FF6.ea
          If Pandora.IO.Prefix(u, "/"c) = c Then
             s = Pandora.IO.Suffix(u, "/"c)
             tbX.Text = s.Substring(0, 2)
@@ -175,7 +175,7 @@ Public Class GBA_FF6_Misc
    End Sub
 
    Private Sub btnReloadNames_Click(sender As Object, e As EventArgs) Handles btnReloadNames.Click
-      Pelnorix.Main.LoadNames()
+      My.Forms.GBA_FF6_Main.LoadNames()
 
       For i = 0 To 15
          Select Case True
