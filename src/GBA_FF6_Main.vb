@@ -19,6 +19,8 @@ Public Class GBA_FF6_Main
         Dim Forms As Form() = {Treasure, Character, Abilities, Inventory, Misc}
         For Each Form As Form In Forms
             Form.TopLevel = False
+            ' Under Mono a CenterScreen form on a tab page is placed as if on the screen, off its page.
+            Form.StartPosition = FormStartPosition.Manual
             Form.Visible = True
             ' Each form goes into the tab page at its own index in Forms, and that order is set by
             ' the tab pages being added in the designer, so reordering either one moves forms
