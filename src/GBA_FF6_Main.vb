@@ -89,6 +89,8 @@ Public Class GBA_FF6_Main
                     ' file that Reload reads.
                     IO.CurFile = IO.SaveStateList.Values(IO.CurSlot)
             End Select
+            ' The names come from the chosen state, and are listed before Reload sets the party.
+            IO.Read.QuickFile()
             LoadNames()
             Reload()
             ' Setting the same index again raises no SelectedIndexChanged, so this doesn't
