@@ -17,15 +17,15 @@ Public Class GBA_FF1_Character
     Public Sub Init()
         ' GetMagic and SetMagic walk grid rows 0 through 7, three cells per row.
         dgvMagic.Rows.Add(7)
-        Pandora.IO.AddItems(GameData.GBA_FF1_Ailments, clbAilments)
-        Pandora.IO.AddItems(GameData.GBA_FF1_Armor, cmbArmor, cmbGloves, cmbHelm, cmbShield)
-        Pandora.IO.AddItems(GameData.GBA_FF1_Class, cmbClass)
-        Pandora.IO.AddItems(GameData.GBA_FF1_WhiteMagic, cmbMagic1, cmbMagic2, cmbMagic3)
-        Pandora.IO.AddItems(GameData.GBA_FF1_Job_Item, cmbWeapon)
+        Pandora.IO.AddItems(GBA_FF1.GBA_FF1_Ailments, clbAilments)
+        Pandora.IO.AddItems(GBA_FF1.GBA_FF1_Armor, cmbArmor, cmbGloves, cmbHelm, cmbShield)
+        Pandora.IO.AddItems(GBA_FF1.GBA_FF1_Class, cmbClass)
+        Pandora.IO.AddItems(GBA_FF1.GBA_FF1_WhiteMagic, cmbMagic1, cmbMagic2, cmbMagic3)
+        Pandora.IO.AddItems(GBA_FF1.GBA_FF1_Job_Item, cmbWeapon)
         ' This raises cmbChar.SelectedIndexChanged. ChangeCharacter does nothing until
         ' Pandora.IO.Loaded is set.
         cmbChar.SelectedIndex = 0
-        clbAilments.ContextMenuStrip = My.Forms.frmMain.CXM_CheckedListBox
+        clbAilments.ContextMenuStrip = My.Forms.Main.cms
     End Sub
 
     ''' <summary>
@@ -61,7 +61,7 @@ Public Class GBA_FF1_Character
     ''' equipment take one byte each.
     ''' </summary>
     Public Sub GetSRAM()
-        Pandora.IO.Read.CustomText(72 + Pandora.IO.CharMod, 6, GameData.GBA_FF1_NES, tbName, 2)
+        Pandora.IO.Read.CustomText(72 + Pandora.IO.CharMod, 6, GBA_FF1.GBA_FF1_NES, tbName, 2)
         Pandora.IO.Read.Index(85 + Pandora.IO.CharMod, cmbClass, 65535)
         Pandora.IO.Read.Bitfield(86 + Pandora.IO.CharMod, clbAilments)
         Pandora.IO.Read.Number(87 + Pandora.IO.CharMod, 8, tbLevel, 0)
@@ -78,8 +78,8 @@ Public Class GBA_FF1_Character
         Pandora.IO.Read.Number(105 + Pandora.IO.CharMod, 8, tbLuck, 0)
         Pandora.IO.Read.Number(106 + Pandora.IO.CharMod, 8, tbAcc, 0)
         Pandora.IO.Read.Number(108 + Pandora.IO.CharMod, 8, tbEva, 0)
-        Pandora.IO.Read.Index(112 + Pandora.IO.CharMod, cmbWeapon, GameData.GBA_FF1_Job_Item, 8)
-        Pandora.IO.Read.Index(113 + Pandora.IO.CharMod, cmbShield, GameData.GBA_FF1_Job_Item, 8)
+        Pandora.IO.Read.Index(112 + Pandora.IO.CharMod, cmbWeapon, GBA_FF1.GBA_FF1_Job_Item, 8)
+        Pandora.IO.Read.Index(113 + Pandora.IO.CharMod, cmbShield, GBA_FF1.GBA_FF1_Job_Item, 8)
         Pandora.IO.Read.Index(114 + Pandora.IO.CharMod, cmbHelm, 65535)
         Pandora.IO.Read.Index(115 + Pandora.IO.CharMod, cmbArmor, 65535)
         Pandora.IO.Read.Index(116 + Pandora.IO.CharMod, cmbGloves, 65535)
@@ -87,7 +87,7 @@ Public Class GBA_FF1_Character
         GetMagic()
     End Sub
     Public Sub SetSRAM()
-        Pandora.IO.Write.CustomText(72 + Pandora.IO.CharMod, 6, GameData.GBA_FF1_NES, tbName, 2)
+        Pandora.IO.Write.CustomText(72 + Pandora.IO.CharMod, 6, GBA_FF1.GBA_FF1_NES, tbName, 2)
         Pandora.IO.Write.Index(85 + Pandora.IO.CharMod, cmbClass, 65535)
         Pandora.IO.Write.Bitfield(86 + Pandora.IO.CharMod, clbAilments)
         Pandora.IO.Write.Number(87 + Pandora.IO.CharMod, 8, tbLevel, 0)
@@ -117,7 +117,7 @@ Public Class GBA_FF1_Character
     ''' and magic starts at 117 + 9860 = 9977. Keep both tables in step.
     ''' </summary>
     Public Sub GetVBA()
-        Pandora.IO.Read.CustomText(9932 + Pandora.IO.CharMod, 6, GameData.GBA_FF1_NES, tbName, 2)
+        Pandora.IO.Read.CustomText(9932 + Pandora.IO.CharMod, 6, GBA_FF1.GBA_FF1_NES, tbName, 2)
         Pandora.IO.Read.Index(9945 + Pandora.IO.CharMod, cmbClass, 65535)
         Pandora.IO.Read.Bitfield(9946 + Pandora.IO.CharMod, clbAilments)
         Pandora.IO.Read.Number(9947 + Pandora.IO.CharMod, 8, tbLevel, 0)
@@ -135,8 +135,8 @@ Public Class GBA_FF1_Character
         Pandora.IO.Read.Number(9966 + Pandora.IO.CharMod, 8, tbAcc, 0)
         Pandora.IO.Read.Number(9968 + Pandora.IO.CharMod, 8, tbEva, 0)
 
-        Pandora.IO.Read.Index(9972 + Pandora.IO.CharMod, cmbWeapon, GameData.GBA_FF1_Job_Item, 8)
-        Pandora.IO.Read.Index(9973 + Pandora.IO.CharMod, cmbShield, GameData.GBA_FF1_Job_Item, 8)
+        Pandora.IO.Read.Index(9972 + Pandora.IO.CharMod, cmbWeapon, GBA_FF1.GBA_FF1_Job_Item, 8)
+        Pandora.IO.Read.Index(9973 + Pandora.IO.CharMod, cmbShield, GBA_FF1.GBA_FF1_Job_Item, 8)
         Pandora.IO.Read.Index(9974 + Pandora.IO.CharMod, cmbHelm, 65535)
         Pandora.IO.Read.Index(9975 + Pandora.IO.CharMod, cmbArmor, 65535)
         Pandora.IO.Read.Index(9976 + Pandora.IO.CharMod, cmbGloves, 65535)
@@ -144,7 +144,7 @@ Public Class GBA_FF1_Character
         GetMagic()
     End Sub
     Public Sub SetVBA()
-        Pandora.IO.Write.CustomText(9932 + Pandora.IO.CharMod, 6, GameData.GBA_FF1_NES, tbName, 2)
+        Pandora.IO.Write.CustomText(9932 + Pandora.IO.CharMod, 6, GBA_FF1.GBA_FF1_NES, tbName, 2)
         Pandora.IO.Write.Index(9945 + Pandora.IO.CharMod, cmbClass, 65535)
         Pandora.IO.Write.Bitfield(9946 + Pandora.IO.CharMod, clbAilments)
         Pandora.IO.Write.Number(9947 + Pandora.IO.CharMod, 8, tbLevel, 0)
@@ -186,7 +186,7 @@ Public Class GBA_FF1_Character
         Do
             z = Pandora.IO.Read.Number(index + (i - 1), 8)
             ' The grid holds spell names, not IDs. SetMagic turns them back into IDs with GetID.
-            dgvMagic.Rows(y).Cells(x).Value = GameData.GBA_FF1_WhiteMagic(z)
+            dgvMagic.Rows(y).Cells(x).Value = GBA_FF1.GBA_FF1_WhiteMagic(z)
             x = x + 1
             If (i Mod 3 = 0) AndAlso (i > 0) Then
                 y = y + 1

@@ -9,11 +9,11 @@ Public Class GBA_FF1_Inventory
         ' either runs.
         dgvInv.Rows.Add(178)
 
-        AddItems(StringArray.Items, cmbInv)
-        AddItems(StringArray.KeyItems, clbKeyItems)
+        AddItems(GBA_FF1.Items, cmbInv)
+        AddItems(GBA_FF1.KeyItems, clbKeyItems)
 
 
-        clbKeyItems.ContextMenuStrip = My.Forms.Main.cmsCheckedListBox
+        clbKeyItems.ContextMenuStrip = My.Forms.Main.cms
         dgvInv.ContextMenuStrip = cmsInv
     End Sub
 #End Region
@@ -46,13 +46,13 @@ Public Class GBA_FF1_Inventory
             ' Any type other than 0 to 3 leaves the name cell as it was.
             Select Case ItemType
                 Case 0
-                    dgvInv.Rows(i).Cells(1).Value = StringArray.Items(0)
+                    dgvInv.Rows(i).Cells(1).Value = GBA_FF1.Items(0)
                 Case 1
-                    dgvInv.Rows(i).Cells(1).Value = StringArray.ItemsType1(Data(1))
+                    dgvInv.Rows(i).Cells(1).Value = GBA_FF1.ItemsType1(Data(1))
                 Case 2
-                    dgvInv.Rows(i).Cells(1).Value = StringArray.ItemsType2(Data(1))
+                    dgvInv.Rows(i).Cells(1).Value = GBA_FF1.ItemsType2(Data(1))
                 Case 3
-                    dgvInv.Rows(i).Cells(1).Value = StringArray.ItemsType3(Data(1))
+                    dgvInv.Rows(i).Cells(1).Value = GBA_FF1.ItemsType3(Data(1))
             End Select
         Next
 
@@ -147,7 +147,7 @@ Public Class GBA_FF1_Inventory
             Dim i As Integer
             For i = 0 To dgvInv.RowCount - 1
                 dgvInv.Rows(i).Cells(0).Value = 0
-                dgvInv.Rows(i).Cells(1).Value = StringArray.Items(0)
+                dgvInv.Rows(i).Cells(1).Value = GBA_FF1.Items(0)
                 dgvInv.Rows(i).Cells(2).Value = 0
             Next
 
@@ -170,23 +170,23 @@ Public Class GBA_FF1_Inventory
             For i = 0 To 42
                 ' Rows 0 to 42 get type 1 IDs 1 to 43.
                 dgvInv.Rows(i).Cells(0).Value = 1
-                dgvInv.Rows(i).Cells(1).Value = StringArray.ItemsType1(i + 1)
+                dgvInv.Rows(i).Cells(1).Value = GBA_FF1.ItemsType1(i + 1)
             Next
 
             'Fill Type 2 Inventory
             For i = 43 To 106
                 dgvInv.Rows(i).Cells(0).Value = 2
-                dgvInv.Rows(i).Cells(1).Value = StringArray.ItemsType2(i - 42)
+                dgvInv.Rows(i).Cells(1).Value = GBA_FF1.ItemsType2(i - 42)
             Next
 
             'Fill Type 3 Inventory
             For i = 107 To 176
                 dgvInv.Rows(i).Cells(0).Value = 3
-                dgvInv.Rows(i).Cells(1).Value = StringArray.ItemsType3(i - 106)
+                dgvInv.Rows(i).Cells(1).Value = GBA_FF1.ItemsType3(i - 106)
             Next
 
             dgvInv.Rows(177).Cells(0).Value = 0
-            dgvInv.Rows(177).Cells(1).Value = StringArray.Items(0)
+            dgvInv.Rows(177).Cells(1).Value = GBA_FF1.Items(0)
 
             ChangeItemSelection()
         Catch ex As Exception

@@ -14,7 +14,7 @@ Public Class GBA_FF1_Main
     Sub FF1_Main_FormClosed() Handles Me.FormClosed
         'Let the mainframe know that we closed
         Loaded = False
-        MainFrame.Show()
+        My.Forms.Main.Show()
     End Sub
 
     Public Sub InitMain(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -201,7 +201,7 @@ Public Class GBA_FF1_Main
     End Sub
 
     Public Sub ShowHelp() Handles btnHelp.Click
-        MainFrame.helpResource = GetResourceString("help_ff1")
+        My.Forms.Main.helpResource = GetResourceString("help_ff1")
         HelpForm.ShowDialog()
     End Sub
 

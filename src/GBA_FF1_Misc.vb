@@ -10,7 +10,7 @@ Public Class GBA_FF1_Misc
 
         Pandora.IO.AddItems(LocaleNames, clbLocales)
         Pandora.IO.AddItems(MapNames, cmbMap)
-        clbLocales.ContextMenuStrip = Monitor.OpenContext
+        clbLocales.ContextMenuStrip = My.Forms.Main.cms
     End Sub
     Public Sub GetData()
         ' SaveType 0 means cartridge save memory with slot-relative offsets; any other value uses

@@ -21,15 +21,15 @@ Public Class GBA_FF1_SoulChaos
         ' other ID leaves the grid empty.
         If llID = 25730 Then
             For x As Integer = 0 To 4
-                dgvSoul.Rows.Add(f_GBA_FF1.BattleMons.Item(enc(x)), items(x))
+                dgvSoul.Rows.Add(GBA_FF1.BattleMons.Item(enc(x)), items(x))
             Next
         ElseIf llID = 26498 Then
             For x As Integer = 0 To 9
-                dgvSoul.Rows.Add(f_GBA_FF1.BattleMons.Item(enc(x)), items(x))
+                dgvSoul.Rows.Add(GBA_FF1.BattleMons.Item(enc(x)), items(x))
             Next
         ElseIf llID = 30338 Then
             For x As Integer = 0 To 39
-                dgvSoul.Rows.Add(f_GBA_FF1.BattleMons.Item(enc(x)), items(x))
+                dgvSoul.Rows.Add(GBA_FF1.BattleMons.Item(enc(x)), items(x))
             Next
         End If
     End Sub
@@ -38,11 +38,11 @@ Public Class GBA_FF1_SoulChaos
         Try
             Dim llID As Integer = Pandora.IO.Read.Number(9724, 16, 0, False)
             If llID = 25730 Then
-                clbTreasures.Items.AddRange(Split(f_GBA_FF1.Treasures(dgvSoul.CurrentRow.Index), vbCrLf))
+                clbTreasures.Items.AddRange(Split(GBA_FF1.Treasures(dgvSoul.CurrentRow.Index), vbCrLf))
             ElseIf llID = 26498 Then
-                clbTreasures.Items.AddRange(Split(f_GBA_FF1.Treasures_PSX(dgvSoul.CurrentRow.Index), vbCrLf))
+                clbTreasures.Items.AddRange(Split(GBA_FF1.Treasures_PSX(dgvSoul.CurrentRow.Index), vbCrLf))
             ElseIf llID = 30338 Then
-                clbTreasures.Items.AddRange(Split(f_GBA_FF1.Treasures_PSX(dgvSoul.CurrentRow.Index), vbCrLf))
+                clbTreasures.Items.AddRange(Split(GBA_FF1.Treasures_PSX(dgvSoul.CurrentRow.Index), vbCrLf))
             Else
                 ' Unknown version IDs leave the checklist empty and skip the map and entrance.
                 Exit Sub
@@ -58,7 +58,7 @@ Public Class GBA_FF1_SoulChaos
         tbSoulEntrance.Value = CInt(dgvSoul.CurrentRow.Cells(1).Value)
     End Sub
     Private Sub GBA_FF1_SoulChaos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Pandora.IO.AddItems(f_GBA_FF1.BattleMons, cmbSoulMap)
+        Pandora.IO.AddItems(GBA_FF1.BattleMons, cmbSoulMap)
     End Sub
 End Class
 End Namespace

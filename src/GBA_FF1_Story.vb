@@ -22,7 +22,7 @@ Public Class GBA_FF1_Story
                 dgvStory.Rows.Add(ByteOffset, Address, Bit, False, Modifier, Description, Data(4))
             End If
         Next
-        dgvStory.ContextMenuStrip = [Interface].cmsSRAM
+        dgvStory.ContextMenuStrip = My.Forms.Main.cms
         cmbCategory.SelectedIndex = 0
     End Sub
 

@@ -7,19 +7,19 @@ Public Class GBA_FF1_Treasure
 
 
     Public Sub Init() Handles MyBase.Load
-        For i As Integer = 0 To LoadEB.TreasureList.Length - 1
-            sArray = Split(LoadEB.TreasureList(i), ";")
+        For i As Integer = 0 To GBA_FF1.TreasureList.Length - 1
+            sArray = Split(GBA_FF1.TreasureList(i), ";")
             ' Entries marked "FFF" have no treasure and get no row.
             If sArray(4) = "FFF" Then Continue For
             lstRow = Convert.ToInt32(sArray(0), 16)
             lstCol = Convert.ToInt32(sArray(1), 16)
             lstBit = CInt(sArray(2))
             lstChest = sArray(3)
-            lstMapID = Pandora.IO.Suffix(LoadEB.ItemNames(Convert.ToInt32(sArray(4), 16)), " "c)
+            lstMapID = Pandora.IO.Suffix(GBA_FF1.ItemNames(Convert.ToInt32(sArray(4), 16)), " "c)
             ' Values follow the grid's column order; the checkbox starts unchecked.
             dgvTreasure.Rows.Add(lstRow, lstCol, lstBit, False, lstChest, lstMapID, sArray(4))
         Next
-        dgvTreasure.ContextMenuStrip = Program.Main.FormTree.cmsBitfield
+        dgvTreasure.ContextMenuStrip = My.Forms.Main.cms
 
     End Sub
 
@@ -36,14 +36,14 @@ Public Class GBA_FF1_Treasure
         ' under the old filter are lost.
         SetData()
         dgvTreasure.Rows.Clear()
-        For i As Integer = 0 To LoadEB.TreasureList.Length - 1
-            sArray = Split(LoadEB.TreasureList(i), ";")
+        For i As Integer = 0 To GBA_FF1.TreasureList.Length - 1
+            sArray = Split(GBA_FF1.TreasureList(i), ";")
             If sArray(4) = "FFF" Then Continue For '//No treasure; move to next one
             lstRow = Convert.ToInt32(sArray(0), 16)
             lstCol = Convert.ToInt32(sArray(1), 16)
             lstBit = CInt(sArray(2))
             lstChest = sArray(3)
-            lstMapID = Pandora.IO.Suffix(LoadEB.ItemNames(Convert.ToInt32(sArray(4), 16)), " "c)
+            lstMapID = Pandora.IO.Suffix(GBA_FF1.ItemNames(Convert.ToInt32(sArray(4), 16)), " "c)
             ' Index 0 is "All" only because the sorted list puts it first.
             If cmbCategory.SelectedIndex = 0 Then '//All
                 dgvTreasure.Rows.Add(lstRow, lstCol, lstBit, False, lstChest, lstMapID, sArray(4))
