@@ -16,7 +16,7 @@ Public Class GBA_FF1_Character
     ''' </summary>
     Public Sub Init()
         ' GetMagic and SetMagic walk grid rows 0 through 7, three cells per row.
-        dgvMagic.Rows.Add(7)
+        dgvMagic.Rows.Add(8)
         Pandora.IO.AddItems(GBA_FF1.GBA_FF1_Ailments, clbAilments)
         Pandora.IO.AddItems(GBA_FF1.GBA_FF1_Armor, cmbArmor, cmbGloves, cmbHelm, cmbShield)
         Pandora.IO.AddItems(GBA_FF1.GBA_FF1_Class, cmbClass)
@@ -79,7 +79,7 @@ Public Class GBA_FF1_Character
         Pandora.IO.Read.Number(106 + Pandora.IO.CharMod, 8, tbAcc, 0)
         Pandora.IO.Read.Number(108 + Pandora.IO.CharMod, 8, tbEva, 0)
         Pandora.IO.Read.Index(112 + Pandora.IO.CharMod, cmbWeapon, GBA_FF1.GBA_FF1_Job_Item, 8)
-        Pandora.IO.Read.Index(113 + Pandora.IO.CharMod, cmbShield, GBA_FF1.GBA_FF1_Job_Item, 8)
+        Pandora.IO.Read.Index(113 + Pandora.IO.CharMod, cmbShield, GBA_FF1.GBA_FF1_Armor, 8)
         Pandora.IO.Read.Index(114 + Pandora.IO.CharMod, cmbHelm, 65535)
         Pandora.IO.Read.Index(115 + Pandora.IO.CharMod, cmbArmor, 65535)
         Pandora.IO.Read.Index(116 + Pandora.IO.CharMod, cmbGloves, 65535)
@@ -136,7 +136,7 @@ Public Class GBA_FF1_Character
         Pandora.IO.Read.Number(9968 + Pandora.IO.CharMod, 8, tbEva, 0)
 
         Pandora.IO.Read.Index(9972 + Pandora.IO.CharMod, cmbWeapon, GBA_FF1.GBA_FF1_Job_Item, 8)
-        Pandora.IO.Read.Index(9973 + Pandora.IO.CharMod, cmbShield, GBA_FF1.GBA_FF1_Job_Item, 8)
+        Pandora.IO.Read.Index(9973 + Pandora.IO.CharMod, cmbShield, GBA_FF1.GBA_FF1_Armor, 8)
         Pandora.IO.Read.Index(9974 + Pandora.IO.CharMod, cmbHelm, 65535)
         Pandora.IO.Read.Index(9975 + Pandora.IO.CharMod, cmbArmor, 65535)
         Pandora.IO.Read.Index(9976 + Pandora.IO.CharMod, cmbGloves, 65535)
@@ -241,6 +241,7 @@ Public Class GBA_FF1_Character
     ''' current row.
     ''' </summary>
     Public Sub ChangeMagicSelection()
+        If dgvMagic.CurrentRow Is Nothing Then Exit Sub
         cmbMagic1.SelectedItem = dgvMagic.CurrentRow.Cells(0).Value
         cmbMagic2.SelectedItem = dgvMagic.CurrentRow.Cells(1).Value
         cmbMagic3.SelectedItem = dgvMagic.CurrentRow.Cells(2).Value

@@ -39,6 +39,8 @@ Public Class GBA_FF1_Main
         ' status bar.
         GetChildren(Me)
         CharSkip = 72
+        ' Under Mono a form on a tab page loads only when its tab is first shown.
+        For i As Integer = TabControl1.TabCount - 1 To 0 Step -1 : TabControl1.SelectedIndex = i : Next
     End Sub
 #End Region
 
@@ -129,7 +131,7 @@ Public Class GBA_FF1_Main
         End If
     End Sub
 
-    Public Sub Reload()
+    Public Sub Reload() Handles btnReload.Click
         'Fetch the data to be edited
         If Read.QuickFile() Then
 

@@ -66,7 +66,7 @@ Public Class GBA_FF1_Misc
         Pandora.IO.Write.Number(&H5F4 + Pandora.IO.Library(Pandora.IO.CurSlot), 16, (tbAirshipX.Value * &H10) + &H8, &H0, False)
         Pandora.IO.Write.Number(&H5F6 + Pandora.IO.Library(Pandora.IO.CurSlot), 16, (tbAirshipY.Value * &H10) + &H8, &H0, False)
 
-        Pandora.IO.Write.Bitfield(&H758 + Pandora.IO.Library(Pandora.IO.CurSlot), clbLocales, &H0)
+        Pandora.IO.Write.Bitfield(&H758 + Pandora.IO.Library(Pandora.IO.CurSlot), clbLocales, 4)
 
         SetBestiary()
     End Sub
@@ -101,7 +101,7 @@ Public Class GBA_FF1_Misc
         Pandora.IO.Write.Number(&H1F3C, 16, (tbAirshipX.Value * &H10) + &H8, &H0, False)
         Pandora.IO.Write.Number(&H1F3E, 16, (tbAirshipY.Value * &H10) + &H8, &H0, False)
 
-        Pandora.IO.Write.Bitfield(&H20A0, clbLocales, &H0)
+        Pandora.IO.Write.Bitfield(&H20A0, clbLocales, 4)
 
         SetBestiary()
     End Sub
