@@ -127,31 +127,17 @@ Public Class GBA_FF2_Tests
     Public Sub SaveAsWritesTheEditsToTheChosenFile()
         Dim f As GBA_FF2_Main = Open(Ram())
         Dim target As String = System.IO.Path.Combine(TempFolder(), "FF2-2.sgm")
-        ' The save dialog is modal: a timer types the path into it and presses its Save button.
-        Dim answer As New Timer With {.Interval = 200}
-        AddHandler answer.Tick, Sub()
-                                    Dim d As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(o) o.Modal)
-                                    If d Is Nothing Then Exit Sub
-                                    answer.Stop()
-                                    Dim all As IEnumerable(Of Control) = Descendants(d)
-                                    all.OfType(Of ComboBox)().First(Function(b) b.DropDownStyle = ComboBoxStyle.DropDown).Text = target
-                                    all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
-                                End Sub
         Try
             Page(Of GBA_FF2_Misc)(f, 2).tbGil.Value = 42
-            answer.Start()
+            AnswerDialog(target)
             f.btnSaveAs.PerformClick()
             Assert.Equal(target, Pandora.IO.CurFile)
             Assert.Equal(42, ReadRam(target)(&H2134))
         Finally
-            answer.Dispose()
             f.Close()
         End Try
     End Sub
 
-    Private Shared Function Descendants(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) New Control() {x}.Concat(Descendants(x)))
-    End Function
 
     <Fact>
     Public Sub InventoryEmptyFillAndMax()

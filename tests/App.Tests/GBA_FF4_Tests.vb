@@ -45,8 +45,7 @@ Public Class GBA_FF4_Tests
     Private Shared Sub Menu(ByVal item As ToolStripMenuItem, ByVal grid As Control)
         Dim page As TabPage = DirectCast(grid.FindForm().Parent, TabPage)
         DirectCast(page.Parent, TabControl).SelectedTab = page
-        ' WM_CONTEXTMENU from the keyboard, as a right-click on the grid sends it.
-        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {Message.Create(grid.Handle, &H7B, grid.Handle, New IntPtr(-1))})
+        RightClick(grid)
         item.PerformClick()
         DirectCast(item.Owner, ContextMenuStrip).Close()
     End Sub
@@ -150,39 +149,17 @@ Public Class GBA_FF4_Tests
         Dim f As GBA_FF4_Main = Open(Ram())
         Tab(Of GBA_FF4_Misc)(f).tbGil.Value = 4321
         Dim target As String = System.IO.Path.Combine(TempFolder(), "copy.sgm")
-        ' Types the path into the file dialog's name box and presses its Save button.
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               Dim d As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal)
-                               If d Is Nothing Then Return
-                               t.Stop()
-                               Dim all = Descendants(d)
-                               all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = target
-                               all.OfType(Of Button)().First(Function(b) b.Text.Contains("Save")).PerformClick()
-                           End Sub
-        t.Start()
+        AnswerDialog(target)
         f.btnSaveAs.PerformClick()
         Assert.Equal(target, Pandora.IO.CurFile)
         Assert.Equal(4321, BitConverter.ToInt32(ReadRam(target), &H72BC))
     End Sub
 
-    Private Shared Function Descendants(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) New Control() {x}.Concat(Descendants(x)))
-    End Function
 
     <Fact>
     Public Sub HelpShowsTheFF4HelpText()
         Dim f As GBA_FF4_Main = DirectCast(OpenEditor("btnGBA_FF4").TopLevelControl, GBA_FF4_Main)
-        Dim shown As String = Nothing
-        Dim grab As EventHandler = Sub(s, e)
-                                       If My.Forms.HelpForm.Visible Then
-                                           shown = My.Forms.HelpForm.l.Text
-                                           My.Forms.HelpForm.BeginInvoke(New Action(AddressOf My.Forms.HelpForm.Close))
-                                       End If
-                                   End Sub
-        AddHandler My.Forms.HelpForm.VisibleChanged, grab
-        f.btnHelp.PerformClick()
-        RemoveHandler My.Forms.HelpForm.VisibleChanged, grab
+        Dim shown As String = HelpShownBy(AddressOf f.btnHelp.PerformClick)
         Assert.Equal(My.Resources.help_ff4, shown)
     End Sub
 End Class

@@ -82,13 +82,13 @@ Public Class GBA_FF5_Tests
         Dim magic As GBA_FF5_Magic = Tab(Of GBA_FF5_Magic)(main)
         Assert.True(magic.clbWhite.GetItemChecked(0))
         Assert.True(magic.clbBlackMagic.GetItemChecked(0))
-        RightClick(magic.ContextMenuStrip1, magic.clbWhite)
+        RightClick(magic.clbWhite)
         magic.btnCheckAll.PerformClick()
         main.btnSave.PerformClick()
         Dim r As Byte() = ReadRam(Pandora.IO.CurFile)
         ' White's 18 spells are bits 2 to 19; Black starts at bit 4 of the third byte.
         Assert.Equal({&HFC, &HFF, &H1F}, r.Skip(White).Take(3).Select(Function(b) CInt(b)).ToArray())
-        RightClick(magic.ContextMenuStrip1, magic.clbWhite)
+        RightClick(magic.clbWhite)
         magic.btnUncheckAll.PerformClick()
         main.btnSave.PerformClick()
         Assert.Equal({0, 0, &H10}, ReadRam(Pandora.IO.CurFile).Skip(White).Take(3).Select(Function(b) CInt(b)).ToArray())
@@ -171,19 +171,8 @@ Public Class GBA_FF5_Tests
         Dim main As GBA_FF5_Main = Open(Ram())
         Tab(Of GBA_FF5_Misc)(main).tbGil.Value = 777
         Dim target As String = System.IO.Path.Combine(TempFolder(), "FFV9.sgm")
-        ' The save dialog is modal: a timer fills in its file name and presses Return.
-        Dim timer As New Timer With {.Interval = 300}
-        AddHandler timer.Tick, Sub()
-                                   Dim d As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
-                                   If d Is Nothing Then Return
-                                   timer.Stop()
-                                   Dim name As Control = Descendants(d).OfType(Of ComboBox)().First(Function(cb) cb.DropDownStyle = ComboBoxStyle.DropDown)
-                                   name.Text = target
-                                   d.AcceptButton.PerformClick()
-                               End Sub
-        timer.Start()
+        AnswerDialog(target)
         main.btnSaveAs.PerformClick()
-        timer.Dispose()
         Assert.Equal(target, Pandora.IO.CurFile)
         Assert.Equal(777, BitConverter.ToInt32(ReadRam(target), Gil))
         main.Close()
@@ -192,28 +181,10 @@ Public Class GBA_FF5_Tests
     <Fact>
     Public Sub HelpShowsTheHelpWindow()
         Dim main As GBA_FF5_Main = Editor()
-        Dim shown As Boolean = False
-        Dim grab As EventHandler = Sub(s, e)
-                                       If My.Forms.HelpForm.Visible Then
-                                           shown = True
-                                           My.Forms.HelpForm.BeginInvoke(New Action(AddressOf My.Forms.HelpForm.Close))
-                                       End If
-                                   End Sub
-        AddHandler My.Forms.HelpForm.VisibleChanged, grab
-        main.btnHelp.PerformClick()
-        RemoveHandler My.Forms.HelpForm.VisibleChanged, grab
+        Dim shown As Boolean = HelpShownBy(AddressOf main.btnHelp.PerformClick) IsNot Nothing
         Assert.True(shown)
         main.Close()
     End Sub
 
-    ''' <summary>Opens a menu on a control as a right-click does; under Mono, Show alone leaves SourceControl empty.</summary>
-    Private Sub RightClick(ByVal menu As ContextMenuStrip, ByVal target As Control)
-        GetType(ContextMenuStrip).GetMethod("SetSourceControl", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(menu, {target})
-        menu.Show(target, Point.Empty)
-    End Sub
-
-    Private Function Descendants(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) New Control() {x}.Concat(Descendants(x)))
-    End Function
 End Class
 End Namespace

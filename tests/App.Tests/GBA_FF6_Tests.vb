@@ -24,24 +24,6 @@ Public Class GBA_FF6_Tests
         Return r
     End Function
 
-    ' Answers the next file dialog: types path into its name box and presses its named button.
-    Private Shared Sub AnswerDialog(ByVal path As String, ByVal button As String)
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               Dim d As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal)
-                               If d Is Nothing Then Return
-                               t.Stop()
-                               Dim all = Descendants(d)
-                               all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                               all.OfType(Of Button)().First(Function(b) b.Text.Contains(button)).PerformClick()
-                           End Sub
-        t.Start()
-    End Sub
-
-    Private Shared Function Descendants(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) New Control() {x}.Concat(Descendants(x)))
-    End Function
-
     ' Opens the editor from the Games menu and the first state through File > Open VBA Save.
     Private Shared Function Open(ByVal ParamArray rams As Byte()()) As GBA_FF6_Main
         Dim f As GBA_FF6_Main = DirectCast(OpenEditor("btnGBA_FF6").TopLevelControl, GBA_FF6_Main)
@@ -50,7 +32,7 @@ Public Class GBA_FF6_Tests
             MakeState(System.IO.Path.Combine(folder, "FF6-" & (i + 1) & ".sgm"), rams(i))
         Next
         Pandora.IO.CurChar = 0
-        AnswerDialog(System.IO.Path.Combine(folder, "FF6-1.sgm"), "Open")
+        AnswerDialog(System.IO.Path.Combine(folder, "FF6-1.sgm"))
         f.btnOpenVBA.PerformClick()
         Return f
     End Function
@@ -195,7 +177,7 @@ Public Class GBA_FF6_Tests
         Dim f As GBA_FF6_Main = Open(Ram())
         Tab(Of GBA_FF6_Misc)(f).tbSteps.Value = 4321
         Dim target As String = System.IO.Path.Combine(TempFolder(), "copy.sgm")
-        AnswerDialog(target, "Save")
+        AnswerDialog(target)
         f.btnSaveAs.PerformClick()
         Assert.Equal(target, Pandora.IO.CurFile)
         Assert.Equal({4321 And &HFF, 4321 >> 8}, Bytes(&H1866, 2))
@@ -204,16 +186,7 @@ Public Class GBA_FF6_Tests
     <Fact>
     Public Sub HelpShowsTheFF6HelpText()
         Dim f As GBA_FF6_Main = DirectCast(OpenEditor("btnGBA_FF6").TopLevelControl, GBA_FF6_Main)
-        Dim shown As String = Nothing
-        Dim grab As EventHandler = Sub(s, e)
-                                       If My.Forms.HelpForm.Visible Then
-                                           shown = My.Forms.HelpForm.l.Text
-                                           My.Forms.HelpForm.BeginInvoke(New Action(AddressOf My.Forms.HelpForm.Close))
-                                       End If
-                                   End Sub
-        AddHandler My.Forms.HelpForm.VisibleChanged, grab
-        f.btnHelp.PerformClick()
-        RemoveHandler My.Forms.HelpForm.VisibleChanged, grab
+        Dim shown As String = HelpShownBy(AddressOf f.btnHelp.PerformClick)
         Assert.Equal(My.Resources.txtInterfaceFF6, shown)
     End Sub
 End Class

@@ -2,17 +2,8 @@ Namespace Pelnorix.Tests
 Public Class MainTests
     <Fact>
     Public Sub InfoShowsTheHelpText()
-        Dim shown As String = Nothing
-        Dim grab As EventHandler = Sub(s, e)
-                                       If My.Forms.HelpForm.Visible Then
-                                           shown = My.Forms.HelpForm.l.Text
-                                           My.Forms.HelpForm.BeginInvoke(New Action(AddressOf My.Forms.HelpForm.Close))
-                                       End If
-                                   End Sub
-        AddHandler My.Forms.HelpForm.VisibleChanged, grab
         ShowMain()
-        My.Forms.Main.btnInfo.PerformClick()
-        RemoveHandler My.Forms.HelpForm.VisibleChanged, grab
+        Dim shown As String = HelpShownBy(AddressOf My.Forms.Main.btnInfo.PerformClick)
         Assert.Equal(My.Resources.Help, shown)
     End Sub
 
@@ -48,15 +39,6 @@ Public Class MainTests
         My.Forms.Main.btnDeselectAll.PerformClick()
         Assert.Equal(False, grid.Rows(0).Cells(3).Value)
         My.Forms.Main.Controls.Remove(grid)
-    End Sub
-
-    ' Opens the shared menu on a control as a right-click does: Mono names the control the
-    ' menu's source through its internal SetSourceControl, not through Show.
-    Private Sub RightClick(ByVal c As Control)
-        Dim cms As ContextMenuStrip = My.Forms.Main.cms
-        Dim setSource As Reflection.MethodInfo = GetType(ContextMenuStrip).GetMethod("SetSourceControl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        If setSource IsNot Nothing Then setSource.Invoke(cms, New Object() {c})
-        cms.Show(c, Point.Empty)
     End Sub
 End Class
 End Namespace

@@ -58,6 +58,43 @@ Friend Module TestSupport
         Return Application.OpenForms.Cast(Of Form)().Last(Function(f) f IsNot My.Forms.Main AndAlso f.TopLevel AndAlso f.Visible)
     End Function
 
+    ''' <summary>Opens a control's context menu as a right-click does: the control gets WM_CONTEXTMENU.</summary>
+    Public Sub RightClick(ByVal target As Control)
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {Message.Create(target.Handle, &H7B, target.Handle, New IntPtr(-1))})
+    End Sub
+
+    ''' <summary>Answers the next modal file dialog: types path into its name box and presses its accept button.</summary>
+    Public Sub AnswerDialog(ByVal path As String)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               Dim d As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal)
+                               If d Is Nothing Then Return
+                               t.Dispose()
+                               Descendants(d).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                               d.AcceptButton.PerformClick()
+                           End Sub
+        t.Start()
+    End Sub
+
+    ''' <summary>The text the help window shows when click opens it; the window is closed again.</summary>
+    Public Function HelpShownBy(ByVal click As Action) As String
+        Dim shown As String = Nothing
+        Dim grab As EventHandler = Sub(s, e)
+                                       If My.Forms.HelpForm.Visible Then
+                                           shown = My.Forms.HelpForm.l.Text
+                                           My.Forms.HelpForm.BeginInvoke(New Action(AddressOf My.Forms.HelpForm.Close))
+                                       End If
+                                   End Sub
+        AddHandler My.Forms.HelpForm.VisibleChanged, grab
+        click()
+        RemoveHandler My.Forms.HelpForm.VisibleChanged, grab
+        Return shown
+    End Function
+
+    Public Function Descendants(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) New Control() {x}.Concat(Descendants(x)))
+    End Function
+
     Private Function AllItems(ByVal items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
         Return items.Cast(Of ToolStripItem)().SelectMany(Function(i) New ToolStripItem() {i}.Concat(If(TypeOf i Is ToolStripMenuItem, AllItems(DirectCast(i, ToolStripMenuItem).DropDownItems), Enumerable.Empty(Of ToolStripItem)())))
     End Function
