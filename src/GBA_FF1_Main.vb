@@ -99,8 +99,8 @@ Public Class GBA_FF1_Main
             'Mark the file as loaded
             Loaded = True
 
-            'Enable the allowed menu items
-            Enable(Me.btnSave, Me.btnSaveAs)
+            'Enable the allowed menu items (not for a save that Reload refused)
+            If Me.TabControl1.Enabled Then Enable(Me.btnSave, Me.btnSaveAs)
         Else
             ' Read.File failed but the file still exists, so the current data stays loaded.
             If Not FileIO.FileSystem.FileExists(CurFile) Then
