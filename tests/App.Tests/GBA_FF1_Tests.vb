@@ -45,7 +45,10 @@ Public Class GBA_FF1_Tests
         Return My.Forms.GBA_FF1_Main
     End Function
 
-    ''' <summary>Opens the editor from Main and the states as File > Open Savestate leaves them (behind its dialog).</summary>
+    ''' <summary>The caption of a message the last Open showed.</summary>
+    Private Shared Shown As String
+
+    ''' <summary>Opens the editor from Main and the first state through File > Open Savestate.</summary>
     Private Shared Function Open(ByVal ParamArray rams As Byte()()) As GBA_FF1_Main
         Dim folder As String = TempFolder()
         For i As Integer = 0 To rams.Length - 1
@@ -55,34 +58,37 @@ Public Class GBA_FF1_Tests
         Pandora.IO.Loaded = False
         Pandora.IO.CurChar = 0
         Tab(Of GBA_FF1_Character)(f).cmbChar.SelectedIndex = 0
-        Pandora.IO.CurFile = System.IO.Path.Combine(folder, "FF1-1.sgm")
-        Pandora.IO.SaveType = 1
-        Pandora.IO.GetVBAStates()
-        f.cmbCurSave.Items.Clear()
-        For Each s As KeyValuePair(Of String, String) In Pandora.IO.SaveStateList
-            f.cmbCurSave.Items.Add(s.Key)
-        Next
-        f.cmbCurSave.SelectedIndex = Pandora.IO.CurSlot
-        f.Reload()
-        Pandora.IO.Loaded = True
+        f.TabControl1.SelectedIndex = 0
+        Shown = Modal(Sub() f.btnOpenState.PerformClick(), System.IO.Path.Combine(folder, "FF1-1.sgm"))
         Return f
     End Function
 
-    ''' <summary>Runs action and closes the modal window it opens, returning that window's caption.</summary>
-    Private Shared Function CloseModal(ByVal action As Action, Optional ByVal onShown As Action(Of Form) = Nothing) As String
+    ''' <summary>
+    ''' Runs action and answers the modal windows it opens: a file dialog gets path, any other
+    ''' window is closed. Returns the caption of the last window closed.
+    ''' </summary>
+    Private Shared Function Modal(ByVal action As Action, Optional ByVal path As String = Nothing) As String
         Dim caption As String = Nothing
-        Dim t As New Timer With {.Interval = 300}
+        Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
                                Dim d As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
                                If d Is Nothing Then Return
-                               t.Stop()
-                               caption = d.Text
-                               If onShown IsNot Nothing Then onShown(d) Else d.Close()
+                               If d.GetType().Name = "DialogForm" Then      ' Mono's file dialog
+                                   AllControls(d).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                                   d.AcceptButton.PerformClick()
+                               Else
+                                   caption = d.Text
+                                   d.Close()
+                               End If
                            End Sub
         t.Start()
         action()
         t.Dispose()
         Return caption
+    End Function
+
+    Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) New Control() {x}.Concat(AllControls(x)))
     End Function
 
     Private Shared Function Tab(Of T As Form)(ByVal f As GBA_FF1_Main) As T
@@ -224,40 +230,30 @@ Public Class GBA_FF1_Tests
         Dim first As String = Pandora.IO.CurFile
         Dim target As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(first), "copy.sgm")
         Tab(Of GBA_FF1_Misc)(f).tbGil.Value = 77
-        CloseModal(Sub() f.btnSaveAs.PerformClick(),
-                   Sub(d)
-                       Dim box As Control = AllControls(d).OfType(Of ComboBox)().First(Function(c) c.Name = "fileNameComboBox" OrElse c.Visible AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-                       box.Text = target
-                       d.AcceptButton.PerformClick()
-                   End Sub)
+        Modal(Sub() f.btnSaveAs.PerformClick(), target)
         Assert.Equal(target, Pandora.IO.CurFile)
         Assert.Equal(77, ReadRam(target)(&H2AB4))
         Assert.Equal(&H40, ReadRam(first)(&H2AB4))
     End Sub
 
-    Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) New Control() {x}.Concat(AllControls(x)))
-    End Function
-
     <Fact>
     Public Sub StateWithoutTheWorldMapIsRefused()
         Dim ram As Byte() = FF1Ram()
         ram(WorldMap) = 0
-        Dim f As GBA_FF1_Main = Nothing
-        Assert.Equal("Incomplete Save", CloseModal(Sub() f = Open(ram)))
+        Dim f As GBA_FF1_Main = Open(FF1Ram())
+        Dim gil As String = Tab(Of GBA_FF1_Misc)(f).tbGil.Text
+        Open(ram)
+        Assert.Equal("Incomplete Save", Shown)
         Assert.False(f.TabControl1.Enabled)
-        Assert.False(f.btnSave.Enabled)
+        Assert.False(f.btnSave.Enabled OrElse f.btnSaveAs.Enabled OrElse f.btnReload.Enabled)
+        Assert.Equal(gil, Tab(Of GBA_FF1_Misc)(f).tbGil.Text)          ' the tabs keep the last values
     End Sub
 
     <Fact>
     Public Sub HelpShowsTheFF1HelpText()
         Dim f As GBA_FF1_Main = Editor()
-        Dim shown As String = Nothing
-        CloseModal(Sub() f.btnHelp.PerformClick(), Sub(d)
-                                                       shown = My.Forms.HelpForm.l.Text
-                                                       d.Close()
-                                                   End Sub)
-        Assert.Equal(My.Resources.help_ff1, shown)
+        Assert.Equal("Pelnorix - Help", Modal(Sub() f.btnHelp.PerformClick()))
+        Assert.Equal(My.Resources.help_ff1, My.Forms.HelpForm.l.Text)
     End Sub
 End Class
 End Namespace
