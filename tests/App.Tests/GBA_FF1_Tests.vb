@@ -3,17 +3,6 @@ Namespace Pelnorix.Tests
 Public Class GBA_FF1_Tests
     Private Const WorldMap As Integer = 7952, Char1 As Integer = 9932, Inv As Integer = &H27EC
 
-    ''' <summary>
-    ''' The lists load from XML/ beside App.exe, but the test runner may run a shadow copy of it
-    ''' elsewhere: put the built XML/GBA_FF1.xml beside that copy too.
-    ''' </summary>
-    Shared Sub New()
-        Dim built As String = System.IO.Path.GetDirectoryName(New Uri(GetType(GBA_FF1_Main).Assembly.CodeBase).LocalPath)
-        Dim running As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(GetType(GBA_FF1_Main).Assembly.Location), "XML")
-        System.IO.Directory.CreateDirectory(running)
-        System.IO.File.Copy(System.IO.Path.Combine(built, "XML", "GBA_FF1.xml"), System.IO.Path.Combine(running, "GBA_FF1.xml"), True)
-    End Sub
-
     ''' <summary>A work RAM with a value at each offset the tabs read.</summary>
     Private Shared Function FF1Ram() As Byte()
         Dim ram As Byte() = NewRam()
@@ -74,7 +63,7 @@ Public Class GBA_FF1_Tests
                                Dim d As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
                                If d Is Nothing Then Return
                                If d.GetType().Name = "DialogForm" Then      ' Mono's file dialog
-                                   AllControls(d).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                                   Descendants(d).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
                                    d.AcceptButton.PerformClick()
                                Else
                                    caption = d.Text
@@ -87,20 +76,15 @@ Public Class GBA_FF1_Tests
         Return caption
     End Function
 
-    Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) New Control() {x}.Concat(AllControls(x)))
-    End Function
-
     Private Shared Function Tab(Of T As Form)(ByVal f As GBA_FF1_Main) As T
         Dim page As TabPage = f.TabControl1.TabPages.Cast(Of TabPage)().First(Function(p) p.Controls.OfType(Of T)().Any())
         f.TabControl1.SelectedTab = page                             ' its buttons act only when shown
         Return page.Controls.OfType(Of T)().First()
     End Function
 
-    ''' <summary>Opens a context menu on c as a right-click does (Mono's Show(control, point) leaves SourceControl unset) and clicks item.</summary>
+    ''' <summary>Opens c's context menu as a right-click does and clicks item.</summary>
     Private Shared Sub PopUp(ByVal menu As ContextMenuStrip, ByVal c As Control, ByVal item As ToolStripItem)
-        GetType(ContextMenuStrip).GetMethod("SetSourceControl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, New Object() {c})
-        menu.Show(c, Point.Empty)
+        RightClick(c)
         item.PerformClick()
         menu.Close()
     End Sub
