@@ -177,6 +177,7 @@ Public Class GBA_FF4_Main
         If IO.SaveType <> 0 Then
             InvDat.SetVBA()
             MiscDat.SetVBA()
+            TreasureDat.SetData()
         End If
     End Sub
 End Class

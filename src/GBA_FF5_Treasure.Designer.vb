@@ -64,7 +64,7 @@ Partial Class GBA_FF5_Treasure
         Me.cmbCategory.Location = New System.Drawing.Point(4, 20)
         Me.cmbCategory.Name = "cmbCategory"
         Me.cmbCategory.Size = New System.Drawing.Size(292, 21)
-        Me.cmbCategory.Sorted = True
+        Me.cmbCategory.Sorted = False
         Me.cmbCategory.TabIndex = 0
         '
         'GroupBox1

@@ -56,7 +56,6 @@ Public Class GBA_FF5_Treasure
 
         Next
 
-        cmbCategory.Items.Clear()
         cmbCategory.Items.AddRange(cCategoryList.ToArray)
         dgvTreasure.ContextMenuStrip = My.Forms.Main.cms
 

@@ -85,10 +85,10 @@ Public Class GBA_FF6_Misc
 
       ' Leader 1 is stored as &HC1, which still holds the &H41 bits, so it reads back as leader 1.
       ' If two combos name the same position, the later write wins.
-      Pandora.IO.Write.Number(&H250 + Pandora.IO.Library(Pandora.IO.CurSlot) + cmbParty1.SelectedIndex, 8, &HC1L, 0, False)
-      Pandora.IO.Write.Number(&H250 + Pandora.IO.Library(Pandora.IO.CurSlot) + cmbParty2.SelectedIndex, 8, &H49L, 0, False)
-      Pandora.IO.Write.Number(&H250 + Pandora.IO.Library(Pandora.IO.CurSlot) + cmbParty3.SelectedIndex, 8, &H51L, 0, False)
-      Pandora.IO.Write.Number(&H250 + Pandora.IO.Library(Pandora.IO.CurSlot) + cmbParty4.SelectedIndex, 8, &H59L, 0, False)
+      If cmbParty1.SelectedIndex <> -1 Then Pandora.IO.Write.Number(&H250 + Pandora.IO.Library(Pandora.IO.CurSlot) + cmbParty1.SelectedIndex, 8, &HC1L, 0, False)
+      If cmbParty2.SelectedIndex <> -1 Then Pandora.IO.Write.Number(&H250 + Pandora.IO.Library(Pandora.IO.CurSlot) + cmbParty2.SelectedIndex, 8, &H49L, 0, False)
+      If cmbParty3.SelectedIndex <> -1 Then Pandora.IO.Write.Number(&H250 + Pandora.IO.Library(Pandora.IO.CurSlot) + cmbParty3.SelectedIndex, 8, &H51L, 0, False)
+      If cmbParty4.SelectedIndex <> -1 Then Pandora.IO.Write.Number(&H250 + Pandora.IO.Library(Pandora.IO.CurSlot) + cmbParty4.SelectedIndex, 8, &H59L, 0, False)
    End Sub
 
    Public Sub SetVBA()
@@ -111,10 +111,10 @@ Public Class GBA_FF6_Misc
          Pandora.IO.Write.Number(&H1850 + i, 8, 0L, 0, False)
       Next
 
-      Pandora.IO.Write.Number(&H1850 + cmbParty1.SelectedIndex, 8, &HC1L, 0, False)
-      Pandora.IO.Write.Number(&H1850 + cmbParty2.SelectedIndex, 8, &H49L, 0, False)
-      Pandora.IO.Write.Number(&H1850 + cmbParty3.SelectedIndex, 8, &H51L, 0, False)
-      Pandora.IO.Write.Number(&H1850 + cmbParty4.SelectedIndex, 8, &H59L, 0, False)
+      If cmbParty1.SelectedIndex <> -1 Then Pandora.IO.Write.Number(&H1850 + cmbParty1.SelectedIndex, 8, &HC1L, 0, False)
+      If cmbParty2.SelectedIndex <> -1 Then Pandora.IO.Write.Number(&H1850 + cmbParty2.SelectedIndex, 8, &H49L, 0, False)
+      If cmbParty3.SelectedIndex <> -1 Then Pandora.IO.Write.Number(&H1850 + cmbParty3.SelectedIndex, 8, &H51L, 0, False)
+      If cmbParty4.SelectedIndex <> -1 Then Pandora.IO.Write.Number(&H1850 + cmbParty4.SelectedIndex, 8, &H59L, 0, False)
    End Sub
 
    Private Sub Form_Closing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing

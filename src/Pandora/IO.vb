@@ -417,9 +417,13 @@ Public Module IO
     End Function
 End Module
 
-''' <summary>A NumericUpDown whose Interval is its step.</summary>
+''' <summary>A NumericUpDown whose Interval is its step; unless a designer sets its own, its Maximum holds any 32-bit field.</summary>
 Public Class NumericUpDown
     Inherits System.Windows.Forms.NumericUpDown
+    Public Sub New()
+        Maximum = UInteger.MaxValue
+    End Sub
+
     Public Property ShowBar As Boolean
     Public Property Interval As Decimal
         Get

@@ -134,6 +134,16 @@ Public Class GBA_FF4_Tests
     End Sub
 
     <Fact>
+    Public Sub TreasureTicksAreSavedWithoutAFilterChange()
+        Dim f As GBA_FF4_Main = Open(Ram())
+        Dim t As GBA_FF4_Treasure = Tab(Of GBA_FF4_Treasure)(f)
+        t.dgvTreasure.Rows(0).Cells(3).Value = False
+        t.dgvTreasure.Rows(1).Cells(3).Value = True
+        f.btnSave.PerformClick()
+        Assert.Equal({2, 2}, ReadRam(Pandora.IO.CurFile).Skip(&H72C0).Take(2).Select(Function(b) CInt(b)))
+    End Sub
+
+    <Fact>
     Public Sub CurrentSaveAndReloadReadTheChosenState()
         Dim f As GBA_FF4_Main = Open(Ram(), Ram(level:=40))
         Dim c As GBA_FF4_Character = Tab(Of GBA_FF4_Character)(f)

@@ -128,7 +128,7 @@ Public Class GBA_FF5_Tests
         Dim t As GBA_FF5_Treasure = Tab(Of GBA_FF5_Treasure)(main)
         Assert.True(CBool(t.dgvTreasure.Rows(0).Cells(3).Value))
         Assert.False(CBool(t.dgvTreasure.Rows(1).Cells(3).Value))
-        Assert.Equal(4, t.cmbCategory.Items.Count)
+        Assert.Equal({"Show All", "Area 1", "Area 2", "Area 3", "Area 4"}, t.cmbCategory.Items.Cast(Of String)())
         t.cmbCategory.SelectedIndex = 1
         Dim shown As String = t.cmbCategory.SelectedItem.ToString()
         Assert.InRange(t.dgvTreasure.Rows.Count, 1, GBA_FF5.CurrentTreasure.Length - 1)

@@ -147,6 +147,27 @@ Public Class GBA_FF6_Tests
     End Sub
 
     <Fact>
+    Public Sub SaveWithoutEditsKeepsValuesAbove100()
+        Dim r As Byte() = Ram()
+        r(&H1F64) = 200 : r(&H1FC0) = 150 : r(&H1FC1) = 160 : r(&H1600 + 26) = 120 : r(&H1600 + 37 + 27) = 101
+        Dim f As GBA_FF6_Main = Open(r)
+        Assert.Equal({200D, 150D, 160D}, {Tab(Of GBA_FF6_Misc)(f).tbMap.Value, Tab(Of GBA_FF6_Misc)(f).tbX.Value, Tab(Of GBA_FF6_Misc)(f).tbY.Value})
+        Tab(Of GBA_FF6_Character)(f).cmbChar.SelectedIndex = 1
+        f.btnSave.PerformClick()
+        Assert.Equal(r, ReadRam(Pandora.IO.CurFile))
+    End Sub
+
+    <Fact>
+    Public Sub SaveKeepsTheByteBeforeThePartyOfTwo()
+        Dim r As Byte() = Ram()
+        r(&H1852) = 0 : r(&H1853) = 0
+        Dim f As GBA_FF6_Main = Open(r)
+        Assert.Equal(-1, Tab(Of GBA_FF6_Misc)(f).cmbParty3.SelectedIndex)
+        f.btnSave.PerformClick()
+        Assert.Equal(0, Bytes(&H184F, 1)(0))
+    End Sub
+
+    <Fact>
     Public Sub TreasureShowsTheOpenedChestsAndSavesATick()
         Dim f As GBA_FF6_Main = Open(Ram())
         Dim t As GBA_FF6_Treasure = Tab(Of GBA_FF6_Treasure)(f)
