@@ -366,7 +366,8 @@ Public Module IO
     End Sub
 
     Public Sub SetTimeInFrames(ByVal offset As Integer, ByVal hours As Control, ByVal minutes As Control, ByVal seconds As Control)
-        SetValue(offset, 4, (ValueOf(hours) * 3600 + ValueOf(minutes) * 60 + ValueOf(seconds)) * 60)
+        ' The frames past the last whole second are kept.
+        SetValue(offset, 4, (ValueOf(hours) * 3600 + ValueOf(minutes) * 60 + ValueOf(seconds)) * 60 + GetValue(offset, 4) Mod 60)
     End Sub
 
     Private Sub SetShown(ByVal target As Control, ByVal value As Long)

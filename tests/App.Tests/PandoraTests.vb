@@ -149,11 +149,13 @@ Public Class PandoraTests
     End Sub
 
     <Fact>
-    Public Sub PlayTimeIsAFrameCountAtSixtyASecond()
-        Open(NewRam())
+    Public Sub PlayTimeIsAFrameCountAtSixtyASecondKeepingTheFramesPastTheSecond()
+        Dim ram As Byte() = NewRam()
+        ram(0) = 45
+        Open(ram)
         Dim h As New TextBox With {.Text = "2"}, m As New TextBox With {.Text = "3"}, s As New TextBox With {.Text = "4"}
         IO.SetTimeInFrames(0, h, m, s)
-        Assert.Equal((2L * 3600 + 3 * 60 + 4) * 60, IO.Read.Number(0, 32))
+        Assert.Equal((2L * 3600 + 3 * 60 + 4) * 60 + 45, IO.Read.Number(0, 32))
         h.Text = "" : m.Text = "" : s.Text = ""
         IO.GetTimeFromFrames(0, h, m, s)
         Assert.Equal({"2", "3", "4"}, {h.Text, m.Text, s.Text})
