@@ -151,7 +151,8 @@ Public Class GBA_FF6_Tests
         Dim r As Byte() = Ram()
         r(&H1F64) = 200 : r(&H1FC0) = 150 : r(&H1FC1) = 160 : r(&H1600 + 26) = 120 : r(&H1600 + 37 + 27) = 101
         Dim f As GBA_FF6_Main = Open(r)
-        Assert.Equal({200D, 150D, 160D}, {Tab(Of GBA_FF6_Misc)(f).tbMap.Value, Tab(Of GBA_FF6_Misc)(f).tbX.Value, Tab(Of GBA_FF6_Misc)(f).tbY.Value})
+        Dim m As GBA_FF6_Misc = Tab(Of GBA_FF6_Misc)(f)
+        Assert.Equal({200D, 150D, 160D}, {m.tbMap.Value, m.tbX.Value, m.tbY.Value})
         Tab(Of GBA_FF6_Character)(f).cmbChar.SelectedIndex = 1
         f.btnSave.PerformClick()
         Assert.Equal(r, ReadRam(Pandora.IO.CurFile))
