@@ -1,6 +1,7 @@
 Namespace Pelnorix.Tests
 ''' <summary>The Final Fantasy I editor as Games > Final Fantasy I opens it, on save states made here.</summary>
 Public Class GBA_FF1_Tests
+    Implements IDisposable
     Private Const WorldMap As Integer = 7952, Char1 As Integer = 9932, Inv As Integer = &H27EC
 
     ''' <summary>A work RAM with a value at each offset the tabs read.</summary>
@@ -87,6 +88,11 @@ Public Class GBA_FF1_Tests
         RightClick(c)
         item.PerformClick()
         menu.Close()
+    End Sub
+
+    ' Closing the editor clears IO.Loaded, as a user's close does, so the next test's editor loads on its own.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If My.Forms.GBA_FF1_Main.Visible Then My.Forms.GBA_FF1_Main.Close()
     End Sub
 
     <Fact>
