@@ -89,6 +89,16 @@ namespace Gungeon
 
             public void Kill()
             {
+                if (player != null)
+                {
+                    player.OnReceivedDamage -= CheckZeroHealth;
+                    player.OnRoomClearEvent -= ResetHP;
+                }
+                foreach (RoomHandler room in visitedRooms)
+                {
+                    room.Exited -= ResetHealthMaximum;
+                }
+                visitedRooms.Clear();
                 Destroy(this);
             }
         }
