@@ -65,8 +65,8 @@ namespace Gungeon
             }
 
             player.healthHaver.SetHealthMaximum(health);
-            player.stats.SetBaseStatValue(PlayerStats.StatType.Health, (float)health, player);
-            player.healthHaver.Armor = (float)armor;
+            player.stats.SetBaseStatValue(PlayerStats.StatType.Health, health, player);
+            player.healthHaver.Armor = armor;
 
             if (player.healthHaver.GetCurrentHealth() == 0 && player.healthHaver.Armor == 0)
             {

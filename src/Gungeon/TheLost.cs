@@ -9,7 +9,7 @@ namespace Gungeon
         public static void Init(string[] args)
         {
             PlayerController player;
-            player = player = GameManager.Instance.PrimaryPlayer;
+            player = GameManager.Instance.PrimaryPlayer;
 
             if (player != null)
             {
