@@ -42,9 +42,7 @@ namespace Gungeon
 
             player.RemoveAllPassiveItems();
 
-            List<int> list = player.startingPassiveItemIds;
-
-            foreach (var id in list)
+            foreach (var id in player.startingPassiveItemIds)
                 player.RemovePassiveItem(id);
 
             player.inventory.DestroyAllGuns();

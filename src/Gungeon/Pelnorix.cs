@@ -30,9 +30,7 @@ namespace Gungeon
             
             player.RemoveAllPassiveItems();
 
-            List<int> list = player.startingPassiveItemIds;
-
-            foreach (var id in list)
+            foreach (var id in player.startingPassiveItemIds)
                 player.RemovePassiveItem(id);
 
             player.inventory.DestroyAllGuns();
@@ -40,15 +38,15 @@ namespace Gungeon
 
             foreach (var item in startingItems)
             {
-                var tech = Game.Items[item];
+                var pickup = Game.Items[item];
                 if (item.Equals("tear_jerker"))
                 {
-                    var gun = tech as Gun;
-                    tech.CanBeDropped = false;
+                    var gun = pickup as Gun;
+                    pickup.CanBeDropped = false;
                     gun.InfiniteAmmo = true;
                 }
 
-                LootEngine.TryGivePrefabToPlayer(tech.gameObject, Game.PrimaryPlayer, false);
+                LootEngine.TryGivePrefabToPlayer(pickup.gameObject, Game.PrimaryPlayer, false);
             }
             player.inventory.OnGunChanged += delegate (Gun previous, Gun current, Gun previousSecondary, Gun currentSecondary, bool newGun)
             {
