@@ -24,9 +24,9 @@ Public Module GBA_FF4
     Public Items As List(Of String) = x.List("GBA_FF4_Items")
     Public Armor As List(Of String) = x.List("GBA_FF4_Armor")
     Public Weapons As List(Of String) = x.List("GBA_FF4_Weapons")
-    ' Treasure rows "SRAMhex VBAhex bit Name MapIDhex"; bw gives "ID Category - Place" by map ID.
-    Public cb As String() = x.Strings("GBA_FF4_cb")
-    Public bw As Dictionary(Of Integer, String) = x.Dict("GBA_FF4_bw")
+    ' Treasure rows "SRAMhex VBAhex bit Name MapIDhex"; ChestMaps gives "ID Category - Place" by map ID.
+    Public Chests As String() = x.Strings("GBA_FF4_Chests")
+    Public ChestMaps As Dictionary(Of Integer, String) = x.Dict("GBA_FF4_ChestMaps")
 
     Public CharacterList As String() = x.Strings("GBA_FF4_CharacterList")
     Public VehicleList As String() = x.Strings("GBA_FF4_VehicleList")

@@ -11,14 +11,14 @@ Public Class GBA_FF4_Treasure
     Dim sCategories As List(Of String)
     Public Sub Init() Handles Me.Load
         sCategories = New List(Of String) From {"All Items"}
-        For i = 0 To GBA_FF4.cb.Length - 1
+        For i = 0 To GBA_FF4.Chests.Length - 1
             Try
-                Temp = Split(GBA_FF4.cb(i), " ")
+                Temp = Split(GBA_FF4.Chests(i), " ")
                 SRAM = Convert.ToInt32(Temp(0), 16)
                 VBA = Convert.ToInt32(Temp(1), 16)
                 Bit = Temp(2)
                 sName = Temp(3)
-                sType = Pandora.IO.Suffix(GBA_FF4.bw(Convert.ToInt32(Temp(4), 16)), " "c)
+                sType = Pandora.IO.Suffix(GBA_FF4.ChestMaps(Convert.ToInt32(Temp(4), 16)), " "c)
                 ' The category is the category text before " - ", trimmed and added once, so
                 ' "Items - Potion" gives "Items".
                 If Not sCategories.Contains(Split(sType, " - ")(0).TrimEnd) Then sCategories.Add(Split(sType, " - ")(0).TrimEnd)
@@ -43,14 +43,14 @@ Public Class GBA_FF4_Treasure
         ' made under the previous filter are lost.
         SetData()
         dgvTreasure.Rows.Clear()
-        For i = 0 To GBA_FF4.cb.Length - 1
+        For i = 0 To GBA_FF4.Chests.Length - 1
             Try
-                Temp = Split(GBA_FF4.cb(i), " ")
+                Temp = Split(GBA_FF4.Chests(i), " ")
                 SRAM = Convert.ToInt32(Temp(0), 16)
                 VBA = Convert.ToInt32(Temp(1), 16)
                 Bit = Temp(2)
                 sName = Temp(3)
-                sType = Pandora.IO.Suffix(GBA_FF4.bw(Convert.ToInt32(Temp(4), 16)), " "c)
+                sType = Pandora.IO.Suffix(GBA_FF4.ChestMaps(Convert.ToInt32(Temp(4), 16)), " "c)
                 If cmbCategory.SelectedIndex = 0 Then
                     dgvTreasure.Rows.Add(SRAM, VBA, Bit, False, sName, sType, Temp(4)) : Continue For
                 Else
