@@ -37,7 +37,7 @@ Public NotInheritable Class GBA_FF6
     Public Shared Inv As String() = x.Strings("GBA_FF6_Inv")
     Public Shared RareFF6 As String() = x.Strings("GBA_FF6_RareFF6")
     ' Misc's locations, "Name/XXYYMM".
-    Public Shared ea As String() = x.Strings("GBA_FF6_ea")
+    Public Shared Locations As String() = x.Strings("GBA_FF6_Locations")
     ' Treasure rows "SRAMhex VBAhex bit Name MapIDhex", one a chest flag; ChestMaps gives "ID Category" by map ID.
     Public Shared Chests As String() = x.Strings("GBA_FF6_Chests")
     Public Shared ChestMaps As String() = x.Strings("GBA_FF6_ChestMaps")

@@ -124,7 +124,7 @@ Public Class GBA_FF6_Misc
    End Sub
 
    Private Sub Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-      For Each s In GBA_FF6.ea
+      For Each s In GBA_FF6.Locations
          cmbLocation.Items.Add(Pandora.IO.Prefix(s, "/"c))
       Next
 
@@ -139,10 +139,10 @@ Public Class GBA_FF6_Misc
       Dim c = cmbLocation.SelectedItem.ToString
       Dim s = String.Empty
 
-      ' Each ea entry is split at '/'. The part before it is the list name. The part after it must
+      ' Each Locations entry is split at '/'. The part before it is the list name. The part after it must
       ' hold at least six characters, taken in pairs as X, Y and map, or Substring throws. With
       ' duplicate names the last entry wins.
-      For Each u In GBA_FF6.ea
+      For Each u In GBA_FF6.Locations
          If Pandora.IO.Prefix(u, "/"c) = c Then
             s = Pandora.IO.Suffix(u, "/"c)
             tbX.Text = s.Substring(0, 2)
