@@ -5,12 +5,12 @@ Public Module NDS_ChronoTrigger
     Public ZSpecials As String()
     Public ZCharacterItems As String()
     Public ZConsumables As String()
-    Public CVerd1 As String()
-    Public CVerd2 As String()
-    Public CVerd3 As String()
-    Public CVerd4 As String()
-    Public CVerd5 As String()
-    Public CVerd6 As String()
+    Public WeaponList As String()
+    Public ArmorList As String()
+    Public HelmList As String()
+    Public AccessoryList As String()
+    Public ConsumableList As String()
+    Public KeyItemList As String()
     Public Technicals As String()
 End Module
 End Namespace

@@ -6,12 +6,12 @@ Public Class NDS_ChronoTrigger_Inventory
     ''' and cell values therefore refer to the same entries.
     ''' </summary>
     Public Sub Init(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
-        Pandora.IO.AddItems(NDS_ChronoTrigger.CVerd1, cmbWeapon)
-        Pandora.IO.AddItems(NDS_ChronoTrigger.CVerd2, cmbArmor)
-        Pandora.IO.AddItems(NDS_ChronoTrigger.CVerd3, cmbHelms)
-        Pandora.IO.AddItems(NDS_ChronoTrigger.CVerd4, cmbAccessories)
-        Pandora.IO.AddItems(NDS_ChronoTrigger.CVerd5, cmbConsumable)
-        Pandora.IO.AddItems(NDS_ChronoTrigger.CVerd6, cmbKeyItems)
+        Pandora.IO.AddItems(NDS_ChronoTrigger.WeaponList, cmbWeapon)
+        Pandora.IO.AddItems(NDS_ChronoTrigger.ArmorList, cmbArmor)
+        Pandora.IO.AddItems(NDS_ChronoTrigger.HelmList, cmbHelms)
+        Pandora.IO.AddItems(NDS_ChronoTrigger.AccessoryList, cmbAccessories)
+        Pandora.IO.AddItems(NDS_ChronoTrigger.ConsumableList, cmbConsumable)
+        Pandora.IO.AddItems(NDS_ChronoTrigger.KeyItemList, cmbKeyItems)
         ' These row counts must match the loop bounds in GetData and SetData (0 To 110 is 111
         ' rows, and so on). Fewer rows makes Rows(i) throw.
         dgvWeapons.Rows.Add(111)
@@ -34,42 +34,42 @@ Public Class NDS_ChronoTrigger_Inventory
             Dim amt As Integer = Pandora.IO.Read.Number(offset + ((i * 4) + 2), 8, 0, False)
             ' The ID is used directly as an index into the name list. An ID at or beyond the list
             ' length throws.
-            dgvWeapons.Rows(i).Cells(0).Value = NDS_ChronoTrigger.CVerd1(num)
+            dgvWeapons.Rows(i).Cells(0).Value = NDS_ChronoTrigger.WeaponList(num)
             dgvWeapons.Rows(i).Cells(1).Value = amt
         Next
         offset = &H72D70
         For i As Integer = 0 To 49
             Dim num As Integer = Pandora.IO.Read.Number(offset + (i * 4), 8, 0, False)
             Dim amt As Integer = Pandora.IO.Read.Number(offset + ((i * 4) + 2), 8, 0, False)
-            dgvArmor.Rows(i).Cells(0).Value = NDS_ChronoTrigger.CVerd2(num)
+            dgvArmor.Rows(i).Cells(0).Value = NDS_ChronoTrigger.ArmorList(num)
             dgvArmor.Rows(i).Cells(1).Value = amt
         Next
         offset = &H72E38
         For i As Integer = 0 To 38
             Dim num As Integer = Pandora.IO.Read.Number(offset + (i * 4), 8, 0, False)
             Dim amt As Integer = Pandora.IO.Read.Number(offset + ((i * 4) + 2), 8, 0, False)
-            dgvHelms.Rows(i).Cells(0).Value = NDS_ChronoTrigger.CVerd3(num)
+            dgvHelms.Rows(i).Cells(0).Value = NDS_ChronoTrigger.HelmList(num)
             dgvHelms.Rows(i).Cells(1).Value = amt
         Next
         offset = &H72ED4
         For i As Integer = 0 To 58
             Dim num As Integer = Pandora.IO.Read.Number(offset + (i * 4), 8, 0, False)
             Dim amt As Integer = Pandora.IO.Read.Number(offset + ((i * 4) + 2), 8, 0, False)
-            dgvAccessories.Rows(i).Cells(0).Value = NDS_ChronoTrigger.CVerd4(num)
+            dgvAccessories.Rows(i).Cells(0).Value = NDS_ChronoTrigger.AccessoryList(num)
             dgvAccessories.Rows(i).Cells(1).Value = amt
         Next
         offset = &H72FC0
         For i As Integer = 0 To 42
             Dim num As Integer = Pandora.IO.Read.Number(offset + (i * 4), 8, 0, False)
             Dim amt As Integer = Pandora.IO.Read.Number(offset + ((i * 4) + 2), 8, 0, False)
-            dgvConsumables.Rows(i).Cells(0).Value = NDS_ChronoTrigger.CVerd5(num)
+            dgvConsumables.Rows(i).Cells(0).Value = NDS_ChronoTrigger.ConsumableList(num)
             dgvConsumables.Rows(i).Cells(1).Value = amt
         Next
         offset = &H7306C
         For i As Integer = 0 To 44
             Dim num As Integer = Pandora.IO.Read.Number(offset + (i * 4), 8, 0, False)
             Dim amt As Integer = Pandora.IO.Read.Number(offset + ((i * 4) + 2), 8, 0, False)
-            dgvKeyItems.Rows(i).Cells(0).Value = NDS_ChronoTrigger.CVerd6(num)
+            dgvKeyItems.Rows(i).Cells(0).Value = NDS_ChronoTrigger.KeyItemList(num)
             dgvKeyItems.Rows(i).Cells(1).Value = amt
         Next
         ' This pushes the current row of each grid into its combo box and spinner after loading.
