@@ -17,7 +17,7 @@ Public Class GBA_GS_Character
         'Load in items
         Dim classList() As String = GBA_GS.Classes
         AddItems(classList, Me.cmbClass)
-        Dim itemList() As String = GBA_GS.Effects
+        Dim itemList() As String = GBA_GS.Items
         AddItems(itemList, Me.cmbInv)
         Dim psyList() As String = GBA_GS.Psy
         AddItems(psyList, Me.cmbPsy)
@@ -250,8 +250,8 @@ Public Class GBA_GS_Character
             ' The stored field holds the amount minus one, so &H1A05 >> 11 = 3 is shown as 4. Only
             ' amounts from 1 to 32 fit back into the 16-bit word in SetItems.
             Dim ad2 As Integer = (def >> 11) + 1
-            For Each s As String In GBA_GS.Effects
-                ' If no entry in GBA_GS.Effects has this ID, the row keeps what it held before,
+            For Each s As String In GBA_GS.Items
+                ' If no entry in GBA_GS.Items has this ID, the row keeps what it held before,
                 ' possibly an item from the previously shown character.
                 If GetID(s, " "c) = abc Then
                     Me.dgvInv.Rows(i).Cells(0).Value = s
