@@ -243,20 +243,20 @@ Public Class GBA_GS_Character
         Dim i As Integer = 0
         Do
             Dim ad As Integer = i * 2
-            Dim def As Integer = Read.Number(b + ad, 16, 0, False)
+            Dim word As Integer = Read.Number(b + ad, 16, 0, False)
             ' The low 9 bits hold the item ID and bit 9 the equipped flag; bit 10 is not read.
-            Dim abc As Integer = def And &H1FF
-            Dim em As Boolean = Read.Bitflag(def, 9)
+            Dim itemID As Integer = word And &H1FF
+            Dim equipped As Boolean = Read.Bitflag(word, 9)
             ' The stored field holds the amount minus one, so &H1A05 >> 11 = 3 is shown as 4. Only
             ' amounts from 1 to 32 fit back into the 16-bit word in SetItems.
-            Dim ad2 As Integer = (def >> 11) + 1
+            Dim amount As Integer = (word >> 11) + 1
             For Each s As String In GBA_GS.Items
                 ' If no entry in GBA_GS.Items has this ID, the row keeps what it held before,
                 ' possibly an item from the previously shown character.
-                If GetID(s, " "c) = abc Then
+                If GetID(s, " "c) = itemID Then
                     Me.dgvInv.Rows(i).Cells(0).Value = s
-                    Me.dgvInv.Rows(i).Cells(1).Value = ad2
-                    Me.dgvInv.Rows(i).Cells(2).Value = em
+                    Me.dgvInv.Rows(i).Cells(1).Value = amount
+                    Me.dgvInv.Rows(i).Cells(2).Value = equipped
                     Exit For
                 End If
             Next
@@ -271,23 +271,23 @@ Public Class GBA_GS_Character
         Else
             b = &H5D8 + CharMod
         End If
-        Dim abc As Integer
-        Dim ad2 As Integer
+        Dim itemID As Integer
+        Dim amount As Integer
         Dim i As Integer = 0
         Do
             Dim ad As Integer = i * 2
-            Dim em As Integer = 0
+            Dim equipped As Integer = 0
             With Me.dgvInv.Rows(i)
-                abc = GetID(.Cells(0).Value, " "c)
-                ad2 = (CInt(.Cells(1).Value) - 1) << 11
+                itemID = GetID(.Cells(0).Value, " "c)
+                amount = (CInt(.Cells(1).Value) - 1) << 11
                 If CBool(.Cells(2).Value) Then
-                    em = &H200
+                    equipped = &H200
                 End If
             End With
             ' Packs one item slot as a 16-bit word. The ID goes in bits 0-8, the equipped flag in
             ' bit 9, and the amount minus one from bit 11 up; bit 10 is always written as zero.
             ' For example, item 5, equipped, amount 4 gives (3 << 11) Or &H200 Or 5 = &H1A05.
-            Dim loc As Integer = abc Or ad2 Or em
+            Dim loc As Integer = itemID Or amount Or equipped
             Write.Number(b + ad, 16, loc, 0, False)
             i += 1
         Loop Until i > 14
@@ -309,12 +309,12 @@ Public Class GBA_GS_Character
             Dim ad As Integer = i * 4
             Dim value As Integer = Read.Number(b + ad, 16, 0, False)
             Dim id As Integer = value And &H3FF
-            Dim def As Boolean = Read.Bitflag(value, 15)
+            Dim classBased As Boolean = Read.Bitflag(value, 15)
             For Each s As String In GBA_GS.Psy
                 ' If no entry in GBA_GS.Psy has this ID, the row keeps its earlier contents.
                 If GetID(s, " "c) = id Then
                     Me.dgvPsy.Rows(i).Cells(0).Value = s
-                    Me.dgvPsy.Rows(i).Cells(1).Value = def
+                    Me.dgvPsy.Rows(i).Cells(1).Value = classBased
                     Exit For
                 End If
             Next
@@ -324,7 +324,7 @@ Public Class GBA_GS_Character
     End Sub
     Public Sub SetPsynergy()
         Dim id As Integer
-        Dim ab As Integer
+        Dim classBased As Integer
         Dim b As Integer
         If SaveType = 0 Then
             b = &H568 + CharMod
@@ -337,14 +337,14 @@ Public Class GBA_GS_Character
             Dim ad As Integer = i * 4
             id = GetID(Me.dgvPsy.Rows(i).Cells(0).Value, " "c)
             If CBool(Me.dgvPsy.Rows(i).Cells(1).Value) Then
-                ab = &H8000
+                classBased = &H8000
             Else
-                ab = 0
+                classBased = 0
             End If
             ' Packs one psynergy slot: the ID goes in bits 0-9 and the class-based flag in bit 15,
             ' and bits 10-14 are written as zero. For example, ID 291 marked class-based becomes
             ' &H8123.
-            Dim loc As Integer = id Or ab
+            Dim loc As Integer = id Or classBased
             Write.Number(b + ad, 16, loc, 0, False)
             i += 1
         Loop Until i > 31
