@@ -2,11 +2,11 @@ Namespace Pelnorix
 Public Class GBA_FF2_Treasure
     Dim ts As Integer
     Dim data As String()
-    Dim address1 As Integer
-    Dim bit1 As Integer
-    Dim text1 As Integer
-    Dim note1 As String
-    Dim item1 As String
+    Dim SRAM As Integer
+    Dim VBA As Integer
+    Dim Bit As Integer
+    Dim sName As String
+    Dim sType As String
     Dim totalitems As List(Of String)
 
     Public Sub Init() Handles Me.Load
@@ -16,16 +16,16 @@ Public Class GBA_FF2_Treasure
             Try
                 data = Split(GBA_FF2.GBA_Array_File(i), ",")
 
-                address1 = Convert.ToInt32(data(0), 16)
-                bit1 = Convert.ToInt32(data(1), 16)
-                text1 = data(2)
-                note1 = data(3)
-                item1 = Pandora.IO.Suffix(GBA_FF2.Dictionary_Array_File(Convert.ToInt32(data(4), 16)), " "c)
+                SRAM = Convert.ToInt32(data(0), 16)
+                VBA = Convert.ToInt32(data(1), 16)
+                Bit = data(2)
+                sName = data(3)
+                sType = Pandora.IO.Suffix(GBA_FF2.Dictionary_Array_File(Convert.ToInt32(data(4), 16)), " "c)
 
-                If totalitems.Contains(Split(item1, " ")(0).TrimEnd()) = False Then totalitems.Add(Split(item1, " ")(0).TrimEnd())
+                If totalitems.Contains(Split(sType, " ")(0).TrimEnd()) = False Then totalitems.Add(Split(sType, " ")(0).TrimEnd())
                 ' Values go in grid column order: SRAM, VBA, bit, tick, note, item, raw dictionary
                 ' index.
-                dgvTreasure.Rows.Add(address1, bit1, text1, False, note1, item1, data(4))
+                dgvTreasure.Rows.Add(SRAM, VBA, Bit, False, sName, sType, data(4))
             Catch
 
             End Try
@@ -57,21 +57,21 @@ Public Class GBA_FF2_Treasure
             Try
                 data = Split(GBA_FF2.GBA_Array_File(i), ",")
 
-                address1 = Convert.ToInt32(data(0), 16)
-                bit1 = Convert.ToInt32(data(1), 16)
-                text1 = data(2)
-                note1 = data(3)
-                item1 = Pandora.IO.Suffix(GBA_FF2.Dictionary_Array_File(Convert.ToInt32(data(4), 16)), " "c)
+                SRAM = Convert.ToInt32(data(0), 16)
+                VBA = Convert.ToInt32(data(1), 16)
+                Bit = data(2)
+                sName = data(3)
+                sType = Pandora.IO.Suffix(GBA_FF2.Dictionary_Array_File(Convert.ToInt32(data(4), 16)), " "c)
 
 
                 If cmbCategory.SelectedItem.ToString = "All" Then
-                    dgvTreasure.Rows.Add(address1, bit1, text1, False, note1, item1, data(4))
+                    dgvTreasure.Rows.Add(SRAM, VBA, Bit, False, sName, sType, data(4))
                 Else
                     ' This is a substring match, so "Tomes" also keeps rows whose item contains
                     ' "Unknown Tomes".
-                    If item1.Contains(cmbCategory.SelectedItem.ToString) Then
+                    If sType.Contains(cmbCategory.SelectedItem.ToString) Then
                         Try
-                            dgvTreasure.Rows.Add(address1, bit1, text1, False, note1, item1, data(4))
+                            dgvTreasure.Rows.Add(SRAM, VBA, Bit, False, sName, sType, data(4))
 
                         Catch
 
