@@ -2,8 +2,8 @@ Namespace Pelnorix
 Public Class GBA_FF1_Treasure
     Private r As Integer
     Private sArray As String()
-    Private lstRow, lstCol, lstBit As Integer
-    Private lstChest, lstMapID As String
+    Private lstSRAM, lstVBA, lstBit As Integer
+    Private lstChest, lstLoot As String
 
 
     Public Sub Init() Handles MyBase.Load
@@ -11,13 +11,13 @@ Public Class GBA_FF1_Treasure
             sArray = Split(GBA_FF1.TreasureList(i), ";")
             ' Entries marked "FFF" have no treasure and get no row.
             If sArray(4) = "FFF" Then Continue For
-            lstRow = Convert.ToInt32(sArray(0), 16)
-            lstCol = Convert.ToInt32(sArray(1), 16)
+            lstSRAM = Convert.ToInt32(sArray(0), 16)
+            lstVBA = Convert.ToInt32(sArray(1), 16)
             lstBit = CInt(sArray(2))
             lstChest = sArray(3)
-            lstMapID = Pandora.IO.Suffix(GBA_FF1.ItemNames(Convert.ToInt32(sArray(4), 16)), " "c)
+            lstLoot = Pandora.IO.Suffix(GBA_FF1.ItemNames(Convert.ToInt32(sArray(4), 16)), " "c)
             ' Values follow the grid's column order; the checkbox starts unchecked.
-            dgvTreasure.Rows.Add(lstRow, lstCol, lstBit, False, lstChest, lstMapID, sArray(4))
+            dgvTreasure.Rows.Add(lstSRAM, lstVBA, lstBit, False, lstChest, lstLoot, sArray(4))
         Next
         dgvTreasure.ContextMenuStrip = My.Forms.Main.cms
 
@@ -39,19 +39,19 @@ Public Class GBA_FF1_Treasure
         For i As Integer = 0 To GBA_FF1.TreasureList.Length - 1
             sArray = Split(GBA_FF1.TreasureList(i), ";")
             If sArray(4) = "FFF" Then Continue For '//No treasure; move to next one
-            lstRow = Convert.ToInt32(sArray(0), 16)
-            lstCol = Convert.ToInt32(sArray(1), 16)
+            lstSRAM = Convert.ToInt32(sArray(0), 16)
+            lstVBA = Convert.ToInt32(sArray(1), 16)
             lstBit = CInt(sArray(2))
             lstChest = sArray(3)
-            lstMapID = Pandora.IO.Suffix(GBA_FF1.ItemNames(Convert.ToInt32(sArray(4), 16)), " "c)
+            lstLoot = Pandora.IO.Suffix(GBA_FF1.ItemNames(Convert.ToInt32(sArray(4), 16)), " "c)
             ' Index 0 is "All" only because the sorted list puts it first.
             If cmbCategory.SelectedIndex = 0 Then '//All
-                dgvTreasure.Rows.Add(lstRow, lstCol, lstBit, False, lstChest, lstMapID, sArray(4))
+                dgvTreasure.Rows.Add(lstSRAM, lstVBA, lstBit, False, lstChest, lstLoot, sArray(4))
                 Continue For
             End If
-            If (lstMapID.Contains(cmbCategory.SelectedItem.ToString)) Then
+            If (lstLoot.Contains(cmbCategory.SelectedItem.ToString)) Then
                 Try
-                    dgvTreasure.Rows.Add(lstRow, lstCol, lstBit, False, lstChest, lstMapID, sArray(4))
+                    dgvTreasure.Rows.Add(lstSRAM, lstVBA, lstBit, False, lstChest, lstLoot, sArray(4))
                 Catch ex As Exception
 
                 End Try
