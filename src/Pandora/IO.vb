@@ -157,14 +157,14 @@ Public Module IO
         End Sub
 
         ''' <summary>Ticks column 3 of each row by the bit that the row's offset and bit columns name.</summary>
-        Public Shared Sub Bitfield(ByVal grid As System.Windows.Forms.DataGridView, ByVal flag As Boolean)
+        Public Shared Sub Bitfield(ByVal grid As System.Windows.Forms.DataGridView, ByVal absolute As Boolean)
             ' Under Mono the current check box cell keeps the value it had when its edit began, and
             ' Write's EndEdit would put that back over the bit read here; so the edit ends first.
             grid.EndEdit()
             For Each row As DataGridViewRow In grid.Rows
                 If row.IsNewRow Then Continue For
                 Dim b As Integer = RowBit(row)
-                row.Cells(3).Value = (GetByte(RowOffset(row, flag) + b \ 8) And (1 << (b Mod 8))) <> 0
+                row.Cells(3).Value = (GetByte(RowOffset(row, absolute) + b \ 8) And (1 << (b Mod 8))) <> 0
             Next
         End Sub
 
@@ -237,11 +237,11 @@ Public Module IO
             Next
         End Sub
 
-        Public Shared Sub Bitfield(ByVal grid As System.Windows.Forms.DataGridView, ByVal flag As Boolean)
+        Public Shared Sub Bitfield(ByVal grid As System.Windows.Forms.DataGridView, ByVal absolute As Boolean)
             grid.EndEdit()
             For Each row As DataGridViewRow In grid.Rows
                 If row.IsNewRow Then Continue For
-                SetBit(RowOffset(row, flag), RowBit(row), CBool(If(row.Cells(3).Value, False)))
+                SetBit(RowOffset(row, absolute), RowBit(row), CBool(If(row.Cells(3).Value, False)))
             Next
         End Sub
 
@@ -281,10 +281,10 @@ Public Module IO
     End Sub
 
     ' A story, treasure or tech row: [0] SRAM offset, [1] state offset (the numbers the editors'
-    ' Init put there from their hex lists), [2] bit, [3] check box. flag True takes column 0
+    ' Init put there from their hex lists), [2] bit, [3] check box. absolute True takes column 0
     ' whatever the save type.
-    Private Function RowOffset(ByVal row As DataGridViewRow, ByVal flag As Boolean) As Integer
-        If flag Then Return CInt(row.Cells(0).Value)
+    Private Function RowOffset(ByVal row As DataGridViewRow, ByVal absolute As Boolean) As Integer
+        If absolute Then Return CInt(row.Cells(0).Value)
         If SaveType = 0 Then Return CInt(row.Cells(0).Value) + Library(CurSlot)
         Return CInt(row.Cells(1).Value)
     End Function
