@@ -7,16 +7,16 @@ Public Class GBA_FF5_Inventory
         Dim id As Integer
         Dim ID1 As Integer
         Dim quantity As Integer
-        Dim i1 As Integer
-        Dim i2 As Integer
-        i1 = 408 + Pandora.IO.Library(CurSlot)
-        i2 = 680 + Pandora.IO.Library(CurSlot)
+        Dim inv As Integer
+        Dim amt As Integer
+        inv = 408 + Pandora.IO.Library(CurSlot)
+        amt = 680 + Pandora.IO.Library(CurSlot)
 
         ' 272 slots, one per grid row made in Init. The ID table at 408 and the quantity table at
         ' 680 are 272 bytes apart, so each slot takes one byte in each.
         For id = 0 To 255 + 16
-            ID1 = Read.Number(i1 + id, 8, 0, False)
-            quantity = Read.Number(i2 + id, 8, 0, False)
+            ID1 = Read.Number(inv + id, 8, 0, False)
+            quantity = Read.Number(amt + id, 8, 0, False)
             Dim str_i As String
 
             For Each str_i In InventoryItem
@@ -41,14 +41,14 @@ Public Class GBA_FF5_Inventory
 
     Public Sub SetSRAM()
         Dim id As Integer
-        Dim i1 As Integer
-        Dim i2 As Integer
-        i1 = 408 + Pandora.IO.Library(CurSlot)
-        i2 = 680 + Pandora.IO.Library(CurSlot)
+        Dim inv As Integer
+        Dim amt As Integer
+        inv = 408 + Pandora.IO.Library(CurSlot)
+        amt = 680 + Pandora.IO.Library(CurSlot)
 
         For id = 0 To 255 + 16
-            Write.Number(i1 + id, 8, GetID(dgvInv.Rows(id).Cells(0).Value, " "c), 0, False)
-            Write.Number(i2 + id, 8, CInt(dgvInv.Rows(id).Cells(1).Value), 0, False)
+            Write.Number(inv + id, 8, GetID(dgvInv.Rows(id).Cells(0).Value, " "c), 0, False)
+            Write.Number(amt + id, 8, CInt(dgvInv.Rows(id).Cells(1).Value), 0, False)
         Next id
 
         'Valuable items
@@ -59,16 +59,16 @@ Public Class GBA_FF5_Inventory
         Dim id As Integer
         Dim ID1 As Integer
         Dim quantity As Integer
-        Dim i1 As Integer
-        Dim i2 As Integer
-        i1 = 56396
-        i2 = 56940
+        Dim inv As Integer
+        Dim amt As Integer
+        inv = 56396
+        amt = 56940
 
         For id = 0 To 255 + 16
             ' IDs are 16-bit here, hence id * 2; 56940 - 56396 = 544 = 272 * 2, so the quantities
             ' start right after the ID table.
-            ID1 = Read.Number(i1 + id * 2, 16, 0, False)
-            quantity = Read.Number(i2 + id, 8, 0, False)
+            ID1 = Read.Number(inv + id * 2, 16, 0, False)
+            quantity = Read.Number(amt + id, 8, 0, False)
             Dim str_i As String
 
             For Each str_i In InventoryItem
@@ -89,14 +89,14 @@ Public Class GBA_FF5_Inventory
 
     Public Sub SetVBA()
         Dim id As Integer
-        Dim i1 As Integer
-        Dim i2 As Integer
-        i1 = 56396
-        i2 = 56940
+        Dim inv As Integer
+        Dim amt As Integer
+        inv = 56396
+        amt = 56940
 
         For id = 0 To 255 + 16
-            Write.Number(i1 + id * 2, 16, GetID(dgvInv.Rows(id).Cells(0).Value, " "c), 0, False)
-            Write.Number(i2 + id, 8, CInt(dgvInv.Rows(id).Cells(1).Value), 0, False)
+            Write.Number(inv + id * 2, 16, GetID(dgvInv.Rows(id).Cells(0).Value, " "c), 0, False)
+            Write.Number(amt + id, 8, CInt(dgvInv.Rows(id).Cells(1).Value), 0, False)
         Next id
 
         'Valuable items
