@@ -22,13 +22,13 @@ Public Class GBA_FF4_Main
         IO.CreateResources(My.Resources.ResourceManager)
         Icon = My.Resources.Icon
         Dim arrForms As Form() = {CharDat, InvDat, MiscDat, TreasureDat}
-        Dim fmClcForm As Form
-        For Each fmClcForm In arrForms
-            fmClcForm.TopLevel = False
-            fmClcForm.Visible = True
+        Dim tempForm As Form
+        For Each tempForm In arrForms
+            tempForm.TopLevel = False
+            tempForm.Visible = True
             ' The form at position i in arrForms goes into tab page i, so this array must follow
             ' the tab order.
-            TabControl1.TabPages(Array.IndexOf(arrForms, fmClcForm)).Controls.Add(fmClcForm)
+            TabControl1.TabPages(Array.IndexOf(arrForms, tempForm)).Controls.Add(tempForm)
         Next
 
         IO.CharSkip = 72
