@@ -163,7 +163,7 @@ Public Class GBA_FF1_Misc
     Private Sub GBA_FF1_Misc_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Init()
     End Sub
-    Private Sub DataGridView1_SelectionChanged(sender As Object, e As EventArgs) Handles dgvBestiary.SelectionChanged
+    Private Sub dgvBestiary_SelectionChanged(sender As Object, e As EventArgs) Handles dgvBestiary.SelectionChanged
         ChangeBeastSelection()
     End Sub
     Private Sub tbBestiary_ValueChanged(sender As Object, e As EventArgs) Handles tbBestiary.ValueChanged

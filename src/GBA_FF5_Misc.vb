@@ -5,7 +5,7 @@ Namespace Pelnorix
 ''' </summary>
 Public Class GBA_FF5_Misc
 
-    Private Sub GBFA_Stats_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+    Private Sub GBA_FF5_Misc_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         ' Fill the map model list
         Pandora.IO.AddItems(GBA_FF5.vFF5_Play_Map_Models, cmbMapModel)
         ' Fill the map list

@@ -409,7 +409,7 @@ Public Class GBA_GS_Character
         End If
     End Sub
 
-    Private Sub dgvBaisc_CellValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvInv.SelectionChanged
+    Private Sub dgvInv_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvInv.SelectionChanged
     End Sub
 
     Private Sub cbClass_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbInv.SelectedIndexChanged

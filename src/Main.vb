@@ -5,7 +5,7 @@ Public Class Main
     Public helpResource As String
     Private f As Form
 
-    Private Sub SelectDeselectAll(ByVal s As Object, ByVal e As System.EventArgs) Handles btnSelectAll.Click
+    Private Sub SelectAll(ByVal s As Object, ByVal e As System.EventArgs) Handles btnSelectAll.Click
         ' The menu item's owner is the shared context menu, and SourceControl is whichever control
         ' it was opened on. Only a CheckedListBox or DataGridView is acted on; any other control
         ' is ignored.
@@ -29,7 +29,7 @@ Public Class Main
         End If
     End Sub
 
-    Private Sub SelectDeselectAll2(ByVal s As Object, ByVal e As System.EventArgs) Handles btnDeselectAll.Click
+    Private Sub DeselectAll(ByVal s As Object, ByVal e As System.EventArgs) Handles btnDeselectAll.Click
         Dim cs As Control = DirectCast(DirectCast(s, ToolStripMenuItem).Owner, ContextMenuStrip).SourceControl
         Dim cklbClass As CheckedListBox = New CheckedListBox
         Dim dgvClass As DataGridView = New DataGridView
