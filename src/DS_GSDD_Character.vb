@@ -183,7 +183,15 @@ Public Class DS_GSDD_Character
 
         Try
             cmbInv.SelectedItem = dgvInv.CurrentRow.Cells(0).Value
+        Catch
+            ' Do nothing
+        End Try
+        Try
             tbAmt.Value = CInt(dgvInv.CurrentRow.Cells(1).Value)
+        Catch
+            ' Do nothing
+        End Try
+        Try
             cbEquipped.Checked = CBool(dgvInv.CurrentRow.Cells(2).Value)
         Catch
             ' Do nothing
@@ -219,7 +227,8 @@ Public Class DS_GSDD_Character
         Dim i As Integer = 0
 
         Do While i < dgvDjinn.RowCount()
-            Pandora.IO.Write.Number(Location + &HD4 + i, 8, Pandora.IO.GetID(dgvDjinn.Rows.Item(i).Cells(0).Value))
+            Dim Flag As Integer = If(CBool(dgvDjinn.Rows.Item(i).Cells(1).Value), &H80, &H0)
+            Pandora.IO.Write.Number(Location + &HD4 + i, 8, Pandora.IO.GetID(dgvDjinn.Rows.Item(i).Cells(0).Value) Or Flag)
             i = i + 1
         Loop
 
