@@ -54,6 +54,7 @@ Public Class GBA_FF1_Main
             SaveType = 0
             Me.cmbCurSave.Items.Clear()
             Me.cmbCurSave.Items.AddRange(New String() {"Save Slot 1", "Save Slot 2", "Save Slot 3"})
+            If CurSlot > 2 Then CurSlot = 0
             ' Setting the index raises ChangeSave, which reloads only if Loaded is already true,
             ' so the Reload below covers a first open.
             Me.cmbCurSave.SelectedIndex = CurSlot
@@ -173,8 +174,8 @@ Public Class GBA_FF1_Main
                 Checksum()
             End If
             Write.QuickFile()
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show("Write error: " & ex.Message)
         End Try
     End Sub
 
@@ -197,8 +198,8 @@ Public Class GBA_FF1_Main
                 MessageBox.Show("Write error. Did you select the correct file?")
                 Exit Sub
             End If
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show("Write error: " & ex.Message)
         End Try
     End Sub
 
