@@ -23,7 +23,7 @@ Public Class GBA_FF2_Inventory
         ' amount at &H2208.
         If IO.SaveType = 0 Then
             inv = 0
-            amt = 0
+            amt = inv + (&H2203 - &H2140)
         Else
             inv = &H2140
             amt = &H2203
@@ -49,7 +49,7 @@ Public Class GBA_FF2_Inventory
         Dim inv, amt, loop1 As Integer
         If IO.SaveType = 0 Then
             inv = 0
-            amt = 0
+            amt = inv + (&H2203 - &H2140)
         Else
             ' The amount block starts 195 bytes after the id block (&H2203 - &H2140), so the 194
             ' ids fit in front of it.
