@@ -91,6 +91,7 @@ Public Class GBA_FF4_Character
         Write.CustomText(&H398 + library(CurSlot) + (CurChar * &H8), 8, GBA_FF4.Names, tbName, 1, 255)
 
         Write.Number(&H8B + CharMod, 8, tbLevel, 0)
+        Write.Number(&HC0 + CharMod, 32, tbExp, 0)
         Write.Number(&H82 + CharMod, 16, tbMaxHP, 0)
         Write.Number(&H86 + CharMod, 16, tbMaxMP, 0)
         Write.Number(&H8C + CharMod, 8, tbBaseStr, 0)
@@ -172,7 +173,7 @@ Public Class GBA_FF4_Character
         Write.CustomText(&H6D58 + (CurChar * &H8), 8, GBA_FF4.Names, tbName, 1, 255)
 
         Write.Number(&H6A03 + CharMod, 8, tbLevel, 0)
-        Write.Number(&H6A38 + CharMod, 24, tbExp, 0)
+        Write.Number(&H6A38 + CharMod, 32, tbExp, 0)
         Write.Number(&H69FA + CharMod, 16, tbMaxHP, 0)
         Write.Number(&H69FE + CharMod, 16, tbMaxMP, 0)
         Write.Number(&H6A04 + CharMod, 8, tbBaseStr, 0)
