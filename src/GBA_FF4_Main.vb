@@ -116,7 +116,8 @@ Public Class GBA_FF4_Main
         End If
         Try
             IO.Write.QuickFile()
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -129,7 +130,8 @@ Public Class GBA_FF4_Main
             If Not IO.Write.File(Filter_SGA) Then
                 MessageBox.Show(FF4_Message_NotSRAM)
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

@@ -165,6 +165,26 @@ Public Class GBA_FF4_Tests
         Assert.Equal(4321, BitConverter.ToInt32(ReadRam(target), &H72BC))
     End Sub
 
+    <Fact>
+    Public Sub SaveThatCannotWriteTellsTheUser()
+        Dim f As GBA_FF4_Main = Open(Ram())
+        System.IO.File.Delete(Pandora.IO.CurFile)
+        System.IO.Directory.CreateDirectory(Pandora.IO.CurFile)
+        Dim told As Boolean = False
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               Dim d As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal)
+                               If d Is Nothing Then Return
+                               t.Dispose()
+                               told = True
+                               d.Close()
+                           End Sub
+        t.Start()
+        f.btnSave.PerformClick()
+        t.Dispose()
+        Assert.True(told)
+    End Sub
+
 
     <Fact>
     Public Sub HelpShowsTheFF4HelpText()
