@@ -106,13 +106,14 @@ Public Class GBA_FF5_Main
             SetCharData()
             SetSaveData()
         End If
-        ' Battery saves get Checksum before writing. Any exception from the write is swallowed.
+        ' Battery saves get Checksum before writing. Any exception from the write is shown to the user.
         Try
             If Pandora.IO.SaveType = 0 Then
                 Checksum()
             End If
             Pandora.IO.Write.QuickFile()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -129,6 +130,7 @@ Public Class GBA_FF5_Main
                 MessageBox.Show("")
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
