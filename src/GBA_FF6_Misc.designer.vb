@@ -72,7 +72,7 @@ Partial Class GBA_FF6_Misc
       lblColor2.Name = "lblColor2"
       lblColor2.Size = New System.Drawing.Size(116, 22)
       lblColor2.TabIndex = 4
-      lblColor2.Text = "Gil:"
+      lblColor2.Text = "Hours:"
       lblColor2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
       '
       'lblColor1
@@ -81,7 +81,7 @@ Partial Class GBA_FF6_Misc
       lblColor1.Name = "lblColor1"
       lblColor1.Size = New System.Drawing.Size(116, 22)
       lblColor1.TabIndex = 6
-      lblColor1.Text = "Crystals:"
+      lblColor1.Text = "Steps:"
       lblColor1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
       '
       'lblColor
@@ -90,7 +90,7 @@ Partial Class GBA_FF6_Misc
       lblColor.Name = "lblColor"
       lblColor.Size = New System.Drawing.Size(116, 22)
       lblColor.TabIndex = 8
-      lblColor.Text = "Map ID:"
+      lblColor.Text = "Gil:"
       lblColor.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
       '
       'gbParty
@@ -166,7 +166,7 @@ Partial Class GBA_FF6_Misc
       lblSteps.Name = "lblSteps"
       lblSteps.Size = New System.Drawing.Size(116, 22)
       lblSteps.TabIndex = 6
-      lblSteps.Text = "Steps:"
+      lblSteps.Text = "Location:"
       lblSteps.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
       '
       'lblHours
@@ -175,7 +175,7 @@ Partial Class GBA_FF6_Misc
       lblHours.Name = "lblHours"
       lblHours.Size = New System.Drawing.Size(116, 22)
       lblHours.TabIndex = 4
-      lblHours.Text = "Hours:"
+      lblHours.Text = "X / Y / Map ID:"
       lblHours.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
       '
       'cmbLocation
