@@ -20,6 +20,8 @@ Public Class GBA_GS2_Character
         ' to it; with SaveType 0 it also starts from the slot base Library(CurSlot).
         If SaveType = 0 Then
             CharMod = Library(CurSlot) + CurChar * CharSkip
+
+            GetVBA()
         Else
             CharMod = CurChar * CharSkip
 
@@ -29,6 +31,8 @@ Public Class GBA_GS2_Character
     Sub SetData()
         If SaveType = 0 Then
             CharMod = Library(CurSlot) + CurChar * CharSkip
+
+            SetVBA()
         Else
             CharMod = CurChar * CharSkip
 
@@ -156,10 +160,13 @@ Public Class GBA_GS2_Character
             ' bit 9 set (equipped), and quantity (4613 >> 11) + 1 = 3.
             p = (v >> 11) + 1
 
+            dgvInv.Rows(i).Cells(0).Value = Nothing
+            dgvInv.Rows(i).Cells(1).Value = p
+            dgvInv.Rows(i).Cells(2).Value = q
+
             For Each itm As String In ItemList
 
-                ' If no list entry has id b, the row keeps what it showed before, such as the
-                ' previous character's item.
+                ' If no list entry has id b, the row's item cell is left empty.
                 If GetID(itm, " "c) = b Then
                     dgvInv.Rows(i).Cells(0).Value = itm
                     dgvInv.Rows(i).Cells(1).Value = p
