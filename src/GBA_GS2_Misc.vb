@@ -16,7 +16,7 @@ Public Class GBA_GS2_Misc
 
         IO.GetTimeFromFrames(&HFFFF8D7C, tbHours, tbMins, tbSecs)
 
-        IO.Read.Number(&H449, 8, 0, False)
+        GetFacing()
 
 
     End Sub
