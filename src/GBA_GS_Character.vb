@@ -169,6 +169,7 @@ Public Class GBA_GS_Character
         Write.Number(&H53E + CharMod, 16, Me.tbBaseWindResist, 0)
         Write.Number(&H540 + CharMod, 16, Me.tbBaseWaterPower, 0)
         Write.Number(&H542 + CharMod, 16, Me.tbBaseWaterResist, 0)
+        Write.Number(&H634 + CharMod, 32, Me.tbExp, 0)
         Write.Index(&H639 + CharMod, Me.cmbClass, &HFFFF)
         Me.SetDjinn()
         Me.SetItems()
