@@ -13,7 +13,7 @@ Public Class GBA_GS_Misc
         Pandora.IO.Read.Number(1078, 16, tbY, 0, False)
 
         Pandora.IO.GetTimeFromFrames(596, tbHours, tbMin, tbSec)
-        Pandora.IO.Read.Number(1081, 8, 0, False)
+        Call GetFacing(1081)
     End Sub
     Public Sub SetSRAM()
         Pandora.IO.Write.Number(608, 32, tbCoins, 0)
@@ -23,7 +23,7 @@ Public Class GBA_GS_Misc
         Pandora.IO.Write.Number(1078, 16, tbY, 0)
 
         Pandora.IO.SetTimeInFrames(596, tbHours, tbMin, tbSec)
-        Call SetFacing()
+        Call SetFacing(1081)
     End Sub
     ''' <summary>
     ''' Emulator layout: the same fields as GetSRAM, each offset 16 lower.
@@ -36,7 +36,7 @@ Public Class GBA_GS_Misc
         Pandora.IO.Read.Number(1062, 16, tbY, 0, False)
 
         Pandora.IO.GetTimeFromFrames(580, tbHours, tbMin, tbSec)
-        Pandora.IO.Read.Number(1065, 8, 0, False)
+        Call GetFacing()
     End Sub
     Public Sub SetVBA()
         Pandora.IO.Write.Number(592, 32, tbCoins, 0)
@@ -53,18 +53,18 @@ Public Class GBA_GS_Misc
     ''' If no GBA_GS.Facing entry matches the stored byte, tbFacing keeps its old text; if several
     ''' match, the last one wins.
     ''' </summary>
-    Public Sub GetFacing()
+    Public Sub GetFacing(Optional ByVal offset As Integer = 1065)
         For Each item In GBA_GS.Facing
-            If Pandora.IO.ToDec(Pandora.IO.Prefix(item, " "c)) = Pandora.IO.Read.Number(1065, 8, 0, False) Then tbFacing.Text = Pandora.IO.Suffix(item, " "c)
+            If Pandora.IO.ToDec(Pandora.IO.Prefix(item, " "c)) = Pandora.IO.Read.Number(offset, 8, 0, False) Then tbFacing.Text = Pandora.IO.Suffix(item, " "c)
         Next
     End Sub
     ''' <summary>
     ''' Writes only when tbFacing.Text exactly equals an entry's name part; otherwise the stored
     ''' byte is left unchanged.
     ''' </summary>
-    Public Sub SetFacing()
+    Public Sub SetFacing(Optional ByVal offset As Integer = 1065)
         For Each item In GBA_GS.Facing
-            If Pandora.IO.Suffix(item, " "c) = tbFacing.Text Then Pandora.IO.Write.Number(1065, 8, CLng(Pandora.IO.ToDec(Pandora.IO.Prefix(item, " "c))), 0, False)
+            If Pandora.IO.Suffix(item, " "c) = tbFacing.Text Then Pandora.IO.Write.Number(offset, 8, CLng(Pandora.IO.ToDec(Pandora.IO.Prefix(item, " "c))), 0, False)
         Next
     End Sub
 
