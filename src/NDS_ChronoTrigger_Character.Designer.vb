@@ -464,7 +464,7 @@ Partial Class NDS_ChronoTrigger_Character
           '
           Me.cmbChar.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
           Me.cmbChar.FormattingEnabled = True
-          Me.cmbChar.Items.AddRange(New Object() {"Plasma Gun", "Annihilator", "Type-E Sickle", "Taser Gun", "Iron Slug", "Experimental Gun", "Gradius Z"})
+          Me.cmbChar.Items.AddRange(New Object() {"Crono", "Marle", "Lucca", "Robo", "Frog", "Ayla", "Magus"})
           Me.cmbChar.Location = New System.Drawing.Point(4, 16)
           Me.cmbChar.Name = "cmbChar"
           Me.cmbChar.Size = New System.Drawing.Size(292, 21)
