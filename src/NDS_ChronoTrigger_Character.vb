@@ -28,7 +28,7 @@ Public Class NDS_ChronoTrigger_Character
           Read.Number(469337 + CharMod, 8, Me.tbStam, 0, False)
           Read.Number(469342 + CharMod, 8, Me.tbMDef, 0, False)
           Read.Number(469343 + CharMod, 8, Me.tbAtk, 0, False)
-          Read.Number(469342 + CharMod, 8, Me.tbDef, 0, False)
+          Read.Number(469344 + CharMod, 8, Me.tbDef, 0, False)
 
           Read.Index(469318 + CharMod, Me.cmbWeapon, &HFFFF)
           Read.Index(469322 + CharMod, Me.cmbHelm, &HFFFF)
@@ -54,7 +54,7 @@ Public Class NDS_ChronoTrigger_Character
           Write.Number(469337 + CharMod, 8, Me.tbStam, 0)
           Write.Number(469342 + CharMod, 8, Me.tbMDef, 0)
           Write.Number(469343 + CharMod, 8, Me.tbAtk, 0)
-          Write.Number(469342 + CharMod, 8, Me.tbDef, 0)
+          Write.Number(469344 + CharMod, 8, Me.tbDef, 0)
 
           Write.Index(469318 + CharMod, Me.cmbWeapon, &HFFFF)
           Write.Index(469322 + CharMod, Me.cmbHelm, &HFFFF)
