@@ -115,7 +115,8 @@ Public Class GBA_FF6_Main
             ' cover the new bytes.
             If IO.SaveType = 0 Then Checksum()
             IO.Write.QuickFile()
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Sub SaveAs() Handles btnSaveAs.Click
@@ -128,7 +129,8 @@ Public Class GBA_FF6_Main
             If IO.Write.File("SRAM File|*.sav") = False Then
                 MessageBox.Show("No save file selected to save to.")
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Sub Checksum()
