@@ -24,16 +24,16 @@ Partial Class GBA_FF6_Misc
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
       Dim gbParty As System.Windows.Forms.GroupBox
-      Dim lblColor2 As System.Windows.Forms.Label
-      Dim lblColor1 As System.Windows.Forms.Label
-      Dim lblColor As System.Windows.Forms.Label
-      Dim lblSteps As System.Windows.Forms.Label
       Dim lblHours As System.Windows.Forms.Label
+      Dim lblSteps As System.Windows.Forms.Label
+      Dim lblGil As System.Windows.Forms.Label
+      Dim lblLocation As System.Windows.Forms.Label
+      Dim lblPosition As System.Windows.Forms.Label
       Dim gbStats As System.Windows.Forms.GroupBox
       Dim lblAddress As System.Windows.Forms.Label
-      Dim lblColor5 As System.Windows.Forms.Label
-      Dim lblColor4 As System.Windows.Forms.Label
-      Dim lblColor3 As System.Windows.Forms.Label
+      Dim lblLeader3 As System.Windows.Forms.Label
+      Dim lblLeader2 As System.Windows.Forms.Label
+      Dim lblLeader1 As System.Windows.Forms.Label
       Me.cmbLocation = New System.Windows.Forms.ComboBox()
       Me.cbLocation = New System.Windows.Forms.CheckBox()
       Me.gbLocation = New System.Windows.Forms.GroupBox()
@@ -51,47 +51,47 @@ Partial Class GBA_FF6_Misc
       Me.tbY = New Pandora.NumericUpDown()
       Me.btnReloadNames = New System.Windows.Forms.Button()
       gbParty = New System.Windows.Forms.GroupBox()
-      lblColor2 = New System.Windows.Forms.Label()
-      lblColor1 = New System.Windows.Forms.Label()
-      lblColor = New System.Windows.Forms.Label()
-      lblSteps = New System.Windows.Forms.Label()
       lblHours = New System.Windows.Forms.Label()
+      lblSteps = New System.Windows.Forms.Label()
+      lblGil = New System.Windows.Forms.Label()
+      lblLocation = New System.Windows.Forms.Label()
+      lblPosition = New System.Windows.Forms.Label()
       gbStats = New System.Windows.Forms.GroupBox()
       lblAddress = New System.Windows.Forms.Label()
-      lblColor5 = New System.Windows.Forms.Label()
-      lblColor4 = New System.Windows.Forms.Label()
-      lblColor3 = New System.Windows.Forms.Label()
+      lblLeader3 = New System.Windows.Forms.Label()
+      lblLeader2 = New System.Windows.Forms.Label()
+      lblLeader1 = New System.Windows.Forms.Label()
       gbParty.SuspendLayout()
       gbStats.SuspendLayout()
       Me.gbLocation.SuspendLayout()
       Me.SuspendLayout()
       '
-      'lblColor2
+      'lblHours
       '
-      lblColor2.Location = New System.Drawing.Point(4, 20)
-      lblColor2.Name = "lblColor2"
-      lblColor2.Size = New System.Drawing.Size(116, 22)
-      lblColor2.TabIndex = 4
-      lblColor2.Text = "Hours:"
-      lblColor2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+      lblHours.Location = New System.Drawing.Point(4, 20)
+      lblHours.Name = "lblHours"
+      lblHours.Size = New System.Drawing.Size(116, 22)
+      lblHours.TabIndex = 4
+      lblHours.Text = "Hours:"
+      lblHours.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
       '
-      'lblColor1
+      'lblSteps
       '
-      lblColor1.Location = New System.Drawing.Point(4, 44)
-      lblColor1.Name = "lblColor1"
-      lblColor1.Size = New System.Drawing.Size(116, 22)
-      lblColor1.TabIndex = 6
-      lblColor1.Text = "Steps:"
-      lblColor1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+      lblSteps.Location = New System.Drawing.Point(4, 44)
+      lblSteps.Name = "lblSteps"
+      lblSteps.Size = New System.Drawing.Size(116, 22)
+      lblSteps.TabIndex = 6
+      lblSteps.Text = "Steps:"
+      lblSteps.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
       '
-      'lblColor
+      'lblGil
       '
-      lblColor.Location = New System.Drawing.Point(4, 68)
-      lblColor.Name = "lblColor"
-      lblColor.Size = New System.Drawing.Size(116, 22)
-      lblColor.TabIndex = 8
-      lblColor.Text = "Gil:"
-      lblColor.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+      lblGil.Location = New System.Drawing.Point(4, 68)
+      lblGil.Name = "lblGil"
+      lblGil.Size = New System.Drawing.Size(116, 22)
+      lblGil.TabIndex = 8
+      lblGil.Text = "Gil:"
+      lblGil.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
       '
       'gbParty
       '
@@ -100,9 +100,9 @@ Partial Class GBA_FF6_Misc
       gbParty.Controls.Add(Me.tbSec)
       gbParty.Controls.Add(Me.tbMin)
       gbParty.Controls.Add(Me.tbHours)
-      gbParty.Controls.Add(lblColor)
-      gbParty.Controls.Add(lblColor1)
-      gbParty.Controls.Add(lblColor2)
+      gbParty.Controls.Add(lblGil)
+      gbParty.Controls.Add(lblSteps)
+      gbParty.Controls.Add(lblHours)
       gbParty.Location = New System.Drawing.Point(4, 4)
       gbParty.Name = "gbParty"
       gbParty.Size = New System.Drawing.Size(300, 96)
@@ -160,23 +160,23 @@ Partial Class GBA_FF6_Misc
       Me.tbHours.Size = New System.Drawing.Size(56, 22)
       Me.tbHours.TabIndex = 204
       '
-      'lblSteps
+      'lblLocation
       '
-      lblSteps.Location = New System.Drawing.Point(4, 44)
-      lblSteps.Name = "lblSteps"
-      lblSteps.Size = New System.Drawing.Size(116, 22)
-      lblSteps.TabIndex = 6
-      lblSteps.Text = "Location:"
-      lblSteps.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+      lblLocation.Location = New System.Drawing.Point(4, 44)
+      lblLocation.Name = "lblLocation"
+      lblLocation.Size = New System.Drawing.Size(116, 22)
+      lblLocation.TabIndex = 6
+      lblLocation.Text = "Location:"
+      lblLocation.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
       '
-      'lblHours
+      'lblPosition
       '
-      lblHours.Location = New System.Drawing.Point(4, 20)
-      lblHours.Name = "lblHours"
-      lblHours.Size = New System.Drawing.Size(116, 22)
-      lblHours.TabIndex = 4
-      lblHours.Text = "X / Y / Map ID:"
-      lblHours.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+      lblPosition.Location = New System.Drawing.Point(4, 20)
+      lblPosition.Name = "lblPosition"
+      lblPosition.Size = New System.Drawing.Size(116, 22)
+      lblPosition.TabIndex = 4
+      lblPosition.Text = "X / Y / Map ID:"
+      lblPosition.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
       '
       'cmbLocation
       '
@@ -203,8 +203,8 @@ Partial Class GBA_FF6_Misc
       '
       Me.gbLocation.Controls.Add(Me.cmbLocation)
       Me.gbLocation.Controls.Add(Me.tbMap)
-      Me.gbLocation.Controls.Add(lblSteps)
-      Me.gbLocation.Controls.Add(lblHours)
+      Me.gbLocation.Controls.Add(lblLocation)
+      Me.gbLocation.Controls.Add(lblPosition)
       Me.gbLocation.Controls.Add(Me.tbX)
       Me.gbLocation.Controls.Add(Me.tbY)
       Me.gbLocation.Enabled = False
@@ -221,9 +221,9 @@ Partial Class GBA_FF6_Misc
       gbStats.Controls.Add(Me.cmbParty3)
       gbStats.Controls.Add(Me.cmbParty2)
       gbStats.Controls.Add(Me.cmbParty1)
-      gbStats.Controls.Add(lblColor5)
-      gbStats.Controls.Add(lblColor4)
-      gbStats.Controls.Add(lblColor3)
+      gbStats.Controls.Add(lblLeader3)
+      gbStats.Controls.Add(lblLeader2)
+      gbStats.Controls.Add(lblLeader1)
       gbStats.Location = New System.Drawing.Point(4, 180)
       gbStats.Name = "gbStats"
       gbStats.Size = New System.Drawing.Size(300, 120)
@@ -271,32 +271,32 @@ Partial Class GBA_FF6_Misc
       Me.cmbParty4.Size = New System.Drawing.Size(176, 21)
       Me.cmbParty4.TabIndex = 14
       '
-      'lblColor5
+      'lblLeader3
       '
-      lblColor5.Location = New System.Drawing.Point(4, 68)
-      lblColor5.Name = "lblColor5"
-      lblColor5.Size = New System.Drawing.Size(116, 22)
-      lblColor5.TabIndex = 8
-      lblColor5.Text = "Leader 3:"
-      lblColor5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+      lblLeader3.Location = New System.Drawing.Point(4, 68)
+      lblLeader3.Name = "lblLeader3"
+      lblLeader3.Size = New System.Drawing.Size(116, 22)
+      lblLeader3.TabIndex = 8
+      lblLeader3.Text = "Leader 3:"
+      lblLeader3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
       '
-      'lblColor4
+      'lblLeader2
       '
-      lblColor4.Location = New System.Drawing.Point(4, 44)
-      lblColor4.Name = "lblColor4"
-      lblColor4.Size = New System.Drawing.Size(116, 22)
-      lblColor4.TabIndex = 6
-      lblColor4.Text = "Leader 2:"
-      lblColor4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+      lblLeader2.Location = New System.Drawing.Point(4, 44)
+      lblLeader2.Name = "lblLeader2"
+      lblLeader2.Size = New System.Drawing.Size(116, 22)
+      lblLeader2.TabIndex = 6
+      lblLeader2.Text = "Leader 2:"
+      lblLeader2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
       '
-      'lblColor3
+      'lblLeader1
       '
-      lblColor3.Location = New System.Drawing.Point(4, 20)
-      lblColor3.Name = "lblColor3"
-      lblColor3.Size = New System.Drawing.Size(116, 22)
-      lblColor3.TabIndex = 4
-      lblColor3.Text = "Leader 1:"
-      lblColor3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+      lblLeader1.Location = New System.Drawing.Point(4, 20)
+      lblLeader1.Name = "lblLeader1"
+      lblLeader1.Size = New System.Drawing.Size(116, 22)
+      lblLeader1.TabIndex = 4
+      lblLeader1.Text = "Leader 1:"
+      lblLeader1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
       '
       'lblAddress
       '
