@@ -103,7 +103,7 @@ Partial Class GBA_FF5_Misc
         Label1.Name = "Label1"
         Label1.Size = New System.Drawing.Size(116, 21)
         Label1.TabIndex = 10
-        Label1.Text = "Gil:"
+        Label1.Text = "Playtime:"
         Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label2
@@ -112,7 +112,7 @@ Partial Class GBA_FF5_Misc
         Label2.Name = "Label2"
         Label2.Size = New System.Drawing.Size(116, 21)
         Label2.TabIndex = 11
-        Label2.Text = "Playtime:"
+        Label2.Text = "Gil:"
         Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'GroupBox1
