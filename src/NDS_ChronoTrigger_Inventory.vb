@@ -137,8 +137,8 @@ Public Class NDS_ChronoTrigger_Inventory
             Dim num As Integer = Pandora.IO.GetID(dgvKeyItems.Rows(i).Cells(0).Value, " "c)
             Dim amt As Integer = CInt(dgvKeyItems.Rows(i).Cells(1).Value)
             Pandora.IO.Write.Number(offset + (i * 4), 32, num, 0, False)
-            Pandora.IO.Write.Number(offset + ((i * 4) + 1), 32, &H50&, 0, False)
-            Pandora.IO.Write.Number(offset + ((i * 4) + 2), 32, amt, 0, False)
+            Pandora.IO.Write.Number(offset + ((i * 4) + 1), 8, &H50&, 0, False)
+            Pandora.IO.Write.Number(offset + ((i * 4) + 2), 16, amt, 0, False)
         Next
     End Sub
 
