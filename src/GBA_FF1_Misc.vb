@@ -113,9 +113,9 @@ Public Class GBA_FF1_Misc
     Public Sub GetBestiary()
         Dim offset As Integer
         If Pandora.IO.SaveType = 0 Then
-            ' Cartridge counts start at offset 0 and are not moved by the slot base, unlike the
-            ' other fields.
-            offset = 0
+            ' Slot-relative like gil and steps, which the emulator file holds &H2684 further on
+            ' (gil &H430 here, &H2AB4 there), so its counts at &H2AD4 sit at &H450 here.
+            offset = &H450 + Pandora.IO.Library(Pandora.IO.CurSlot)
         Else
             offset = &H2AD4
         End If
@@ -131,7 +131,7 @@ Public Class GBA_FF1_Misc
     Public Sub SetBestiary()
         Dim offset As Integer
         If Pandora.IO.SaveType = 0 Then
-            offset = 0
+            offset = &H450 + Pandora.IO.Library(Pandora.IO.CurSlot)
         Else
             offset = &H2AD4
         End If
