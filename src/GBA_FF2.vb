@@ -5,7 +5,6 @@ Public Module GBA_FF2
 
     Public rpgGBACharModel As String() = x.Strings("rpgGBACharModel")
     Public rpgGBACharRow As String() = x.Strings("rpgGBACharRow")
-    Public rpgFFTPortraits As String() = x.Strings("rpgFFTPortraits")
     Public rpgGBACharMagic As String() = x.Strings("rpgGBACharMagic")
     Public charAddRPG As Dictionary(Of Integer, String) = x.Dict("charAddRPG")
 

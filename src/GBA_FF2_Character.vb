@@ -11,7 +11,7 @@ Public Class GBA_FF2_Character
     Private Sub GBA_FF2_Character_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Pandora.IO.AddItems(GBA_FF2.rpgGBACharModel, cmbModel)
         Pandora.IO.AddItems(GBA_FF2.rpgGBACharRow, cmbRow)
-        Pandora.IO.AddItems(GBA_FF2.rpgFFTPortraits, cmbRHand, cmbLHand, cmbHead, cmbBody, cmbHands)
+        Pandora.IO.AddItems(GBA_FF2.GBA_FF2_Items, cmbRHand, cmbLHand, cmbHead, cmbBody, cmbHands)
         Pandora.IO.AddItems(GBA_FF2.rpgGBACharMagic, cmbSpell)
         ' Sixteen rows must exist before GetMagic runs, because it indexes rows 0 to 15 directly.
         dgvSpell.Rows.Add(16)
@@ -73,6 +73,8 @@ Public Class GBA_FF2_Character
     '= Subs to Set Values to VBA and place them  =
     '=============================================
     Sub SetVBA()
+        ' The model's four bits and the row's bit 6 go back into their byte; its other bits stay.
+        Pandora.IO.Write.Number(7984 + Pandora.IO.CharMod, 8, (Pandora.IO.Read.Number(7984 + Pandora.IO.CharMod, 8, 0, False) And &HB0) Or cmbModel.SelectedIndex Or If(cmbRow.SelectedIndex = 1, &H40, 0), 0, False)
         Pandora.IO.Write.CustomText(7986 + Pandora.IO.CharMod, 9, GBA_FF2.charAddRPG, tbName, 2, 0)
         Pandora.IO.Write.Number(8002 + Pandora.IO.CharMod, 16, tbCurHP, 0)
         Pandora.IO.Write.Number(8004 + Pandora.IO.CharMod, 16, tbMaxHP, 0)
@@ -97,6 +99,7 @@ Public Class GBA_FF2_Character
         Pandora.IO.Write.Index(8022 + Pandora.IO.CharMod, cmbBody, &HFFFF)
         Pandora.IO.Write.Index(8023 + Pandora.IO.CharMod, cmbHands, &HFFFF)
         SetMagic()
+        SetSkills()
     End Sub
 
     '======================================
@@ -160,6 +163,14 @@ Public Class GBA_FF2_Character
             dgvSkill.Rows(i).Cells(1).Value = skillexp
         Next
         ChangeSkillSelection()
+    End Sub
+
+    Sub SetSkills()
+        Dim start As Integer = 8058 + Pandora.IO.CharMod
+        For i As Integer = 0 To 7
+            Pandora.IO.Write.Number(start + i * 2, 8, CInt(dgvSkill.Rows(i).Cells(2).Value), 0, False)
+            Pandora.IO.Write.Number(start + i * 2 + 1, 8, CInt(dgvSkill.Rows(i).Cells(1).Value), 0, False)
+        Next
     End Sub
 
     '=========================================

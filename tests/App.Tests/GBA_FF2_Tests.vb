@@ -66,7 +66,7 @@ Public Class GBA_FF2_Tests
         Dim f As GBA_FF2_Main = Open(Ram())
         Try
             Dim c As GBA_FF2_Character = Page(Of GBA_FF2_Character)(f, 0)
-            Assert.Equal({"Ab", "350", "12", "03 Model 03", "01 Row 01", "20 Equipment 20"}, {c.tbName.Text, c.tbCurHP.Text, c.tbStr.Text, c.cmbModel.Text, c.cmbRow.Text, c.cmbRHand.Text})
+            Assert.Equal({"Ab", "350", "12", "03 Model 03", "01 Row 01", "20 Item 20"}, {c.tbName.Text, c.tbCurHP.Text, c.tbStr.Text, c.cmbModel.Text, c.cmbRow.Text, c.cmbRHand.Text})
             Assert.Equal({"11 Spell 11", "9", "40"}, c.dgvSpell.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(x) CStr(x.Value)).ToArray())
             Dim inv As GBA_FF2_Inventory = Page(Of GBA_FF2_Inventory)(f, 1)
             Assert.Equal({"05 Item 05", "7"}, {CStr(inv.dgvInv.Rows(0).Cells(0).Value), CStr(inv.dgvInv.Rows(0).Cells(1).Value)})
@@ -105,7 +105,9 @@ Public Class GBA_FF2_Tests
     Public Sub SaveWritesEachTabsEditsToTheState()
         Dim f As GBA_FF2_Main = Open(Ram())
         Try
-            Page(Of GBA_FF2_Character)(f, 0).tbMaxHP.Value = 999
+            Dim c As GBA_FF2_Character = Page(Of GBA_FF2_Character)(f, 0)
+            c.tbMaxHP.Value = 999 : c.cmbModel.SelectedIndex = 5 : c.cmbRow.SelectedIndex = 0
+            c.dgvSkill.Rows(2).Cells(1).Value = 12
             Dim inv As GBA_FF2_Inventory = Page(Of GBA_FF2_Inventory)(f, 1)
             inv.dgvInv.Rows(1).Cells(0).Value = "30 Item 30" : inv.dgvInv.Rows(1).Cells(1).Value = 3
             Dim m As GBA_FF2_Misc = Page(Of GBA_FF2_Misc)(f, 2)
@@ -115,6 +117,7 @@ Public Class GBA_FF2_Tests
             f.btnSave.PerformClick()
             Dim r As Byte() = ReadRam(Pandora.IO.CurFile)
             Assert.Equal(999, BitConverter.ToInt16(r, 8004))
+            Assert.Equal({5, 12}, {CInt(r(7984)), CInt(r(8058 + 2 * 2 + 1))})
             Assert.Equal({&H30, 3}, {CInt(r(&H2141)), CInt(r(&H2204))})
             Assert.Equal(500, BitConverter.ToInt32(r, &H2134) And &HFFFFFF)
             Assert.Equal({7, &H1A, 7, 3, 8}, {CInt(r(&H29E4)), CInt(r(&H23D5)), CInt(r(&H23D4)), CInt(r(&H29F0)), CInt(r(&H29F2))})
