@@ -33,7 +33,7 @@ Public Class GBA_FF4_Main
 
         IO.CharSkip = 72
         ' One character-block base per battery slot, indexed by IO.CurSlot.
-        IO.Library = {64, 4472, 8880}
+        IO.Library = {64, 4472, 8880, 13288}
     End Sub
 
     ' Under Mono a form on a tab page loads only when its tab is first shown. Done once the editor

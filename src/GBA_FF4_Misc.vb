@@ -2,6 +2,8 @@ Imports Pandora
 
 Namespace Pelnorix
 Public Class GBA_FF4_Misc
+    ' The magic category the grid shows, which SetMagic writes back.
+    Private ShownCat As Integer
 
     Sub GetSRAM()
         'Basic
@@ -42,7 +44,7 @@ Public Class GBA_FF4_Misc
         'Map info
         Dim TempDic As Dictionary(Of Integer, String) = GBA_FF4.Map
         IO.AddItems(TempDic, cmbMap, cmbMapCache)
-        dgvMapCache.Rows.Add(31)
+        dgvMapCache.Rows.Add(32)
         ChangeMapCacheSelection()
 
         'Category info
@@ -97,7 +99,12 @@ Public Class GBA_FF4_Misc
         IO.Write.Index(&H69EA, cmbParty5, &HFFFF)
         'Location
         IO.Write.Index(&H719C, cmbMap, &HFFFF)
+        IO.Write.Number(&H71A0, 8, tbPosX, 0)
+        IO.Write.Number(&H71A1, 8, tbPosY, 0)
+        IO.Write.Number(&H71B4, 8, tbFacing, 0)
+        IO.Write.Number(&H71B5, 8, tbMapCacheSize, 0)
 
+        SetMapCache()
         SetMagic()
     End Sub
 
@@ -105,6 +112,7 @@ Public Class GBA_FF4_Misc
         'Get All Commands
         Dim startoffset As Integer = &H6DC4
         Dim tempvalue As Integer
+        ShownCat = cmbCat.SelectedIndex
         For i = 0 To 23
             tempvalue = IO.Read.Number(startoffset + i + cmbCat.SelectedIndex * 24, 8, 0, False)
             dgvMagic.Rows(i).Cells(0).Value = GBA_FF4.ActiveMagic(tempvalue)
@@ -118,7 +126,7 @@ Public Class GBA_FF4_Misc
         Dim tempid As Integer
         For i = 0 To 23
             tempid = IO.GetID(dgvMagic.Rows(i).Cells(0).Value, " "c)
-            IO.Write.Number(startoffset + i + cmbCat.SelectedIndex * 24, 8, tempid, 0, False)
+            IO.Write.Number(startoffset + i + ShownCat * 24, 8, tempid, 0, False)
         Next
     End Sub
 
@@ -145,8 +153,18 @@ Public Class GBA_FF4_Misc
         ChangeMapCacheSelection()
     End Sub
 
+    Sub SetMapCache()
+        Dim startoffset As Integer = &H71B8
+        For i = 0 To 31
+            IO.Write.Number(startoffset + i * 8, 16, IO.GetID(dgvMapCache.Rows(i).Cells(0).Value, " "c), 0, False)
+            IO.Write.Number(startoffset + i * 8 + 2, 8, dgvMapCache.Rows(i).Cells(1).Value, 0, False)
+            IO.Write.Number(startoffset + i * 8 + 3, 8, dgvMapCache.Rows(i).Cells(2).Value, 0, False)
+        Next
+    End Sub
+
     Sub ChangeCategory() Handles cmbCat.SelectedIndexChanged
         If IO.Loaded Then
+            SetMagic()
             GetMagic()
         End If
     End Sub

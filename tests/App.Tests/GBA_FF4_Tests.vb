@@ -12,7 +12,7 @@ Public Class GBA_FF4_Tests
         System.Text.Encoding.ASCII.GetBytes("Kain").CopyTo(r, &H6D60)
         w(&H6EE4, &H10, 2) : w(&H6EE6, 5, 2) : w(&H6EE8, &H123, 2) : w(&H6EEA, 2, 2) : w(&H6FA4, &H20, 2) : w(&H6FA6, 7, 2)
         w(&H69E5, 12, 1) : w(&H69E4, 34, 1) : w(&H72BC, 98765, 4) : w(&H69E7, 1, 1) : w(&H719C, &H15, 1)
-        w(&H6DC4, &H19, 1) : w(&H71B8, &H102, 2) : w(&H71BA, 5, 1) : w(&H71BB, 6, 1)
+        w(&H6DC4, &H19, 1) : w(&H71B8, &H102, 2) : w(&H71BA, 5, 1) : w(&H71BB, 6, 1) : w(&H71B8 + 31 * 8, &H203, 2)
         w(&H72C0, 1, 1) : w(&H72C1, 2, 1)
         Return r
     End Function
@@ -101,19 +101,24 @@ Public Class GBA_FF4_Tests
     End Sub
 
     <Fact>
-    Public Sub MiscShowsTimeGilPartyMapMagicAndMapCacheAndSavesGil()
+    Public Sub MiscShowsTimeGilPartyMapMagicAndMapCacheAndSavesThem()
         Dim f As GBA_FF4_Main = Open(Ram())
         Dim m As GBA_FF4_Misc = Tab(Of GBA_FF4_Misc)(f)
         Assert.Equal({12D, 34D, 98765D}, {m.tbHours.Value, m.tbMins.Value, m.tbGil.Value})
         Assert.Equal({"01 Character 01", "15 Map 15"}, {m.cmbParty2.Text, m.cmbMap.Text})
         Assert.Equal("19 Magic 19", m.dgvMagic.Rows(0).Cells(0).Value)
         Assert.Equal({"102 Map 102", "5", "6"}, m.dgvMapCache.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(cell) CStr(cell.Value)))
+        Assert.Equal("203 Map 203", m.dgvMapCache.Rows(31).Cells(0).Value)
+        ' The white magic put into the first category stays when another category is shown.
         Menu(m.btnWhite, m.dgvMagic)
-        m.tbGil.Value = 1234
+        m.cmbCat.SelectedIndex = 1
+        m.tbGil.Value = 1234 : m.tbPosX.Value = 120 : m.tbFacing.Value = 2 : m.tbMapCacheSize.Value = 9
+        m.dgvMapCache.Rows(31).Cells(1).Value = 140
         f.btnSave.PerformClick()
         Dim r As Byte() = ReadRam(Pandora.IO.CurFile)
         Assert.Equal(1234, BitConverter.ToInt32(r, &H72BC))
         Assert.Equal(1, r(&H6DC4))
+        Assert.Equal({120, 2, 9, &H203, 140}, {CInt(r(&H71A0)), CInt(r(&H71B4)), CInt(r(&H71B5)), CInt(BitConverter.ToInt16(r, &H71B8 + 31 * 8)), CInt(r(&H71B8 + 31 * 8 + 2))})
     End Sub
 
     <Fact>
