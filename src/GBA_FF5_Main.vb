@@ -181,6 +181,7 @@ Public Class GBA_FF5_Main
         If Pandora.IO.SaveType = 0 Then
             frmInventory.SetSRAM()
             frmMagic.SetSRAM()
+            frmMisc.SetSRAM()
         Else
             frmInventory.SetVBA()
             frmMagic.SetVBA()

@@ -1,7 +1,7 @@
 Namespace Pelnorix
 ''' <summary>
-''' Misc. page. GetSRAM reads a battery-save slot. GetVBA and SetVBA use fixed addresses in emulator
-''' save data.
+''' Misc. page. GetSRAM and SetSRAM use a battery-save slot. GetVBA and SetVBA use fixed addresses in
+''' emulator save data.
 ''' </summary>
 Public Class GBA_FF5_Misc
 
@@ -56,7 +56,26 @@ Public Class GBA_FF5_Misc
         End Select
     End Sub
     Public Sub SetSRAM()
-
+        Pandora.IO.SetTimeInFrames(1300 + Pandora.IO.Library(Pandora.IO.CurSlot), tbHours, tbMinutes, tbSeconds)
+        Pandora.IO.Write.Number(1296 + Pandora.IO.Library(Pandora.IO.CurSlot), 32, tbGil, 0)
+        Pandora.IO.Write.Index(1680 + Pandora.IO.Library(Pandora.IO.CurSlot), cmbMap, 65535)
+        Pandora.IO.Write.Index(1686 + Pandora.IO.Library(Pandora.IO.CurSlot), cmbMapModel, 65535)
+        Pandora.IO.Write.Index(1688 + Pandora.IO.Library(Pandora.IO.CurSlot), cmbVehicle, 65535)
+        Pandora.IO.Write.Number(1684 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbPosX, 0)
+        Pandora.IO.Write.Number(1685 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbPosY, 0)
+        Pandora.IO.Write.Number(1695 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbChocoboX, 0)
+        Pandora.IO.Write.Number(1694 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbChocoboY, 0)
+        Pandora.IO.Write.Number(1698 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbBlackChocoboX, 0)
+        Pandora.IO.Write.Number(1697 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbBlackChocoboY, 0)
+        Pandora.IO.Write.Number(1702 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbDragonX, 0)
+        Pandora.IO.Write.Number(1701 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbDragonY, 0)
+        Pandora.IO.Write.Number(1706 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbSubmarineX, 0)
+        Pandora.IO.Write.Number(1705 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbSubmarineY, 0)
+        Pandora.IO.Write.Number(1711 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbPirateShipX, 0)
+        Pandora.IO.Write.Number(1710 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbPirateShipY, 0)
+        Pandora.IO.Write.Number(1715 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbAirshipX, 0)
+        Pandora.IO.Write.Number(1714 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbAirshipY, 0)
+        Pandora.IO.Write.Bitfield(1510 + Pandora.IO.Library(Pandora.IO.CurSlot), clbPianos, 0)
     End Sub
     ''' <summary>
     ''' Unlike GetSRAM, this also fills the battle counts, save count and jobs.
