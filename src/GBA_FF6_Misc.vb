@@ -157,9 +157,9 @@ Public Class GBA_FF6_Misc
 
       If Not cbLocation.Checked Then
          If Pandora.IO.SaveType = 0 Then
-            Pandora.IO.Read.Number(&H9C0, 8, tbX, 0, False)
-            Pandora.IO.Read.Number(&H9C1, 8, tbY, 0, False)
-            Pandora.IO.Read.Number(&H964, 8, tbMap, 0, False)
+            Pandora.IO.Read.Number(&H9C0 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbX, 0, False)
+            Pandora.IO.Read.Number(&H9C1 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbY, 0, False)
+            Pandora.IO.Read.Number(&H964 + Pandora.IO.Library(Pandora.IO.CurSlot), 8, tbMap, 0, False)
          Else
             Pandora.IO.Read.Number(&H1FC0, 8, tbX, 0, False)
             Pandora.IO.Read.Number(&H1FC1, 8, tbY, 0, False)
@@ -176,16 +176,18 @@ Public Class GBA_FF6_Misc
 
    Private Sub btnReloadNames_Click(sender As Object, e As EventArgs) Handles btnReloadNames.Click
       My.Forms.GBA_FF6_Main.LoadNames()
+      ' The party bytes, as GetSRAM and GetVBA find them.
+      Dim party As Integer = If(Pandora.IO.SaveType = 0, &H250 + Pandora.IO.Library(Pandora.IO.CurSlot), &H1850)
 
       For i = 0 To 15
          Select Case True
-            Case (Pandora.IO.Read.Number(&H1850 + i, 8, 0, False) And &H59) = &H59
+            Case (Pandora.IO.Read.Number(party + i, 8, 0, False) And &H59) = &H59
                cmbParty4.SelectedIndex = i
-            Case (Pandora.IO.Read.Number(&H1850 + i, 8, 0, False) And &H51) = &H51
+            Case (Pandora.IO.Read.Number(party + i, 8, 0, False) And &H51) = &H51
                cmbParty3.SelectedIndex = i
-            Case (Pandora.IO.Read.Number(&H1850 + i, 8, 0, False) And &H49) = &H49
+            Case (Pandora.IO.Read.Number(party + i, 8, 0, False) And &H49) = &H49
                cmbParty2.SelectedIndex = i
-            Case (Pandora.IO.Read.Number(&H1850 + i, 8, 0, False) And &H41) = &H41
+            Case (Pandora.IO.Read.Number(party + i, 8, 0, False) And &H41) = &H41
                cmbParty1.SelectedIndex = i
          End Select
       Next
