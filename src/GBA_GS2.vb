@@ -1,7 +1,7 @@
 Namespace Pelnorix
 ''' <summary>Golden Sun: The Lost Age lists for the GBA_GS2_* forms (another version's editor; no menu opens it): declarations only, no data.</summary>
 Public Module GBA_GS2
-    Public FullItemList As String()
+    Public ClassList As String()
     Public ItemList As String()
     Public PsyList As String()
     Public Facings As String()

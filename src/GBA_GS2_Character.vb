@@ -5,7 +5,7 @@ Namespace Pelnorix
 Public Class GBA_GS2_Character
     Sub CharacterLoad() Handles Me.Load
 
-        AddItems(FullItemList, cmbClass)
+        AddItems(ClassList, cmbClass)
         AddItems(ItemList, cmbInv)
         AddItems(PsyList, cmbPsy)
 
