@@ -74,7 +74,8 @@ Public Class GBA_FF2_Character
     '=============================================
     Sub SetVBA()
         ' The model's four bits and the row's bit 6 go back into their byte; its other bits stay.
-        Pandora.IO.Write.Number(7984 + Pandora.IO.CharMod, 8, (Pandora.IO.Read.Number(7984 + Pandora.IO.CharMod, 8, 0, False) And &HB0) Or cmbModel.SelectedIndex Or If(cmbRow.SelectedIndex = 1, &H40, 0), 0, False)
+        Dim kept As Integer = Pandora.IO.Read.Number(7984 + Pandora.IO.CharMod, 8, 0, False) And &HB0
+        Pandora.IO.Write.Number(7984 + Pandora.IO.CharMod, 8, kept Or cmbModel.SelectedIndex Or If(cmbRow.SelectedIndex = 1, &H40, 0), 0, False)
         Pandora.IO.Write.CustomText(7986 + Pandora.IO.CharMod, 9, GBA_FF2.charAddRPG, tbName, 2, 0)
         Pandora.IO.Write.Number(8002 + Pandora.IO.CharMod, 16, tbCurHP, 0)
         Pandora.IO.Write.Number(8004 + Pandora.IO.CharMod, 16, tbMaxHP, 0)

@@ -32,7 +32,8 @@ Public Class GBA_FF4_Main
         Next
 
         IO.CharSkip = 72
-        ' One character-block base per battery slot, indexed by IO.CurSlot.
+        ' One character-block base per battery slot, indexed by IO.CurSlot: the four entries of the
+        ' slot list, 4408 bytes apart.
         IO.Library = {64, 4472, 8880, 13288}
     End Sub
 
